@@ -12,17 +12,17 @@ Module ConnexionBDD
 
 #Region "FONCTIONS ET PROCEDURES AJOUTEES"
 
-    Public Sub SUPPRIMER_ENREGISTREMENT_DE_DATASET(ByVal PATH_MDB As String, ByVal MATABLE As String, ByVal MONCHAMPS1 As String _
-                                          , ByVal OPERATEUR1 As String, ByVal MONFILTRE1 As String, _
-                                          ByVal MONCHAMPS2 As String, ByVal OPERATEUR2 As String, _
-                                          ByVal MONFILTRE2 As String, ByVal MONCHAMPS3 As String, _
-                                          ByVal OPERATEUR3 As String, ByVal MONFILTRE3 As String, _
-                                          ByVal MONCHAMPS4 As String, ByVal OPERATEUR4 As String, _
-                                          ByVal MONFILTRE4 As String, ByVal MONCHAMPS5 As String, _
-                                          ByVal OPERATEUR5 As String, ByVal MONFILTRE5 As String, _
-                                          ByVal MONCHAMPS6 As String, ByVal OPERATEUR6 As String, _
-                                          ByVal MONFILTRE6 As Boolean, ByVal MONCHAMPS7 As String, _
-                                          ByVal OPERATEUR7 As String, ByVal MONFILTRE7 As Boolean)
+    Public Sub SUPPRIMER_ENREGISTREMENT_DE_DATASET(ByVal PATH_MDB As String, ByVal MATABLE As String, Optional ByVal MONCHAMPS1 As String = Nothing _
+                                          , Optional ByVal OPERATEUR1 As String = Nothing, Optional ByVal MONFILTRE1 As String = Nothing, _
+                                          Optional ByVal MONCHAMPS2 As String = Nothing, Optional ByVal OPERATEUR2 As String = Nothing, _
+                                          Optional ByVal MONFILTRE2 As String = Nothing, Optional ByVal MONCHAMPS3 As String = Nothing, _
+                                          Optional ByVal OPERATEUR3 As String = Nothing, Optional ByVal MONFILTRE3 As String = Nothing, _
+                                          Optional ByVal MONCHAMPS4 As String = Nothing, Optional ByVal OPERATEUR4 As String = Nothing, _
+                                          Optional ByVal MONFILTRE4 As String = Nothing, Optional ByVal MONCHAMPS5 As String = Nothing, _
+                                          Optional ByVal OPERATEUR5 As String = Nothing, Optional ByVal MONFILTRE5 As String = Nothing, _
+                                          Optional ByVal MONCHAMPS6 As String = Nothing, Optional ByVal OPERATEUR6 As String = Nothing, _
+                                          Optional ByVal MONFILTRE6 As Boolean = False, Optional ByVal MONCHAMPS7 As String = Nothing, _
+                                          Optional ByVal OPERATEUR7 As String = Nothing, Optional ByVal MONFILTRE7 As Boolean = False)
 
 
         Dim DTS1 As New DataSet
@@ -153,14 +153,14 @@ Module ConnexionBDD
     End Sub
 
 
-    Public Function DTS(ByVal PATH_MDB As String, ByVal MATABLE As String, ByVal MONCHAMPS1 As String, ByVal OPERATEUR1 As String, _
-                        ByVal MONFILTRE1 As String, ByVal MONCHAMPS2 As String, ByVal OPERATEUR2 As String, ByVal MONFILTRE2 As String, _
-                        ByVal MONCHAMPS3 As String, ByVal OPERATEUR3 As String, ByVal MONFILTRE3 As String, ByVal MONCHAMPS4 As String, _
-                        ByVal OPERATEUR4 As String, ByVal MONFILTRE4 As String, ByVal MONCHAMPS5 As String, ByVal OPERATEUR5 As String, _
-                        ByVal MONFILTRE5 As String, ByVal MONCHAMPS6 As String, _
-                        ByVal OPERATEUR6 As String, ByVal MONFILTRE6 As Boolean, _
-                        ByVal MONCHAMPS7 As String, ByVal OPERATEUR7 As String, _
-                        ByVal MONFILTRE7 As Boolean) As DataSet
+    Public Function DTS(ByVal PATH_MDB As String, ByVal MATABLE As String, Optional ByVal MONCHAMPS1 As String = Nothing, Optional ByVal OPERATEUR1 As String = Nothing, _
+                        Optional ByVal MONFILTRE1 As String = Nothing, Optional ByVal MONCHAMPS2 As String = Nothing, Optional ByVal OPERATEUR2 As String = Nothing, Optional ByVal MONFILTRE2 As String = Nothing, _
+                        Optional ByVal MONCHAMPS3 As String = Nothing, Optional ByVal OPERATEUR3 As String = Nothing, Optional ByVal MONFILTRE3 As String = Nothing, Optional ByVal MONCHAMPS4 As String = Nothing, _
+                        Optional ByVal OPERATEUR4 As String = Nothing, Optional ByVal MONFILTRE4 As String = Nothing, Optional ByVal MONCHAMPS5 As String = Nothing, Optional ByVal OPERATEUR5 As String = Nothing, _
+                        Optional ByVal MONFILTRE5 As String = Nothing, Optional ByVal MONCHAMPS6 As String = Nothing, _
+                        Optional ByVal OPERATEUR6 As String = Nothing, Optional ByVal MONFILTRE6 As Boolean = False, _
+                        Optional ByVal MONCHAMPS7 As String = Nothing, Optional ByVal OPERATEUR7 As String = Nothing, _
+                        Optional ByVal MONFILTRE7 As Boolean = False) As DataSet
 
         Dim DTS1 As New DataSet
 
@@ -216,29 +216,29 @@ Module ConnexionBDD
 
     Public Function DTS_ORDERBY(ByVal PATH_MDB As String, _
                                 ByVal MATABLE As String, _
-                                ByVal MONCHAMPS1 As String, _
-                                ByVal OPERATEUR1 As String, _
-                                ByVal MONFILTRE1 As String, _
-                                ByVal MONCHAMPS2 As String, _
-                                ByVal OPERATEUR2 As String, _
-                                ByVal MONFILTRE2 As String, _
-                                ByVal MONCHAMPS3 As String, _
-                                ByVal OPERATEUR3 As String, _
-                                ByVal MONFILTRE3 As String, _
-                                ByVal MONCHAMPS4 As String, _
-                                ByVal OPERATEUR4 As String, _
-                                ByVal MONFILTRE4 As String, _
-                                ByVal MONCHAMPS5 As String, _
-                                ByVal OPERATEUR5 As String, _
-                                ByVal MONFILTRE5 As String, _
-                                ByVal MONCHAMPS6 As String, _
-                                ByVal OPERATEUR6 As String, _
-                                ByVal MONFILTRE6 As Boolean, _
-                                ByVal MONCHAMPS7 As String, _
-                                ByVal OPERATEUR7 As String, _
-                                ByVal MONFILTRE7 As Boolean, _
-                                ByVal CHAMPS_DE_TRI As String, _
-                                ByVal TYPE_ORDRE As String) As DataSet
+                                Optional ByVal MONCHAMPS1 As String = Nothing, _
+                                Optional ByVal OPERATEUR1 As String = Nothing, _
+                                Optional ByVal MONFILTRE1 As String = Nothing, _
+                                Optional ByVal MONCHAMPS2 As String = Nothing, _
+                                Optional ByVal OPERATEUR2 As String = Nothing, _
+                                Optional ByVal MONFILTRE2 As String = Nothing, _
+                                Optional ByVal MONCHAMPS3 As String = Nothing, _
+                                Optional ByVal OPERATEUR3 As String = Nothing, _
+                                Optional ByVal MONFILTRE3 As String = Nothing, _
+                                Optional ByVal MONCHAMPS4 As String = Nothing, _
+                                Optional ByVal OPERATEUR4 As String = Nothing, _
+                                Optional ByVal MONFILTRE4 As String = Nothing, _
+                                Optional ByVal MONCHAMPS5 As String = Nothing, _
+                                Optional ByVal OPERATEUR5 As String = Nothing, _
+                                Optional ByVal MONFILTRE5 As String = Nothing, _
+                                Optional ByVal MONCHAMPS6 As String = Nothing, _
+                                Optional ByVal OPERATEUR6 As String = Nothing, _
+                                Optional ByVal MONFILTRE6 As Boolean = False, _
+                                Optional ByVal MONCHAMPS7 As String = Nothing, _
+                                Optional ByVal OPERATEUR7 As String = Nothing, _
+                                Optional ByVal MONFILTRE7 As Boolean = False, _
+                                Optional ByVal CHAMPS_DE_TRI As String = Nothing, _
+                                Optional ByVal TYPE_ORDRE As String = Nothing) As DataSet
 
         Dim DTS1 As New DataSet
 

@@ -42,7 +42,7 @@ Module Mise_En_forme_Grille
     ''' alignment as it was. TRIABLE False stops sorting on header click.
     ''' </summary>
     Public Sub GESTION_COLONNES(ByVal COLONNE As DataGridViewColumn, ByVal AFFICHER As Boolean, ByVal EN_TETE As String, _
-                                ByVal LARGEUR As Integer, ByVal TRIABLE As Boolean, ByVal ALIGNEMENT_HOR As Integer)
+                                ByVal LARGEUR As Integer, ByVal TRIABLE As Boolean, Optional ByVal ALIGNEMENT_HOR As Integer = 0)
 
         With COLONNE
             .HeaderText = EN_TETE
@@ -151,3 +151,9 @@ Module Mise_En_forme_Grille
         End Select
     End Sub
 End Module
+
+' Alignement des colonnes passé à GESTION_COLONNES : texte à gauche, nombres à droite.
+Public Enum MODE_DE_MISE_EN_FORME
+    TEXTE = 1
+    NOMBRE = 3
+End Enum

@@ -18,7 +18,7 @@ Partial Public Class frmPrincipal
     Dim dtgvBénéficiaires As DataGridView
     Dim btnListeAnnuler As Button
 
-    Private Sub OpenFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFiOuvrir.Click, tlstrpBtnOUvrirDossier.Click
         Dim imgc As DataGridViewImageColumn
         '*** On actualise la base de données pour qu'elle soit à la même version que l'application ***
         SUIVI_VERSIONS_MAJ_BDD(My.Settings.lblPathMDB, "_VERSIONS")
@@ -112,7 +112,7 @@ Partial Public Class frmPrincipal
         btnListeAnnuler = New Button
         frmListeChoixBénéficiaires.Controls.Add(dtgvBénéficiaires)
         frmListeChoixBénéficiaires.Controls.Add(btnListeAnnuler)
-        frmListeChoixBénéficiaires.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
+        frmListeChoixBénéficiaires.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         frmListeChoixBénéficiaires.Icon = Me.Icon
         frmListeChoixBénéficiaires.Text = "Choix Dossier ..."
         frmListeChoixBénéficiaires.MdiParent = Me

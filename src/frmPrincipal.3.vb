@@ -199,7 +199,7 @@ Partial Public Class frmPrincipal
         ANNULER_TOUS_LES_ACCES()
     End Sub
 
-    Private Sub mnuFiNouveauDossier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFiNouveauDossier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFiNouveauDossier.Click, tlstrpBtnNouveauDossier.Click
         ' FORM_CREA_MODIF is set before Show so the form opens in creation mode.
         frmAPropos.FORM_CREA_MODIF = "CREA"
         frmAPropos.Show()
@@ -209,7 +209,7 @@ Partial Public Class frmPrincipal
     ''' This is Public, so it can be called from outside this form. It clears the file code and name
     ''' from settings and resets the title to the bare application name.
     ''' </summary>
-    Public Sub mnuFiFermer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub mnuFiFermer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFiFermer.Click
         My.Settings.lblCodeDossier = ""
         My.Settings.lblRaisonDossier = ""
         Me.Text = My.Application.Info.Title.Trim

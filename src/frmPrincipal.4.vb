@@ -258,12 +258,12 @@ Partial Public Class frmPrincipal
     ''' <summary>
     ''' Closes the open sub-windows when this year's check state changes, like the other year items.
     ''' </summary>
-    Private Sub menuFeExercice02_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuFeExercice02_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuFeExercice02.CheckedChanged
         For Each fille As Form In Me.MdiChildren
             fille.Close()
         Next
     End Sub
-    Private Sub menuFeExercice02_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuFeExercice02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuFeExercice02.Click
 
         If Me.menuFeExercice02.Checked = False Then
             Me.menuFeExercice02.Checked = True
@@ -285,7 +285,7 @@ Partial Public Class frmPrincipal
         Me.menuFeExercice13.Checked = False
         Me.menuFeExercice14.Checked = False
     End Sub
-    Private Sub menuFeExercice01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuFeExercice01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuFeExercice01.CheckedChanged
         For Each fille As Form In Me.MdiChildren
             fille.Close()
         Next
@@ -293,7 +293,7 @@ Partial Public Class frmPrincipal
     ''' <summary>
     ''' Same steps as the other year handlers, with every item except 01 unchecked.
     ''' </summary>
-    Private Sub menuFeExercice01_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuFeExercice01_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuFeExercice01.Click
 
         If Me.menuFeExercice01.Checked = False Then
             Me.menuFeExercice01.Checked = True

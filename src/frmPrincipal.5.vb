@@ -101,41 +101,41 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub mnuInGestionDesExercices_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuInGestionDesExercices_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInGestionDesExercices.Click
         frmExercices.Show()
     End Sub
 
-    Private Sub mnuFiAProposDossier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFiAProposDossier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFiAProposDossier.Click
         frmAPropos.FORM_CREA_MODIF = "MODIF"
         frmAPropos.Show()
     End Sub
 
-    Private Sub mnuFiQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFiQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFiQuitter.Click
         Me.Close()
     End Sub
 
 
-    Private Sub mnuEdJournal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuEdJournal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEdJournal.Click
         frmJournalImport.Show()
     End Sub
 
-    Private Sub mnuInGestionDesTrimestres_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuInGestionDesTrimestres_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInGestionDesTrimestres.Click
         frmDeclare.Show()
     End Sub
 
-    Private Sub mnuTrLiasse6001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTrLiasse6001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTrLiasse6001.Click
         OUVRIR_LIASSE("F6001")
     End Sub
 
-    Private Sub mnuTrLiasse6002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTrLiasse6002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTrLiasse6002.Click
         OUVRIR_LIASSE("F6002")
     End Sub
 
-    Private Sub mnuTrLiasse6003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTrLiasse6003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTrLiasse6003.Click
         OUVRIR_LIASSE("F6003")
     End Sub
 
-    Private Sub mnuTrLiasse6004Aut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTrLiasse6004Aut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTrLiasse6004Aut.Click
         OUVRIR_LIASSE("F6004-AUT")
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class frmPrincipal
         OUVRIR_LIASSE("F6004-REF")
     End Sub
 
-    Private Sub mnuTrLiasse6005_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTrLiasse6005_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTrLiasse6005.Click
         OUVRIR_LIASSE("F6005")
     End Sub
 
@@ -221,27 +221,27 @@ Partial Public Class frmPrincipal
     End Sub
 
 
-    Private Sub tlstrpF6001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlstrpF6001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlstrpF6001.Click
         OUVRIR_LIASSE("F6001")
     End Sub
 
-    Private Sub tlstrpF6002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlstrpF6002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlstrpF6002.Click
         OUVRIR_LIASSE("F6002")
     End Sub
 
-    Private Sub tlstrpF6003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlstrpF6003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlstrpF6003.Click
         OUVRIR_LIASSE("F6003")
     End Sub
 
-    Private Sub tlstrpF6004AUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlstrpF6004AUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlstrpF6004AUT.Click
         OUVRIR_LIASSE("F6004-AUT")
     End Sub
 
-    Private Sub tlstrpF6004REF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlstrpF6004REF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlstrpF6004REF.Click
         OUVRIR_LIASSE("F6004-REF")
     End Sub
 
-    Private Sub tlstrpF6005_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlstrpF6005_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlstrpF6005.Click
         OUVRIR_LIASSE("F6005")
     End Sub
 
@@ -259,7 +259,7 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub mnuTrVérifierFactures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTrVérifierFactures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTrVérifierFactures.Click
         frmValidating.Show()
     End Sub
 

@@ -257,41 +257,41 @@ Partial Public Class frmPrincipal
     End Sub
 
 #Region "Menu déroulants"
-    Private Sub mnuFeCascade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFeCascade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeCascade.Click
         Me.LayoutMdi(MdiLayout.Cascade)
 
     End Sub
 
-    Private Sub mnuFeMosaiqueVerticale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFeMosaiqueVerticale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeMosaiqueVerticale.Click
         Me.LayoutMdi(MdiLayout.TileVertical)
 
     End Sub
 
-    Private Sub mnuFeMosaiqueHorizontale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFeMosaiqueHorizontale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeMosaiqueHorizontale.Click
         Me.LayoutMdi(MdiLayout.TileHorizontal)
     End Sub
 
-    Private Sub mnuFeFermerTout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFeFermerTout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeFermerTout.Click
         Dim enfant As Form
         For Each enfant In Me.MdiChildren
             enfant.Close()
         Next
     End Sub
 
-    Private Sub mnuFeRéorganiser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFeRéorganiser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeRéorganiser.Click
         Me.LayoutMdi(MdiLayout.ArrangeIcons)
     End Sub
 
-    Private Sub mnuAFBarreOutils_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuAFBarreOutils_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAFBarreOutils.Click
         ToolStripHor.Visible = mnuAFBarreOutils.Checked
     End Sub
 
-    Private Sub mnuAfBarreEtat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuAfBarreEtat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAfBarreEtat.Click
         StatusStrip.Visible = mnuAfBarreEtat.Checked
 
     End Sub
 
-    Private Sub mnuAfBarRaccoucis_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuAfBarRaccoucis_Click(sender As System.Object, e As System.EventArgs) Handles mnuAfBarRaccoucis.Click
         ToolStripVert.Visible = mnuAfBarRaccoucis.Checked
 
     End Sub

@@ -1,0 +1,3 @@
+Public Class frmAPropos
+    Public FORM_CREA_MODIF As String
+End Class

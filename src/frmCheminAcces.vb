@@ -1,0 +1,2 @@
+Public Class frmCheminAcces
+End Class

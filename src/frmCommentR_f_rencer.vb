@@ -1,0 +1,2 @@
+Public Class frmCommentRéférencer
+End Class

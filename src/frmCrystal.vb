@@ -1,0 +1,3 @@
+Public Class frmCrystal
+    Public UTILITAIRE As String
+End Class

@@ -1,0 +1,2 @@
+Public Class frmExercices
+End Class

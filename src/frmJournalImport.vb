@@ -1,0 +1,2 @@
+Public Class frmJournalImport
+End Class

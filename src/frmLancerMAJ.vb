@@ -1,0 +1,2 @@
+Public Class frmLancerMAJ
+End Class

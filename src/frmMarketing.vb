@@ -1,0 +1,2 @@
+Public Class frmMarketing
+End Class

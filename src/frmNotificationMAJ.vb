@@ -1,0 +1,2 @@
+Public Class frmNotificationMAJ
+End Class

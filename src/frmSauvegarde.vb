@@ -1,0 +1,3 @@
+Public Class frmSauvegarde
+    Public TERMINER As Boolean
+End Class

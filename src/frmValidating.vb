@@ -1,0 +1,2 @@
+Public Class frmValidating
+End Class
