@@ -211,6 +211,7 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal selectCommand As OleDbCommand)
             SQLITE = New SqliteDataAdapter(selectCommand.SQLITE)
+            AddHandler SQLITE.RowUpdating, AddressOf IMAGES_EN_OCTETS
         End Sub
 
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
@@ -218,15 +219,23 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Return SQLITE.Fill(dataSet, srcTable)
+            If Not dataSet.Tables.Contains(srcTable) Then dataSet.Tables.Add(srcTable)
+            Return REMPLIR(dataSet.Tables(srcTable))
         End Function
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
-            Return SQLITE.Fill(dataTable)
+            Return REMPLIR(dataTable)
         End Function
 
         Public Function FillSchema(ByVal dataTable As DataTable, ByVal schemaType As SchemaType) As DataTable
-            Return SQLITE.FillSchema(dataTable, schemaType)
+            SQLITE.FillSchema(dataTable, schemaType)
+            Using LECTEUR As SqliteDataReader = SQLITE.SelectCommand.ExecuteReader(CommandBehavior.SchemaOnly)
+                For I As Integer = 0 To LECTEUR.FieldCount - 1
+                    Dim COLONNE As DataColumn = dataTable.Columns(LECTEUR.GetName(I))
+                    If COLONNE IsNot Nothing AndAlso COLONNE.DataType Is GetType(Byte()) Then COLONNE.DataType = TYPE_DE_COLONNE(LECTEUR, I)
+                Next
+            End Using
+            Return dataTable
         End Function
 
         Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
@@ -235,6 +244,63 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Dispose() Implements IDisposable.Dispose
             SQLITE.Dispose()
+        End Sub
+
+        ' Rows are added after those already in the table, as Jet's adapter does for a table with no
+        ' key. Windows' grid shows a binary column as a picture, but Mono's leaves it out (a byte
+        ' array is a collection to it), which would move every later column: a picture column
+        ' (declared IMAGE) comes as a Bitmap, any other binary column as an Object holding its
+        ' bytes, so that each grid keeps its columns in their places.
+        Private Function REMPLIR(ByVal TABLE As DataTable) As Integer
+            Dim NOMBRE As Integer = 0
+            Using LECTEUR As SqliteDataReader = SQLITE.SelectCommand.ExecuteReader()
+                Dim COLONNES(LECTEUR.FieldCount - 1) As DataColumn
+                For I As Integer = 0 To LECTEUR.FieldCount - 1
+                    ' A name the same query gave already takes a number, as Jet's adapter does.
+                    Dim NOM As String = LECTEUR.GetName(I)
+                    Dim SUFFIXE As Integer = 0
+                    Do While TABLE.Columns.Contains(If(SUFFIXE = 0, NOM, NOM & SUFFIXE)) AndAlso Array.IndexOf(COLONNES, TABLE.Columns(If(SUFFIXE = 0, NOM, NOM & SUFFIXE))) >= 0
+                        SUFFIXE += 1
+                    Loop
+                    If SUFFIXE > 0 Then NOM &= SUFFIXE
+                    COLONNES(I) = If(TABLE.Columns(NOM), TABLE.Columns.Add(NOM, TYPE_DE_COLONNE(LECTEUR, I)))
+                Next
+                TABLE.BeginLoadData()
+                Do While LECTEUR.Read()
+                    Dim LIGNE As DataRow = TABLE.NewRow()
+                    For I As Integer = 0 To COLONNES.Length - 1
+                        Dim VALEUR As Object = LECTEUR.GetValue(I)
+                        If COLONNES(I).DataType Is GetType(Drawing.Bitmap) AndAlso TypeOf VALEUR Is Byte() Then
+                            VALEUR = New Drawing.Bitmap(Drawing.Image.FromStream(New IO.MemoryStream(DirectCast(VALEUR, Byte()))))
+                        End If
+                        LIGNE(COLONNES(I)) = VALEUR
+                    Next
+                    TABLE.Rows.Add(LIGNE)
+                    LIGNE.AcceptChanges()
+                    NOMBRE += 1
+                Loop
+                TABLE.EndLoadData()
+            End Using
+            Return NOMBRE
+        End Function
+
+        Private Shared Function TYPE_DE_COLONNE(ByVal LECTEUR As SqliteDataReader, ByVal I As Integer) As Type
+            If LECTEUR.GetFieldType(I) IsNot GetType(Byte()) Then Return LECTEUR.GetFieldType(I)
+            If LECTEUR.GetDataTypeName(I).ToUpperInvariant() = "IMAGE" Then Return GetType(Drawing.Bitmap)
+            Return GetType(Object)
+        End Function
+
+        ' A picture goes back to the file as the bytes of its PNG.
+        Private Shared Sub IMAGES_EN_OCTETS(ByVal sender As Object, ByVal e As Common.RowUpdatingEventArgs)
+            If e.Command Is Nothing Then Exit Sub
+            For Each PARAMETRE As Common.DbParameter In e.Command.Parameters
+                If TypeOf PARAMETRE.Value Is Drawing.Image Then
+                    Using FLUX As New IO.MemoryStream
+                        DirectCast(PARAMETRE.Value, Drawing.Image).Save(FLUX, Drawing.Imaging.ImageFormat.Png)
+                        PARAMETRE.Value = FLUX.ToArray()
+                    End Using
+                End If
+            Next
         End Sub
     End Class
 

@@ -32,6 +32,23 @@ Public Class TestsDemarrage
     End Sub
 
     <Fact>
+    Public Sub OUVRIR_UNE_BASE_SANS_DOSSIER_MONTRE_UN_CHOIX_VIDE_ET_NOTE_LA_VERSION()
+        Dim CHEMIN As String = BDD_DE_TEST()
+        Dim P = FORMULAIRES.frmPrincipal
+        P.Show()
+        PATIENTER()
+
+        P.mnuFiOuvrir.PerformClick()
+        PATIENTER()
+
+        Dim CHOIX As Form = P.MdiChildren.Single(Function(F) F.Text = "Choix Dossier ...")
+        Dim GRILLE As DataGridView = CHOIX.Controls.OfType(Of DataGridView)().Single
+        Assert.Equal(0, GRILLE.Rows.Count)
+        Assert.Equal("Code Dossier", GRILLE.Columns(0).HeaderText)
+        Assert.Equal("1.0.0.0", LIRE_BDD(CHEMIN, "SELECT VER_VERSION FROM _VERSIONS"))
+    End Sub
+
+    <Fact>
     Public Sub SANS_BASE_LA_FENETRE_PRINCIPALE_SE_DIT_DECONNECTEE()
         Dim CHEMIN As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"), "absente.alb")
         REGLAGES.lblPathMDB = CHEMIN
