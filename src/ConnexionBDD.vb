@@ -979,7 +979,7 @@ Module ConnexionBDD
         Select Case _TYPE_OPERATION
             Case "AFFECTATION"
                 sw.WriteLine("DEBUT DE L'AFFECTATION DES COMPTES " & " LE : " & Now.Date & " A " & Now.TimeOfDay.ToString)
-            Case "IMPORTATION LIASSE"
+            Case "IMPORTATION LIASSE", "IMPORTATION"
                 sw.WriteLine("DEBUT DE L'IMPORTATION DE LIASSE" & " LE : " & Now.Date & " A " & Now.TimeOfDay.ToString)
             Case "PREPARATION"
                 sw.WriteLine("DEBUT DE PREPARATION DES LIASSES " & " LE : " & Now.Date & " A " & Now.TimeOfDay.ToString)

@@ -1052,8 +1052,8 @@ Public Class frmLiasse
         Dim MONTANT_N_1(108) As Double
         Dim I As Integer, J As Integer, K As Integer, L As Integer, M As Integer, N As Integer, O As Integer, P As Integer, Q As Integer, R As Integer, S As Integer
 
-        ' The comment column is added only when the grid has exactly 14 columns.
-        If GRILLE.ColumnCount = 14 Then
+        ' The comment column is added once, beside the 21 columns of the bound table.
+        If GRILLE.ColumnCount = 21 Then
             GRILLE.Columns.Add("COMMENTAIRE", "Commentaire")
             GRILLE.Columns("COMMENTAIRE").Width = 250
         End If

@@ -98,7 +98,7 @@ Partial Class frmListeChoix
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 120.0!))
-        Me.TableLayoutPanel2.Controls.Add(Me.dtgvListeChoix, 1, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.dtgvListeChoix, 0, 2)
         Me.TableLayoutPanel2.Controls.Add(Me.btnValider, 2, 3)
         Me.TableLayoutPanel2.Controls.Add(Me.btnAnnuler, 1, 3)
         Me.TableLayoutPanel2.Controls.Add(Me.txtFiltre, 1, 0)
