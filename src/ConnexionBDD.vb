@@ -1109,7 +1109,7 @@ Module ConnexionBDD
             dgv.Rows.Clear()
 
             ' Diviser le contenu du presse-papiers en lignes
-            Dim lines() As String = clipboardText.Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+            Dim lines() As String = clipboardText.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
 
             ' Parcourir chaque ligne et ajouter les cellules à une nouvelle ligne dans le DataGridView
             For Each line As String In lines
