@@ -549,8 +549,8 @@ Public Class frmParamétrage
 
 
     ''' <summary>
-    ''' REGLE_VALIDE reads INITIALES_VALIDES, which another handler of txtInitiales.TextChanged
-    ''' sets. Changing any other rule field recomputes it with the current value.
+    ''' REGLE_VALIDE reads INITIALES_VALIDES and the code icon, which handlers running after this one
+    ''' set, so btnValider computes it again before saving.
     ''' </summary>
     Private Sub VALIDITE_REGLE() Handles txtLiasseDétails.TextChanged, txtInitiales.TextChanged, cmbTypeAffectation.SelectedIndexChanged, cmbSensCalcul.SelectedIndexChanged, cmbColonne.SelectedIndexChanged
 
@@ -581,7 +581,7 @@ Public Class frmParamétrage
     End Sub
 
     Private Sub btnAjouterRègle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValider.Click
-
+        VALIDITE_REGLE()
         If REGLE_VALIDE = False Then
 
             '=========== SI LA REGLE N'EST PAS COMPLETEMENT ENTREE =========
