@@ -69,6 +69,13 @@ Public Class TestsBalances
         Return CLng(LIRE_BDD(CHEMIN, REQUETE))
     End Function
 
+    ''' <summary>
+    ''' Les valeurs de EXPRESSION sur les lignes de SOURCE, jointes par "|", sans les ".0" des réels.
+    ''' </summary>
+    Private Function LISTE(ByVal EXPRESSION As String, ByVal SOURCE As String) As String
+        Return LIRE_BDD(CHEMIN, "SELECT GROUP_CONCAT(" & EXPRESSION & ", '|') FROM (" & SOURCE & ")").ToString.Replace(".0", "")
+    End Function
+
     <Fact>
     Public Sub UNE_BALANCE_COLLEE_EST_IMPORTEE_ET_LA_DECLARATION_MARQUEE()
         Dim T = ECRAN_BALANCES("")
@@ -149,7 +156,7 @@ Public Class TestsBalances
         F.btnAppliquerREGLE.PerformClick()
         PATIENTER()
 
-        Assert.Equal("601000:20000|601500:400", LIRE_BDD(CHEMIN, "SELECT GROUP_CONCAT(BAL_COMPTE_ID || ':' || BAL_LIASSE_MONTANT, '|') FROM (SELECT * FROM _006_BALANCES_AFFECTEES WHERE BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N' AND BAL_LIASSE_DETAILS = 'F60030004' AND BAL_PARAMETRAGE_ID = 'C000' ORDER BY BAL_COMPTE_ID)").ToString.Replace(".0", ""))
+        Assert.Equal("601000:20000|601500:400", LISTE("BAL_COMPTE_ID || ':' || BAL_LIASSE_MONTANT", "SELECT * FROM _006_BALANCES_AFFECTEES WHERE BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N' AND BAL_LIASSE_DETAILS = 'F60030004' AND BAL_PARAMETRAGE_ID = 'C000' ORDER BY BAL_COMPTE_ID"))
         Assert.Equal(2L, COMPTER("SELECT COUNT(*) FROM _005_BALANCES WHERE BAL_N_OU_N_1 = 'N' AND BAL_DEB_AFFECTE AND BAL_CRD_AFFECTE"))
         Assert.Equal(True, LIRE_BDD(CHEMIN, "SELECT DECL_BALANCE_N_AFFECTEE FROM _003_DECLARATIONS WHERE DECL_ID = 'D1'"))
         Assert.Equal(False, LIRE_BDD(CHEMIN, "SELECT DECL_BALANCE_N_1_AFFECTEE FROM _003_DECLARATIONS WHERE DECL_ID = 'D1'"))
@@ -177,7 +184,7 @@ Public Class TestsBalances
         PATIENTER()
 
         Assert.Contains(MESSAGES, Function(M) M.StartsWith("Opération terminée avec succès"))
-        Assert.Equal("101000:0:45000|411000:9000:0", LIRE_BDD(CHEMIN, "SELECT GROUP_CONCAT(BAL_COMPTE_ID || ':' || BAL_SOLDE_DEBIT || ':' || BAL_SOLDE_CREDIT, '|') FROM (SELECT * FROM _005_BALANCES WHERE BAL_EXERCICE = '2019' AND BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N_1' ORDER BY BAL_COMPTE_ID)").ToString.Replace(".0", ""))
+        Assert.Equal("101000:0:45000|411000:9000:0", LISTE("BAL_COMPTE_ID || ':' || BAL_SOLDE_DEBIT || ':' || BAL_SOLDE_CREDIT", "SELECT * FROM _005_BALANCES WHERE BAL_EXERCICE = '2019' AND BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N_1' ORDER BY BAL_COMPTE_ID"))
         Assert.Equal(True, LIRE_BDD(CHEMIN, "SELECT DECL_BALANCE_N_1_IMPORTEE FROM _003_DECLARATIONS WHERE DECL_ID = 'D1'"))
         Assert.Equal(2, T.dtgvBalance.Rows.Count)
     End Sub
@@ -212,7 +219,7 @@ Public Class TestsBalances
         G.Rows(1).Selected = True
         REPONDRE_AUX_MESSAGES(Sub() I.CntxtSupprimerSélection.PerformClick(), "Yes")
         REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
-        Assert.Equal("603000:10:0|604000:10:0", LIRE_BDD(CHEMIN, "SELECT GROUP_CONCAT(BAL_COMPTE_ID || ':' || BAL_SOLDE_DEBIT || ':' || BAL_SOLDE_CREDIT, '|') FROM (SELECT * FROM _005_BALANCES ORDER BY BAL_COMPTE_ID)").ToString.Replace(".0", ""))
+        Assert.Equal("603000:10:0|604000:10:0", LISTE("BAL_COMPTE_ID || ':' || BAL_SOLDE_DEBIT || ':' || BAL_SOLDE_CREDIT", "SELECT * FROM _005_BALANCES ORDER BY BAL_COMPTE_ID"))
     End Sub
 
     <Fact>
@@ -242,7 +249,7 @@ Public Class TestsBalances
         PATIENTER()
 
         ' "79" prend 790000, 790500 et 791000 ; "790" prend 790000 et 790500 ; le compte "79" est plus court que "790".
-        Assert.Equal("601000:1|79:1|790000:2|790500:2|791000:1", LIRE_BDD(CHEMIN, "SELECT GROUP_CONCAT(C, '|') FROM (SELECT BAL_COMPTE_ID || ':' || COUNT(*) AS C FROM _006_BALANCES_AFFECTEES GROUP BY BAL_COMPTE_ID ORDER BY BAL_COMPTE_ID)"))
+        Assert.Equal("601000:1|79:1|790000:2|790500:2|791000:1", LISTE("C", "SELECT BAL_COMPTE_ID || ':' || COUNT(*) AS C FROM _006_BALANCES_AFFECTEES GROUP BY BAL_COMPTE_ID ORDER BY BAL_COMPTE_ID"))
         Assert.Equal(-100.0, LIRE_BDD(CHEMIN, "SELECT MIN(BAL_LIASSE_MONTANT) FROM _006_BALANCES_AFFECTEES WHERE BAL_COMPTE_ID = '790000'"))
     End Sub
 End Class
