@@ -140,6 +140,32 @@ Public Class TestsLiasses
     End Sub
 
     <Fact>
+    Public Sub LE_BOUTON_MODELE_OUVRE_LE_MODELE_POSE_PAR_L_INSTALLATEUR()
+        Dim MODELE As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Quanelor Consult", "Quanelor Liasse", "Templates", "Modèle F6002.xlt")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(MODELE))
+        IO.File.WriteAllText(MODELE, "Code" & vbTab & "Libellé" & vbTab & "Net N" & vbTab & "Net N-1" & vbLf)
+        ' Le programme de bureau qui ouvre les documents note ce qu'on lui donne.
+        Dim BUREAU As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(BUREAU)
+        IO.File.WriteAllText(IO.Path.Combine(BUREAU, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > ""$0.appel""" & vbLf)
+        Shell("chmod +x " & IO.Path.Combine(BUREAU, "xdg-open"), AppWinStyle.Hide, True)
+        Environment.SetEnvironmentVariable("PATH", BUREAU & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Dim F As frmLiasse = OUVRIR("F6002", "DEC-A")
+        F.btnImporter.PerformClick()
+        PATIENTER()
+
+        Dim MESSAGES = REPONDRE_AUX_MESSAGES(Sub() FORMULAIRES.frmImportExcel.btnExcel.PerformClick())
+        Dim APPEL As String = IO.Path.Combine(BUREAU, "xdg-open.appel")
+        Dim FIN As Date = Now.AddSeconds(5)
+        Do While Not IO.File.Exists(APPEL) And Now < FIN
+            PATIENTER()
+        Loop
+
+        Assert.Empty(MESSAGES)
+        Assert.Equal(MODELE, IO.File.ReadAllText(APPEL))
+    End Sub
+
+    <Fact>
     Public Sub L_APERCU_RECOIT_LES_LIGNES_DE_LA_DECLARATION_ET_DU_FORMULAIRE()
         REMPLIR_DEC_B()
         Dim F As frmLiasse = OUVRIR("F6005", "DEC-A")
