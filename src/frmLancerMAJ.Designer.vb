@@ -22,10 +22,58 @@ Partial Class frmLancerMAJ
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.lblMessage = New System.Windows.Forms.Label
+        Me.btnValider = New System.Windows.Forms.Button
+        Me.btnAnnuler = New System.Windows.Forms.Button
         Me.SuspendLayout()
+        '
+        'lblMessage
+        '
+        Me.lblMessage.Location = New System.Drawing.Point(12, 12)
+        Me.lblMessage.Name = "lblMessage"
+        Me.lblMessage.Size = New System.Drawing.Size(396, 80)
+        Me.lblMessage.TabIndex = 0
+        Me.lblMessage.Text = "Le programme de mise à jour va remplacer cette version par la dernière publiée. Enregistrez votre travail, lancez la mise à jour puis fermez le programme."
+        '
+        'btnValider
+        '
+        Me.btnValider.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnValider.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnValider.Location = New System.Drawing.Point(294, 100)
+        Me.btnValider.Name = "btnValider"
+        Me.btnValider.Size = New System.Drawing.Size(114, 34)
+        Me.btnValider.TabIndex = 1
+        Me.btnValider.Text = "&Lancer"
+        Me.btnValider.UseVisualStyleBackColor = True
+        '
+        'btnAnnuler
+        '
+        Me.btnAnnuler.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAnnuler.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnAnnuler.Location = New System.Drawing.Point(174, 100)
+        Me.btnAnnuler.Name = "btnAnnuler"
+        Me.btnAnnuler.Size = New System.Drawing.Size(114, 34)
+        Me.btnAnnuler.TabIndex = 2
+        Me.btnAnnuler.Text = "&Annuler"
+        Me.btnAnnuler.UseVisualStyleBackColor = True
+        '
+        'frmLancerMAJ
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(420, 146)
+        Me.Controls.Add(Me.lblMessage)
+        Me.Controls.Add(Me.btnValider)
+        Me.Controls.Add(Me.btnAnnuler)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
         Me.Name = "frmLancerMAJ"
         Me.Text = "Lancer la mise à jour"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lblMessage As System.Windows.Forms.Label
+    Friend WithEvents btnValider As System.Windows.Forms.Button
+    Friend WithEvents btnAnnuler As System.Windows.Forms.Button
 End Class

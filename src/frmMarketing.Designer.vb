@@ -24,6 +24,21 @@ Partial Class frmMarketing
     Private Sub InitializeComponent()
         Me.wbMarketing = New System.Windows.Forms.WebBrowser
         Me.SuspendLayout()
+        '
+        'wbMarketing
+        '
+        Me.wbMarketing.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.wbMarketing.Location = New System.Drawing.Point(0, 0)
+        Me.wbMarketing.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.wbMarketing.Name = "wbMarketing"
+        Me.wbMarketing.Size = New System.Drawing.Size(700, 500)
+        Me.wbMarketing.TabIndex = 0
+        '
+        'frmMarketing
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(700, 500)
         Me.Controls.Add(Me.wbMarketing)
         Me.Name = "frmMarketing"
         Me.Text = "Actualités"

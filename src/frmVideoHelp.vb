@@ -5,6 +5,13 @@ Public Class frmVideoHelp
     ''' Nothing included, gets the licence tutorial.
     ''' </summary>
     Public THEME As String
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmVideoHelp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Attaches the form to the main window. A failure here is only reported, and the topic
