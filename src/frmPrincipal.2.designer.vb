@@ -1785,6 +1785,7 @@ Partial Class frmPrincipal
         Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
+        Me.MainMenuStrip = Me.MenuStrip
         Me.Name = "frmPrincipal"
         Me.Text = "Quanelor Liasse"
         Me.TransparencyKey = System.Drawing.SystemColors.Control

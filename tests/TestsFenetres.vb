@@ -144,6 +144,15 @@ Public Class TestsFenetres
         Dim CLIENT As Size = P.Controls.OfType(Of MdiClient).Single.ClientSize
         Dim ENFANTS As Form() = P.MdiChildren
         Assert.Equal(3, ENFANTS.Length)
+        ' Le menu les nomme sous ses commandes, et y ramène celle qu'on choisit.
+        P.mnuFenêtre.ShowDropDown()
+        PATIENTER()
+        Dim LISTE = P.mnuFenêtre.DropDownItems.Cast(Of ToolStripItem).Where(Function(I) ENFANTS.Any(Function(F) I.Text.EndsWith(F.Text))).ToList
+        P.mnuFenêtre.HideDropDown()
+        Assert.Equal(3, LISTE.Count)
+        LISTE.First(Function(I) I.Text.EndsWith(FORMULAIRES.frmCrystal.Text)).PerformClick()
+        PATIENTER()
+        Assert.Same(FORMULAIRES.frmCrystal, P.ActiveMdiChild)
 
         P.mnuFeCascade.PerformClick()
         PATIENTER()
