@@ -10,6 +10,13 @@ Public Class frmBalancesComparees
     Dim DTS_BALANCE As DataSet
     Dim DTT_BALANCE As DataTable
     Dim _GRILLE_COMPAR As DataGridView
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmBalancesComparees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _GRILLE_COMPAR = dtgvBalanceComparée
 

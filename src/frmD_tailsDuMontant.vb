@@ -21,6 +21,13 @@ Public Class frmDétailsDuMontant
 
 #Region "FORM"
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmDétailsDuMontant_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _GRILLE_COMPAR = dtgvBalanceComparée
 

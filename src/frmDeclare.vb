@@ -3,6 +3,13 @@ Public Class frmDeclare
     Private DTS_DECLARATION As DataSet
     Public GRILLE_DECLARE As DataGridView = Me.dtgvListeChoix
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmDeclare_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmPrincipal
         Me.CenterToParent()

@@ -72,6 +72,13 @@ Public Class frmDupliquer
     'Variables de tests / travail
     Dim SQL_DETAILS_LIASSES_DEST As String
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmDupliquer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Parametrage de la boite de dialogue
         Me.MdiParent = frmPrincipal

@@ -3,6 +3,13 @@ Imports System.Data.OleDb
 Partial Public Class frmElaborationEF
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmElaborationEF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form is placed inside the main MDI window at the top-left of its client area.
         MdiParent = frmPrincipal

@@ -15,6 +15,13 @@ Public Class frmEnregistrerModèle
     Public DECLARATION_ID As String ' => Identifiant de la déclaration créée par défaut par le programme lors de l'enregistrement d'un dossier.
 
 #Region " ### LOAD ET FONCTION DE CHARGEMENT ### "
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmEnregistrerModèle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmPrincipal : Me.CenterToParent() : Me.AcceptButton = btnValider : Me.CancelButton = btnAnnuler
         INITIALISER_GRILLE_MODELES(My.Settings.lblPathMDB, TABLE_MODELES, dtgvListeChoix)

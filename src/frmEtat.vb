@@ -6,6 +6,13 @@ Public Class frmEtat
     Public LIASSE As String
     Public DECLARATION_ID As String
   
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmEtat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = My.Computer.Screen.WorkingArea.Width
         Me.Height = My.Computer.Screen.WorkingArea.Height

@@ -17,6 +17,13 @@ Public Class frmEtatFin
             btnRéférencerEF.Visible = True
         End If
     End Sub
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmEtat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hidden by default. They are shown again below only when the subscription check fails.
         lblMessageAuxUsers.Visible = False

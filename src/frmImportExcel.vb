@@ -27,6 +27,13 @@ Public Class frmImportExcel
         frmPrincipal.ACTIVE_FORM = Me
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmImportExcel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.MdiParent = frmPrincipal

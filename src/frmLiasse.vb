@@ -77,6 +77,13 @@ Public Class frmLiasse
     ''' and formatted by position (0 to 20), so the table's column order must match these indexes.
     ''' The base is then initialised and the grid bound again to show the rows just written.
     ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmLiasse_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.MdiParent = frmPrincipal
         Me.CenterToParent()

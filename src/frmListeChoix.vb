@@ -19,6 +19,13 @@ Public Class frmListeChoix
     Public OPERATEUR_LIASSE As String = Nothing
     Public LIASSE As String = ""
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmListeChoix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '"GESTION DES BOUTONS VALIDER ANNULER"

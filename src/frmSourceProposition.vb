@@ -18,6 +18,13 @@ Public Class frmSourceProposition
     Public THEME As String
     Public NUM_DECLARATION As String
 
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmSourceProposition_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' POSITION DE LA MDI DE DEPART
         Me.MdiParent = frmPrincipal
