@@ -120,6 +120,33 @@ Public Class TestsFenetres
     End Sub
 
     <Fact>
+    Public Sub L_AIDE_VIDEO_AFFICHE_L_ADRESSE_DE_LA_VIDEO_DE_CHAQUE_SUJET()
+        Dim P = DEMARRER()
+        P.btnValider.PerformClick()
+        PATIENTER()
+        FORMULAIRES.frmRéférencement.btnHelp.PerformClick()
+        PATIENTER()
+        Dim V = FORMULAIRES.frmVideoHelp
+        Assert.True(V.Visible)
+        Assert.Same(P, V.MdiParent)
+        Assert.Contains("numéro de licence", V.txtCommentaire.Text)
+        Dim ADRESSES As New List(Of String) From {V.AxShockwaveFlash1.Text}
+
+        For Each SUJET In {"A PROPOS", "IMPORTER", "EXERCICE", "DECLARE"}
+            V.Close()
+            V = FORMULAIRES.frmVideoHelp
+            V.THEME = SUJET
+            V.Show()
+            PATIENTER()
+            Assert.NotEmpty(V.txtCommentaire.Text)
+            ADRESSES.Add(V.AxShockwaveFlash1.Text)
+        Next
+
+        Assert.All(ADRESSES, Sub(A) Assert.StartsWith("https://www.youtube.com/v/", A))
+        Assert.Equal(5, ADRESSES.Distinct.Count)
+    End Sub
+
+    <Fact>
     Public Sub NE_PLUS_AFFICHER_LA_NOTE_VAUT_AUSSI_APRES_UN_REDEMARRAGE()
         REGLAGES.NePlusAfficherExcuse = False
         DEMARRER()
