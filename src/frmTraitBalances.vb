@@ -38,6 +38,13 @@ Public Class frmTraitBalances
 #End Region
 
 #Region "DEBUT FORMULAIRE"
+    Public Sub New()
+        InitializeComponent()
+        ' Enfant de la fenêtre principale dès sa création : donné seulement au chargement, Mono
+        ' referait la fenêtre en en laissant une seconde à l'écran, et chargerait la forme deux fois.
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmTraitBalances_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.MdiParent = frmPrincipal
         Me.CenterToParent()

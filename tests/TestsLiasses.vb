@@ -147,7 +147,7 @@ Public Class TestsLiasses
         ' Le programme de bureau qui ouvre les documents note ce qu'on lui donne.
         Dim BUREAU As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(BUREAU)
-        IO.File.WriteAllText(IO.Path.Combine(BUREAU, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > ""$0.appel""" & vbLf)
+        IO.File.WriteAllText(IO.Path.Combine(BUREAU, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > ""$0.tmp"" && mv ""$0.tmp"" ""$0.appel""" & vbLf)
         Shell("chmod +x " & IO.Path.Combine(BUREAU, "xdg-open"), AppWinStyle.Hide, True)
         Environment.SetEnvironmentVariable("PATH", BUREAU & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Dim F As frmLiasse = OUVRIR("F6002", "DEC-A")
