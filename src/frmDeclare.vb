@@ -3,6 +3,17 @@ Public Class frmDeclare
     Private DTS_DECLARATION As DataSet
     Public GRILLE_DECLARE As DataGridView = Me.dtgvListeChoix
 
+    ''' <summary>
+    ''' La fenêtre naît fille de la fenêtre principale. Sous Mono, le MdiParent donné au chargement,
+    ''' une fois la fenêtre créée, laisse derrière lui sa fenêtre de premier niveau : après la
+    ''' fermeture, celle-ci reçoit encore des ordres de dessin qui échouent sans fin et figent le
+    ''' programme.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = frmPrincipal
+    End Sub
+
     Private Sub frmDeclare_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmPrincipal
         Me.CenterToParent()

@@ -143,6 +143,9 @@ Partial Public Class frmPrincipal
             .DataSource = DTS02
             .DataMember = MATABLE
         End With
+        ' Mono ne génère aucune colonne pour un tableau d'octets : la colonne image du logo (12)
+        ' est alors ajoutée à sa place.
+        If Not dtgvBénéficiaires.Columns.Contains("STE_LOGO") Then dtgvBénéficiaires.Columns.Insert(12, New DataGridViewImageColumn With {.Name = "STE_LOGO", .DataPropertyName = "STE_LOGO"})
         dtgvBénéficiaires.RowHeadersVisible = False
         dtgvBénéficiaires.AllowUserToAddRows = False
         dtgvBénéficiaires.AllowUserToDeleteRows = False

@@ -37,6 +37,9 @@ Partial Public Class frmPrincipal
 
     Private Sub frmPrincipal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = True
+        ' Sous Mono, une exception non traitée dans une fenêtre (le dessin d'une fenêtre fille
+        ' fermée) appelle Application.Exit : l'utilisateur ne quitte pas, rien n'est proposé.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         frmSauvegarde.TERMINER = True
         frmSauvegarde.Show()
     End Sub

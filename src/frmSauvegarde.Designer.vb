@@ -22,10 +22,93 @@ Partial Class frmSauvegarde
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSauvegarde))
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.txtDossierSauvegarde = New System.Windows.Forms.TextBox
+        Me.btnValider = New System.Windows.Forms.Button
+        Me.btnAnnuler = New System.Windows.Forms.Button
+        Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 3
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 200.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 200.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.txtDossierSauvegarde, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnAnnuler, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnValider, 2, 3)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 4
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 40.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 40.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(640, 130)
+        Me.TableLayoutPanel1.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.Label1, 3)
+        Me.Label1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label1.ForeColor = System.Drawing.Color.Blue
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 3
+        Me.Label1.Text = "La base de données sera copiée dans le dossier :"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'txtDossierSauvegarde
+        '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtDossierSauvegarde, 3)
+        Me.txtDossierSauvegarde.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtDossierSauvegarde.Name = "txtDossierSauvegarde"
+        Me.txtDossierSauvegarde.ReadOnly = True
+        Me.txtDossierSauvegarde.TabIndex = 2
+        '
+        'btnValider
+        '
+        Me.btnValider.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnValider.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnValider.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnValider.Name = "btnValider"
+        Me.btnValider.TabIndex = 0
+        Me.btnValider.Text = "&Sauvegarder"
+        Me.btnValider.UseVisualStyleBackColor = True
+        '
+        'btnAnnuler
+        '
+        Me.btnAnnuler.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAnnuler.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnAnnuler.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnAnnuler.Name = "btnAnnuler"
+        Me.btnAnnuler.TabIndex = 1
+        Me.btnAnnuler.Text = "&Annuler"
+        Me.btnAnnuler.UseVisualStyleBackColor = True
+        '
+        'frmSauvegarde
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(640, 130)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Name = "frmSauvegarde"
         Me.Text = "Utilitaire de sauvegarde"
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtDossierSauvegarde As System.Windows.Forms.TextBox
+    Friend WithEvents btnValider As System.Windows.Forms.Button
+    Friend WithEvents btnAnnuler As System.Windows.Forms.Button
 End Class
