@@ -56,9 +56,9 @@ Partial Class frmAPropos
         Me.chkMasquerEcart = New System.Windows.Forms.CheckBox
         Me.lblTypeEtats = New System.Windows.Forms.Label
         Me.cmbTypeEtats = New System.Windows.Forms.ComboBox
-        Me.btnValider = New System.Windows.Forms.Button
-        Me.btnAnnuler = New System.Windows.Forms.Button
         Me.btnHelp = New System.Windows.Forms.Button
+        Me.btnAnnuler = New System.Windows.Forms.Button
+        Me.btnValider = New System.Windows.Forms.Button
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.TableLayoutPanel1.SuspendLayout()
         CType(Me.picLogo, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -66,9 +66,10 @@ Partial Class frmAPropos
         '
         'TableLayoutPanel1
         '
-        Me.TableLayoutPanel1.ColumnCount = 3
+        Me.TableLayoutPanel1.ColumnCount = 4
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 170.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 125.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 125.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.lblCode, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.txtCode, 1, 0)
@@ -102,13 +103,13 @@ Partial Class frmAPropos
         Me.TableLayoutPanel1.Controls.Add(Me.chkMasquerEcart, 1, 15)
         Me.TableLayoutPanel1.Controls.Add(Me.lblTypeEtats, 0, 16)
         Me.TableLayoutPanel1.Controls.Add(Me.cmbTypeEtats, 1, 16)
-        Me.TableLayoutPanel1.Controls.Add(Me.btnValider, 2, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.btnAnnuler, 2, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.btnHelp, 2, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnHelp, 0, 18)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnAnnuler, 2, 18)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnValider, 3, 18)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.RowCount = 18
+        Me.TableLayoutPanel1.RowCount = 19
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 32.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 32.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 32.0!))
@@ -127,7 +128,8 @@ Partial Class frmAPropos
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 32.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 32.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(620, 602)
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 40.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(640, 672)
         Me.TableLayoutPanel1.TabIndex = 0
         '
         'lblCode
@@ -139,6 +141,7 @@ Partial Class frmAPropos
         '
         'txtCode
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtCode, 3)
         Me.txtCode.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtCode.MaxLength = 10
         Me.txtCode.Name = "txtCode"
@@ -153,6 +156,7 @@ Partial Class frmAPropos
         '
         'txtRaison
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtRaison, 3)
         Me.txtRaison.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtRaison.Name = "txtRaison"
         Me.txtRaison.TabIndex = 1
@@ -166,6 +170,7 @@ Partial Class frmAPropos
         '
         'txtActivité
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtActivité, 3)
         Me.txtActivité.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtActivité.Name = "txtActivité"
         Me.txtActivité.TabIndex = 2
@@ -179,6 +184,7 @@ Partial Class frmAPropos
         '
         'txtRue
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtRue, 3)
         Me.txtRue.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtRue.Name = "txtRue"
         Me.txtRue.TabIndex = 3
@@ -192,6 +198,7 @@ Partial Class frmAPropos
         '
         'txtNuméro
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtNuméro, 3)
         Me.txtNuméro.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtNuméro.Name = "txtNuméro"
         Me.txtNuméro.TabIndex = 4
@@ -205,6 +212,7 @@ Partial Class frmAPropos
         '
         'txtCodePostal
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtCodePostal, 3)
         Me.txtCodePostal.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtCodePostal.Name = "txtCodePostal"
         Me.txtCodePostal.TabIndex = 5
@@ -218,6 +226,7 @@ Partial Class frmAPropos
         '
         'txtVille
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtVille, 3)
         Me.txtVille.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtVille.Name = "txtVille"
         Me.txtVille.TabIndex = 6
@@ -231,6 +240,7 @@ Partial Class frmAPropos
         '
         'txtMatricule
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtMatricule, 3)
         Me.txtMatricule.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtMatricule.MaxLength = 7
         Me.txtMatricule.Name = "txtMatricule"
@@ -245,6 +255,7 @@ Partial Class frmAPropos
         '
         'txtClef
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtClef, 3)
         Me.txtClef.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtClef.MaxLength = 1
         Me.txtClef.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
@@ -260,6 +271,7 @@ Partial Class frmAPropos
         '
         'cmbTVA
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.cmbTVA, 3)
         Me.cmbTVA.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cmbTVA.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTVA.FormattingEnabled = True
@@ -276,6 +288,7 @@ Partial Class frmAPropos
         '
         'cmbCatégorie
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.cmbCatégorie, 3)
         Me.cmbCatégorie.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cmbCatégorie.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbCatégorie.FormattingEnabled = True
@@ -292,6 +305,7 @@ Partial Class frmAPropos
         '
         'txtEtablissement
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtEtablissement, 3)
         Me.txtEtablissement.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtEtablissement.MaxLength = 3
         Me.txtEtablissement.Name = "txtEtablissement"
@@ -323,6 +337,7 @@ Partial Class frmAPropos
         '
         'cmbDécimaux
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.cmbDécimaux, 3)
         Me.cmbDécimaux.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cmbDécimaux.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDécimaux.FormattingEnabled = True
@@ -332,6 +347,7 @@ Partial Class frmAPropos
         '
         'chkMasquerN_1
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.chkMasquerN_1, 3)
         Me.chkMasquerN_1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.chkMasquerN_1.Name = "chkMasquerN_1"
         Me.chkMasquerN_1.TabIndex = 14
@@ -340,6 +356,7 @@ Partial Class frmAPropos
         '
         'chkMasquerEcart
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.chkMasquerEcart, 3)
         Me.chkMasquerEcart.Dock = System.Windows.Forms.DockStyle.Fill
         Me.chkMasquerEcart.Name = "chkMasquerEcart"
         Me.chkMasquerEcart.TabIndex = 15
@@ -355,6 +372,7 @@ Partial Class frmAPropos
         '
         'cmbTypeEtats
         '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.cmbTypeEtats, 3)
         Me.cmbTypeEtats.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cmbTypeEtats.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTypeEtats.FormattingEnabled = True
@@ -401,12 +419,13 @@ Partial Class frmAPropos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(620, 602)
+        Me.ClientSize = New System.Drawing.Size(640, 672)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Name = "frmAPropos"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Fiche du dossier"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
@@ -447,8 +466,8 @@ Partial Class frmAPropos
     Friend WithEvents chkMasquerEcart As System.Windows.Forms.CheckBox
     Friend WithEvents lblTypeEtats As System.Windows.Forms.Label
     Friend WithEvents cmbTypeEtats As System.Windows.Forms.ComboBox
-    Friend WithEvents btnValider As System.Windows.Forms.Button
-    Friend WithEvents btnAnnuler As System.Windows.Forms.Button
     Friend WithEvents btnHelp As System.Windows.Forms.Button
+    Friend WithEvents btnAnnuler As System.Windows.Forms.Button
+    Friend WithEvents btnValider As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 End Class

@@ -19,7 +19,9 @@ Public Class frmAPropos
         Dim DTT_SOCIETE As DataTable = Nothing
         Dim DTR_SOCIETE As DataRow
 
-        Me.CenterToParent()
+        ' CenterToParent ne place pas une fenêtre fille sous Mono : elle est centrée ici dans la zone
+        ' de travail de la fenêtre principale.
+        Me.Location = New Point(Math.Max(0, (Me.Parent.ClientSize.Width - Me.Width) \ 2), Math.Max(0, (Me.Parent.ClientSize.Height - Me.Height) \ 2))
         Me.AcceptButton = Me.btnValider
         Me.CancelButton = Me.btnAnnuler
 

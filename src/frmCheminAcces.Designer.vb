@@ -116,6 +116,7 @@ Partial Class frmCheminAcces
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Name = "frmCheminAcces"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Chemin de la base de données"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()

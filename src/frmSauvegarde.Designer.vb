@@ -100,6 +100,7 @@ Partial Class frmSauvegarde
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Name = "frmSauvegarde"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Utilitaire de sauvegarde"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()

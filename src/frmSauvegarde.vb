@@ -16,7 +16,9 @@ Public Class frmSauvegarde
     End Sub
 
     Private Sub frmSauvegarde_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.CenterToParent()
+        ' CenterToParent ne place pas une fenêtre fille sous Mono : elle est centrée ici dans la zone
+        ' de travail de la fenêtre principale.
+        Me.Location = New Point(Math.Max(0, (Me.Parent.ClientSize.Width - Me.Width) \ 2), Math.Max(0, (Me.Parent.ClientSize.Height - Me.Height) \ 2))
         Me.AcceptButton = Me.btnValider
         Me.CancelButton = Me.btnAnnuler
 
