@@ -170,6 +170,8 @@ Public Class TestsDossiers
         REGLAGES.lblCodeDossier = "S01"
         REGLAGES.lblExercice_En_Cours = "2019"
         Dim D = FORMULAIRES.frmDeclare
+        ' Fille dès sa création : sous Mono, sa fermeture figerait sinon les tests et le programme.
+        Assert.Same(P, D.MdiParent)
         D.Show()
         Assert.Equal("DECL-2019-01", D.txtNumOrdre.Text)
         D.cmbTypeDépôt.Text = "1 - Rectification"
