@@ -211,7 +211,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal selectCommand As OleDbCommand)
             SQLITE = New SqliteDataAdapter(selectCommand.SQLITE)
-            AddHandler SQLITE.RowUpdating, AddressOf IMAGES_EN_OCTETS
         End Sub
 
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
@@ -239,6 +238,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
+            ' After the command builder's own handler, which fills the parameters.
+            RemoveHandler SQLITE.RowUpdating, AddressOf IMAGES_EN_OCTETS
+            AddHandler SQLITE.RowUpdating, AddressOf IMAGES_EN_OCTETS
             Return SQLITE.Update(dataSet, srcTable)
         End Function
 
