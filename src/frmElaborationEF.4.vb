@@ -58,8 +58,9 @@ Partial Public Class frmElaborationEF
 
         DTR_007_INFOS_COMPLEM = DTT_007_INFOS_COMPLEM.Rows(0)
 
-        REFERENTIEL_TEXTE = DTR_007_INFOS_COMPLEM("IC_STE_REFERENTIEL_TEXTE")
-        BASE_MESURES = DTR_007_INFOS_COMPLEM("IC_STE_BASES_MESURES")
+        ' A blank row (never saved) holds NULL texts: they are taken as empty texts.
+        REFERENTIEL_TEXTE = DTR_007_INFOS_COMPLEM("IC_STE_REFERENTIEL_TEXTE") & ""
+        BASE_MESURES = DTR_007_INFOS_COMPLEM("IC_STE_BASES_MESURES") & ""
         ' The two texts are already copied into locals, so the source dataset can be released
         ' before the same fields are reused for the destination.
         DTS_007_INFOS_COMPLEM.Dispose()
@@ -183,7 +184,10 @@ fin:
 
         ' SI C'EST UN DOSSIER NOUVELLEMENT CREE LA TABLE NOTES EST VIDE ET IL FAUT DONC LA REMPLIR AVEC DES INFORMATIONS 
         If DTT_007_DECLAR_NOTES.Rows.Count < 1 Then
+            Dim SQL_NOTES As String = SQL_007_DECLAR_NOTES
             DUPLIQUER_NOTES_007_DECLAR_NOTES_DE_D000(My.Settings.lblPathMDB, "D000", "2019", "DECL-2019-01", My.Settings.lblCodeDossier, My.Settings.lblExercice_En_Cours, txtNumDéclar.Text, Nothing)
+            ' The copy empties the dataset it adds through: the notes just copied are read again.
+            DTS_007_DECLAR_NOTES = DTS_SQL_PERSONNALISE(_PATH, SQL_NOTES, TABLE_007_DECLAR_NOTES)
         End If
 
         ' The grid is bound to the dataset loaded above.

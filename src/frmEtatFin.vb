@@ -36,7 +36,7 @@ Public Class frmEtatFin
 
         'NOTES PRESENTEES
         Dim requete_notes As String
-        requete_notes = "SELECT _994_NOTES_DESCR.*  FROM _994_NOTES_DESCR WHERE DECL_DOSSIER LIKE '" & Replace(My.Settings.lblCodeDossier, "'", "''") & "' AND DECL_EXERCICE LIKE '" & Replace(My.Settings.lblExercice_En_Cours, "'", "''") & "' AND DECL_ID LIKE '" & Replace(DECLARATION_ID, "'", "''") & "' ORDER BY [_007_NOTES_PRINCIP].NOTE_PRIN_ID"
+        requete_notes = "SELECT _994_NOTES_DESCR.*  FROM _994_NOTES_DESCR WHERE DECL_DOSSIER LIKE '" & Replace(My.Settings.lblCodeDossier, "'", "''") & "' AND DECL_EXERCICE LIKE '" & Replace(My.Settings.lblExercice_En_Cours, "'", "''") & "' AND DECL_ID LIKE '" & Replace(DECLARATION_ID, "'", "''") & "' ORDER BY [_994_NOTES_DESCR].NOTE_PRIN_ID"
         Dim dts_NOTES As DataSet = DTS_SQL_PERSONNALISE(My.Settings.lblPathMDB, requete_notes, "_994_NOTES_DESCR")
 
 
