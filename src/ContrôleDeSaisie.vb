@@ -25,9 +25,9 @@ Module ContrôleDeSaisieNumérique
         If SEPARATEUR = "" Then SEPARATEUR = "."
         If e.KeyChar = "."c Or e.KeyChar = ","c Then
             e.KeyChar = SEPARATEUR(0)
-            If ZONE.Text.Replace(ZONE.SelectedText, "").Contains(SEPARATEUR) Then e.Handled = True
+            If ZONE.Text.Remove(ZONE.SelectionStart, ZONE.SelectionLength).Contains(SEPARATEUR) Then e.Handled = True
         ElseIf e.KeyChar = "-"c Then
-            If ZONE.SelectionStart <> 0 Or ZONE.Text.Replace(ZONE.SelectedText, "").Contains("-") Then e.Handled = True
+            If ZONE.SelectionStart <> 0 Or ZONE.Text.Remove(ZONE.SelectionStart, ZONE.SelectionLength).Contains("-") Then e.Handled = True
         Else
             e.Handled = True
         End If

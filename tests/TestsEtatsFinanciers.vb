@@ -42,7 +42,6 @@ Public Class TestsEtatsFinanciers
     ''' La déclaration choisie par le bouton de recherche (frmListeChoix "EF"), filtrée sur NUMERO.
     ''' </summary>
     Private Sub CHOISIR_DECLARATION(ByVal F As frmElaborationEF, ByVal NUMERO As String)
-        F.txtNumDéclar.Text = ""
         F.btnRechercheDéclar.PerformClick()
         PATIENTER()
         FORMULAIRES.frmListeChoix.txtFiltre.Text = NUMERO
@@ -76,8 +75,9 @@ Public Class TestsEtatsFinanciers
         F.txtIMG1légende.Text = "Le siège"
         F.chkIMG1Ignorer.Checked = False
         F.btnModifier.PerformClick()
-        ' Le programme est fermé puis rouvert : sous Mono, fermer seule une fille MDI qui déborde
-        ' de la zone MDI boucle sans fin sur son dessin.
+        ' Le programme est fermé puis rouvert : sous Mono, une fille MDI fermée seule laisse la
+        ' fenêtre qu'elle avait avant de recevoir son MdiParent (dans Load), dont le dessin échoue
+        ' alors sans fin.
         TOUT_FERMER()
 
         Dim G2 = OUVRIR()
@@ -175,6 +175,7 @@ Public Class TestsEtatsFinanciers
 
     <Fact>
     Public Sub UN_MODELE_ENREGISTRE_EST_PROPOSE_ENSUITE()
+        ' La société n'a jamais enregistré ses informations : sa ligne _007_INFOS_COMPLEM est vierge.
         Dim F = OUVRIR()
         CHOISIR_DECLARATION(F, "DECL-01")
         F.tab.SelectedTab = F.tabBases
@@ -248,6 +249,34 @@ Public Class TestsEtatsFinanciers
         Assert.Equal("010", PROCHAIN())
         LIRE_BDD(CHEMIN, "INSERT INTO _007_NOTES_PRINCIP (NOTE_PRIN_STE, NOTE_PRIN_EXE, NOTE_PRIN_DEC, NOTE_PRIN_ID) VALUES ('S01', '2023', 'DECL-01', '099')")
         Assert.Equal("100", PROCHAIN())
+    End Sub
+
+    <Fact>
+    Public Sub LE_CAPITAL_NE_PREND_QU_UN_NOMBRE_AVEC_UN_SEUL_SEPARATEUR()
+        Dim SEPARATEUR As String = REGLAGES.lblSeparateurDecimal
+        REGLAGES.lblSeparateurDecimal = ","
+        Dim ZONE As New TextBox With {.Text = "1500"}
+        Dim TOUCHE = Function(C As Char) As KeyPressEventArgs
+                         Dim E As New KeyPressEventArgs(C)
+                         ContrôleDeSaisieNumérique.SAISIE_DOUBLE(ZONE, E, ZONE)
+                         If Not E.Handled Then ZONE.SelectedText = E.KeyChar
+                         Return E
+                     End Function
+        ZONE.SelectionStart = 4
+
+        Assert.True(TOUCHE("a"c).Handled)
+        Assert.False(TOUCHE("."c).Handled)
+        Assert.True(TOUCHE(","c).Handled)
+        Assert.False(TOUCHE("5"c).Handled)
+        Assert.True(TOUCHE("-"c).Handled)
+        Assert.Equal("1500,5", ZONE.Text)
+        ' Le séparateur sélectionné est remplacé par celui que l'on tape ; le signe ne va qu'en tête.
+        ZONE.Select(4, 1)
+        Assert.False(TOUCHE("."c).Handled)
+        ZONE.Select(0, 0)
+        Assert.False(TOUCHE("-"c).Handled)
+        Assert.Equal("-1500,5", ZONE.Text)
+        REGLAGES.lblSeparateurDecimal = SEPARATEUR
     End Sub
 
     <Fact>
