@@ -76,9 +76,10 @@ Partial Public Class frmElaborationEF
             GESTION_COLONNES(.Columns(5), True, "Titre", 100, False, 1)
             GESTION_COLONNES(.Columns(6), True, "Texte", 300, False, 1)
             GESTION_COLONNES(.Columns(7), True, "Niveau", 50, False, 1)
-            ' Img, Légende, Supprimer, Sommeil: all hidden. Mono makes no grid column for a Byte()
-            ' column, so they are hidden by position from 8 to the last one there is.
-            For C As Integer = 8 To .Columns.Count - 1 : .Columns(C).Visible = False : Next
+            GESTION_COLONNES(.Columns(8), False, "Img", 70, False, 1)
+            GESTION_COLONNES(.Columns(9), False, "Légende", 70, False, 1)
+            GESTION_COLONNES(.Columns(10), False, "Supprimer", 50, False, 1)
+            GESTION_COLONNES(.Columns(11), False, "Sommeil", 50, False, 1)
             .DefaultCellStyle.WrapMode = DataGridViewTriState.True
             .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
             .AllowUserToResizeColumns = True
@@ -98,9 +99,12 @@ Partial Public Class frmElaborationEF
             GESTION_COLONNES(.Columns(3), True, "iD", 40, False, 1)
             GESTION_COLONNES(.Columns(4), True, "Texte Avant", 200, False, 1)
             GESTION_COLONNES(.Columns(5), True, "Texte Après", 200, False, 1)
-            ' Img, Légende, Supprimer (twice): all hidden, from 6 to the last column there is (Mono
-            ' makes no grid column for a Byte() column).
-            For C As Integer = 6 To .Columns.Count - 1 : .Columns(C).Visible = False : Next
+            GESTION_COLONNES(.Columns(6), False, "Img", 70, False, 1)
+            GESTION_COLONNES(.Columns(7), False, "Légende", 70, False, 1)
+            GESTION_COLONNES(.Columns(8), False, "Supprimer", 50, False, 1)
+            GESTION_COLONNES(.Columns(9), False, "Img", 70, False, 1)
+            GESTION_COLONNES(.Columns(10), False, "Légende", 70, False, 1)
+            GESTION_COLONNES(.Columns(11), False, "Supprimer", 50, False, 1)
             .DefaultCellStyle.WrapMode = DataGridViewTriState.True
             .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
             .AllowUserToResizeColumns = True
