@@ -1,23 +1,23 @@
 ' Stand-in for JRO (the Jet Replication Objects library that compacts an Access database).
 ' CompactDatabase takes the same Jet connection strings and, on the SQLite file behind them,
 ' writes a compacted copy to the destination with VACUUM INTO.
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 
 Namespace Global.JRO
 
     Public Class JetEngine
 
         Public Sub CompactDatabase(ByVal SourceConnection As String, ByVal Destconnection As String)
-            Dim DESTINATION As String = OleDbConnection.FICHIER_DE_LA_CHAINE(Destconnection)
-            If IO.File.Exists(DESTINATION) Then
-                Throw New IO.IOException("Le fichier '" & DESTINATION & "' existe déjà.")
-            End If
-            Using CNX As New OleDbConnection(SourceConnection)
+            Dim SOURCE As String = System.Data.OleDb.OleDbConnection.FICHIER_DE_LA_CHAINE(SourceConnection)
+            Dim DESTINATION As String = System.Data.OleDb.OleDbConnection.FICHIER_DE_LA_CHAINE(Destconnection)
+            If Not IO.File.Exists(SOURCE) Then Throw New IO.FileNotFoundException("Fichier '" & SOURCE & "' introuvable.", SOURCE)
+            If IO.File.Exists(DESTINATION) Then Throw New IO.IOException("Le fichier '" & DESTINATION & "' existe déjà.")
+            Using CNX As New SqliteConnection("Data Source=" & SOURCE & ";Version=3;")
                 CNX.Open()
-                Dim CMD As OleDbCommand = CNX.CreateCommand()
-                CMD.CommandText = "VACUUM INTO '" & DESTINATION.Replace("'", "''") & "'"
-                CMD.ExecuteNonQuery()
-                CNX.Close()
+                Using CMD As New SqliteCommand("VACUUM INTO @DESTINATION", CNX)
+                    CMD.Parameters.AddWithValue("@DESTINATION", DESTINATION)
+                    CMD.ExecuteNonQuery()
+                End Using
             End Using
         End Sub
 

@@ -15,7 +15,7 @@ modele() { # $1 fichier, $2 en-têtes, $3 liasse (vide pour la balance), $4 colo
     {
         printf '%s\n' "$2"
         if [ -n "$3" ]; then
-            sqlite3 -separator "$TAB" "$BDD" "SELECT OBJ_CODE_ENREGISTREMENT, OBJ_DESCRIPTION$4 FROM _000_LIASSE_ENREGISTREMENTS WHERE OBJ_CAHIER = 'C2016' AND OBJ_LIASSE = '$3' ORDER BY OBJ_CODE_ENREGISTREMENT"
+            sqlite3 -separator "$TAB" "$BDD" ".parameter set @liasse '$3'" "SELECT OBJ_CODE_ENREGISTREMENT, OBJ_DESCRIPTION$4 FROM _000_LIASSE_ENREGISTREMENTS WHERE OBJ_CAHIER = 'C2016' AND OBJ_LIASSE = @liasse ORDER BY OBJ_CODE_ENREGISTREMENT"
         fi
     } > "$APPLI/Templates/Modèle $1.xlt"
 }
