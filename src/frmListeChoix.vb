@@ -293,10 +293,11 @@ Public Class frmListeChoix
     End Sub
 
     ''' <summary>
-    ''' A double-click anywhere on the grid selects the current row.
+    ''' A double-click anywhere on the grid selects the current row, once the grid has finished
+    ''' its double-click, since the selection closes the form.
     ''' </summary>
     Private Sub dtgvListeChoix_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgvListeChoix.DoubleClick
-        SELECTIONNER_LIGNE()
+        Me.BeginInvoke(New MethodInvoker(AddressOf SELECTIONNER_LIGNE))
 
     End Sub
 

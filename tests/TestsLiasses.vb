@@ -102,7 +102,8 @@ Public Class TestsLiasses
         PATIENTER()
         Assert.Equal(2, L.dtgvListeChoix.RowCount)
         L.dtgvListeChoix.CurrentCell = L.dtgvListeChoix(2, 1)
-        L.btnValider.PerformClick()
+        ' Le double-clic tel que la grille le lève elle-même, et qu'elle achève après la fermeture.
+        GetType(DataGridView).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(L.dtgvListeChoix, {EventArgs.Empty})
         PATIENTER()
 
         Assert.Equal("DEC-B", F.txtNumDéclar.Text)
