@@ -182,8 +182,8 @@ Public Class frmTraitBalances
 
 #Region "INITIALISER LES DATASETS DES GRILLES DE BALANCE"
     ''' <summary>
-    ''' The balance of one year, from _005_BALANCES, by account number. The accounts with no
-    ''' allocated row are shown in red and counted in lblComptesNonAffectés.
+    ''' The balance of one year, from _005_BALANCES, by account number. The accounts with neither
+    ''' allocated flag set are shown in red and counted in lblComptesNonAffectés.
     ''' </summary>
     Public Sub INITIALISER_DATASET_GRILLE_BALANCE(ByVal PATH_MDB As String, ByVal DOSSIER As String, ByVal EXERCICE As String, ByVal DECLARATION_ID As String, ByVal BAL_N_OU_N_1 As String)
 
@@ -290,7 +290,7 @@ Public Class frmTraitBalances
 
 #Region "COMPTES NON AFFECTES"
     ''' <summary>
-    ''' Does every account of that balance have an allocated row? The answer is saved in the
+    ''' Does every account of that balance have an allocated flag set? The answer is saved in the
     ''' declaration's allocated flag for that year. A balance with no account is not allocated.
     ''' </summary>
     Public Sub PARCOURIR_BALANCES_VERIFIER_COMPTES_NON_AFFECTES(ByVal PATH_MDB As String, ByVal DOSSIER As String, ByVal EXERCICE As String, ByVal DECLARATION_ID As String, ByVal BAL_N_OU_N_1 As String)
@@ -324,28 +324,19 @@ Public Class frmTraitBalances
     End Sub
 
     ''' <summary>
-    ''' The accounts of that balance that have no row in _006_BALANCES_AFFECTEES for the same
-    ''' dossier, exercise, declaration and year, whatever side or rule allocated them.
+    ''' The accounts of that balance whose debit and credit allocated flags are both unset:
+    ''' frmParamétrage sets them when it applies a rule, an import or a copy leaves them at 0.
     ''' </summary>
     Private Function COMPTES_NON_AFFECTES(ByVal PATH_MDB As String, ByVal DOSSIER As String, ByVal EXERCICE As String, ByVal DECLARATION_ID As String, ByVal BAL_N_OU_N_1 As String) As List(Of String)
 
         Dim NON_AFFECTES As New List(Of String)
-        Dim AFFECTES As New HashSet(Of String)
-
-        For Each DTR As DataRow In ConnexionBDD.DTS(PATH_MDB, TABLE_BALANCE_TRAITEE, _
-                                                    "BAL_DOSSIER", "=", DOSSIER, _
-                                                    "BAL_EXERCICE", "=", EXERCICE, _
-                                                    "BAL_DECLAR_ID", "=", DECLARATION_ID, _
-                                                    "BAL_N_OU_N_1", "=", BAL_N_OU_N_1).Tables(TABLE_BALANCE_TRAITEE).Rows
-            AFFECTES.Add(DTR("BAL_COMPTE_ID").ToString)
-        Next
 
         For Each DTR As DataRow In ConnexionBDD.DTS(PATH_MDB, TABLE_BALANCE, _
                                                     "BAL_DOSSIER", "=", DOSSIER, _
                                                     "BAL_EXERCICE", "=", EXERCICE, _
                                                     "BAL_DECLAR_ID", "=", DECLARATION_ID, _
                                                     "BAL_N_OU_N_1", "=", BAL_N_OU_N_1).Tables(TABLE_BALANCE).Rows
-            If Not AFFECTES.Contains(DTR("BAL_COMPTE_ID").ToString) Then NON_AFFECTES.Add(DTR("BAL_COMPTE_ID").ToString)
+            If Not CBool(DTR("BAL_DEB_AFFECTE")) AndAlso Not CBool(DTR("BAL_CRD_AFFECTE")) Then NON_AFFECTES.Add(DTR("BAL_COMPTE_ID").ToString)
         Next
 
         Return NON_AFFECTES

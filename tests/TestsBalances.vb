@@ -170,6 +170,9 @@ Public Class TestsBalances
         BALANCE("2018", "D0", "N", "101000", 0, 45000)
         BALANCE("2018", "D0", "N", "411000", 9000, 0)
         BALANCE("2018", "D0", "N_1", "411000", 1, 0)
+        ' L'affectation d'une balance N-1 que la copie remplace.
+        LIRE_BDD(CHEMIN, "INSERT INTO _006_BALANCES_AFFECTEES (BAL_DOSSIER, BAL_EXERCICE, BAL_DECLAR_ID, BAL_N_OU_N_1, BAL_COMPTE_ID) VALUES ('S01', '2019', 'D1', 'N_1', '101000'), ('S01', '2019', 'D1', 'N_1', '411000');" &
+                         "UPDATE _003_DECLARATIONS SET DECL_BALANCE_N_1_AFFECTEE = 1 WHERE DECL_ID = 'D1'")
         Dim T = ECRAN_BALANCES("D1")
         T.optBalanceN_1.Checked = True
 
@@ -187,6 +190,9 @@ Public Class TestsBalances
         Assert.Equal("101000:0:45000|411000:9000:0", LISTE("BAL_COMPTE_ID || ':' || BAL_SOLDE_DEBIT || ':' || BAL_SOLDE_CREDIT", "SELECT * FROM _005_BALANCES WHERE BAL_EXERCICE = '2019' AND BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N_1' ORDER BY BAL_COMPTE_ID"))
         Assert.Equal(True, LIRE_BDD(CHEMIN, "SELECT DECL_BALANCE_N_1_IMPORTEE FROM _003_DECLARATIONS WHERE DECL_ID = 'D1'"))
         Assert.Equal(2, T.dtgvBalance.Rows.Count)
+        ' Les comptes copiés ne sont pas affectés.
+        Assert.StartsWith("2 compte(s) non affecté(s)", T.lblComptesNonAffectés.Text)
+        Assert.Equal(False, LIRE_BDD(CHEMIN, "SELECT DECL_BALANCE_N_1_AFFECTEE FROM _003_DECLARATIONS WHERE DECL_ID = 'D1'"))
     End Sub
 
     <Fact>
