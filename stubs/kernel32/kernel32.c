@@ -1,6 +1,8 @@
 /* Stand-in for the Windows kernel32 library, built as libkernel32.so beside the program.
    Only the calls the program makes: GetVolumeInformationA (the serial of the file system that
-   holds the root path given; 0 returned where that root does not exist, as Windows does),
+   holds the root path given; a root that begins with "/" stands for the root of the file
+   system, "/", as "C:\" does for the drive; 0 returned where that root does not exist, as
+   Windows does),
    GetUserDefaultLCID, and GetLocaleInfoA for LOCALE_SDECIMAL (the locale's decimal point). */
 #include <locale.h>
 #include <string.h>
@@ -12,6 +14,8 @@ int GetVolumeInformationA(const char *root, char *name, int name_size, int *seri
                           int *max_component, int *flags, char *fs_name, int fs_name_size)
 {
     struct statvfs st;
+    if (root != NULL && root[0] == '/')
+        root = "/";
     if (root == NULL || statvfs(root, &st) != 0)
         return 0;
     if (serial) *serial = (int)st.f_fsid;
