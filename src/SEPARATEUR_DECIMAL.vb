@@ -9,7 +9,7 @@ Module SEPARATEUR_DECIMAL
             Dim result As Integer
             Dim Locale As Integer
             Locale = GetUserDefaultLCID()
-            Dim lptLCData As String
+            Dim lptLCData As String = ""
             ' With a buffer size of 0 the call returns the length needed, including the
             ' terminating null, hence the minus one.
             result = GetLocaleInfo(Locale, LOCALE_SDECIMAL, lptLCData, 0) - 1

@@ -25,6 +25,8 @@ Public Class TestsDemarrage
         Assert.Contains(P.mnuFiOuvrir, P.mnuFichier.DropDownItems.Cast(Of ToolStripItem))
         Assert.Equal("Version 1.0.0.0", P.tlstrpLblVersion.Text)
         Assert.StartsWith("LF", P.lblNumLicence.Text)
+        Assert.NotEqual("LF0", P.lblNumLicence.Text)
+        Assert.Equal(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, REGLAGES.lblSeparateurDecimal)
         Assert.True(P.tlstrpBtnConnecté.Visible)
         Assert.False(P.tlstrpBtnDéConnecté.Visible)
         Assert.True(New IO.FileInfo(CHEMIN).Length < TAILLE_AVANT)
