@@ -193,7 +193,7 @@ Public Class frmTraitBalances
                                                "BAL_DECLAR_ID", "=", DECLARATION_ID, _
                                                "BAL_N_OU_N_1", "=", BAL_N_OU_N_1, , , , , , , , , , "BAL_COMPTE_ID", "ASC")
         ' Read before binding: the colouring in dtgvBalance_DataBindingComplete uses it.
-        NON_AFFECTES = COMPTES_NON_AFFECTES(PATH_MDB, DOSSIER, EXERCICE, DECLARATION_ID, BAL_N_OU_N_1)
+        NON_AFFECTES = COMPTES_NON_AFFECTES(DTS_BALANCE.Tables(TABLE_BALANCE))
 
         Select Case True
             Case DTS_BALANCE.Tables(TABLE_BALANCE).Rows.Count = 0
@@ -295,12 +295,12 @@ Public Class frmTraitBalances
     ''' </summary>
     Public Sub PARCOURIR_BALANCES_VERIFIER_COMPTES_NON_AFFECTES(ByVal PATH_MDB As String, ByVal DOSSIER As String, ByVal EXERCICE As String, ByVal DECLARATION_ID As String, ByVal BAL_N_OU_N_1 As String)
 
-        Dim NB_COMPTES As Integer = ConnexionBDD.DTS(PATH_MDB, TABLE_BALANCE, _
-                                                     "BAL_DOSSIER", "=", DOSSIER, _
-                                                     "BAL_EXERCICE", "=", EXERCICE, _
-                                                     "BAL_DECLAR_ID", "=", DECLARATION_ID, _
-                                                     "BAL_N_OU_N_1", "=", BAL_N_OU_N_1).Tables(TABLE_BALANCE).Rows.Count
-        Dim BALANCE_AFFECTEE As Boolean = NB_COMPTES > 0 AndAlso COMPTES_NON_AFFECTES(PATH_MDB, DOSSIER, EXERCICE, DECLARATION_ID, BAL_N_OU_N_1).Count = 0
+        Dim DTT_BALANCE As DataTable = ConnexionBDD.DTS(PATH_MDB, TABLE_BALANCE, _
+                                                       "BAL_DOSSIER", "=", DOSSIER, _
+                                                       "BAL_EXERCICE", "=", EXERCICE, _
+                                                       "BAL_DECLAR_ID", "=", DECLARATION_ID, _
+                                                       "BAL_N_OU_N_1", "=", BAL_N_OU_N_1).Tables(TABLE_BALANCE)
+        Dim BALANCE_AFFECTEE As Boolean = DTT_BALANCE.Rows.Count > 0 AndAlso COMPTES_NON_AFFECTES(DTT_BALANCE).Count = 0
 
         Dim DTS_DECLARATION As DataSet = ConnexionBDD.DTS(PATH_MDB, TABLE_DECLARATIONS, _
                                                           "DECL_DOSSIER", "=", DOSSIER, _
@@ -324,18 +324,14 @@ Public Class frmTraitBalances
     End Sub
 
     ''' <summary>
-    ''' The accounts of that balance whose debit and credit allocated flags are both unset:
+    ''' The accounts of those balance rows whose debit and credit allocated flags are both unset:
     ''' frmParamétrage sets them when it applies a rule, an import or a copy leaves them at 0.
     ''' </summary>
-    Private Function COMPTES_NON_AFFECTES(ByVal PATH_MDB As String, ByVal DOSSIER As String, ByVal EXERCICE As String, ByVal DECLARATION_ID As String, ByVal BAL_N_OU_N_1 As String) As List(Of String)
+    Private Function COMPTES_NON_AFFECTES(ByVal DTT_BALANCE As DataTable) As List(Of String)
 
         Dim NON_AFFECTES As New List(Of String)
 
-        For Each DTR As DataRow In ConnexionBDD.DTS(PATH_MDB, TABLE_BALANCE, _
-                                                    "BAL_DOSSIER", "=", DOSSIER, _
-                                                    "BAL_EXERCICE", "=", EXERCICE, _
-                                                    "BAL_DECLAR_ID", "=", DECLARATION_ID, _
-                                                    "BAL_N_OU_N_1", "=", BAL_N_OU_N_1).Tables(TABLE_BALANCE).Rows
+        For Each DTR As DataRow In DTT_BALANCE.Rows
             If Not CBool(DTR("BAL_DEB_AFFECTE")) AndAlso Not CBool(DTR("BAL_CRD_AFFECTE")) Then NON_AFFECTES.Add(DTR("BAL_COMPTE_ID").ToString)
         Next
 
