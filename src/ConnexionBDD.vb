@@ -107,24 +107,17 @@ Module ConnexionBDD
         Dim DTA As New OleDbDataAdapter(CMD)
 
         CMD.Connection = CNX
-        DTA.Fill(DTS, MATABLE)
 
         Dim CMDB As OleDbCommandBuilder = New OleDbCommandBuilder(DTA)
         DTA.Update(DTS, MATABLE)
         DTA.Dispose()
         CMDB.Dispose()
 
-        DTS.Dispose()
-        DTT.Dispose()
-
         CMD.Dispose()
 
         DTR = Nothing
         DTA = Nothing
         CMDB = Nothing
-
-        DTS.Clear()
-        DTT.Clear()
 
 
         CMD = Nothing
@@ -143,7 +136,6 @@ Module ConnexionBDD
         Dim DTA As New OleDbDataAdapter(CMD)
 
         CMD.Connection = CNX
-        DTA.Fill(DTS, MATABLE)
 
         Dim CMDB As OleDbCommandBuilder = New OleDbCommandBuilder(DTA)
         DTA.Update(DTS, MATABLE)
@@ -202,14 +194,16 @@ Module ConnexionBDD
                                                          & strFILTRE3 & strFILTRE4 & strFILTRE5 & str6 & strFILTRE7
 
         CNX_OPEN(PATH_MDB)
-        CMD = New OleDbCommand(SQL)
-        DTA = New OleDbDataAdapter(CMD)
-        CMD.Connection = CNX
-        DTA.Fill(DTS1, MATABLE)
+        Try
+            CMD = New OleDbCommand(SQL)
+            DTA = New OleDbDataAdapter(CMD)
+            CMD.Connection = CNX
+            DTA.Fill(DTS1, MATABLE)
 
-        DTS = DTS1
-
-        CNX_CLOSE(CNX)
+            DTS = DTS1
+        Finally
+            CNX_CLOSE(CNX)
+        End Try
 
         Return DTS
     End Function
@@ -311,6 +305,7 @@ Module ConnexionBDD
         Catch ex As Exception
 
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Throw
 
         End Try
 
@@ -373,23 +368,23 @@ Module ConnexionBDD
 
             Case ">M"
 
-                STR = " " & CHAMPS & " > " & CDbl(FILTRE) & " "
+                STR = " " & CHAMPS & " > " & CDbl(FILTRE).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
 
             Case ">=M"
 
-                STR = " " & CHAMPS & " >= " & CDbl(FILTRE) & " "
+                STR = " " & CHAMPS & " >= " & CDbl(FILTRE).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
 
             Case "<M"
 
-                STR = " " & CHAMPS & " < " & CDbl(FILTRE) & " "
+                STR = " " & CHAMPS & " < " & CDbl(FILTRE).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
 
             Case "<=M"
 
-                STR = " " & CHAMPS & " <= " & CDbl(FILTRE) & " "
+                STR = " " & CHAMPS & " <= " & CDbl(FILTRE).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
 
             Case "<>M"
 
-                STR = " " & CHAMPS & " <> " & CDbl(FILTRE) & " "
+                STR = " " & CHAMPS & " <> " & CDbl(FILTRE).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
 
             Case ">D"
 
@@ -654,7 +649,8 @@ Module ConnexionBDD
             MONCMD.ExecuteNonQuery()
 
         Catch
-
+            CNX_CLOSE(CNX)
+            Throw
         End Try
         CNX_CLOSE(CNX)
 
@@ -832,7 +828,7 @@ Module ConnexionBDD
                             ' Remplacer les virgules par des points pour les valeurs décimales
                             listeValeurs.Add(valeur.ToString().Replace(",", "."))
                         Else
-                            listeValeurs.Add(valeur.ToString())
+                            listeValeurs.Add(Convert.ToString(valeur, System.Globalization.CultureInfo.InvariantCulture))
                         End If
                     Next
 
@@ -852,6 +848,7 @@ Module ConnexionBDD
                 ' Annuler la transaction en cas d'erreur
                 transaction.Rollback()
                 MessageBox.Show("Une erreur s'est produite lors de l'insertion des données: " & ex.Message)
+                Throw
             End Try
 
         End Using
@@ -904,7 +901,7 @@ Module ConnexionBDD
                                 ' Remplacer les virgules par des points pour les valeurs décimales
                                 listeValeurs.Add(valeur.ToString().Replace(",", "."))
                             Else
-                                listeValeurs.Add(valeur.ToString())
+                                listeValeurs.Add(Convert.ToString(valeur, System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -925,6 +922,7 @@ Module ConnexionBDD
                 ' Annuler la transaction en cas d'erreur
                 transaction.Rollback()
                 MessageBox.Show("Une erreur s'est produite lors de l'insertion des données: " & ex.Message)
+                Throw
             End Try
         End Using
     End Sub
@@ -1186,7 +1184,9 @@ Module ConnexionBDD
                     Dim value As String = localRow(column).ToString()
 
                     ' Ajouter des quotes si la valeur est une chaîne
-                    If column.DataType = GetType(String) Then
+                    If localRow.IsNull(column) Then
+                        value = "NULL"
+                    ElseIf column.DataType = GetType(String) Then
                         value = "'" & value.Replace("'", "''") & "'"
                         ' Convertir les booléens pour Microsoft Access (True/False)
                     ElseIf column.DataType = GetType(Boolean) Then
@@ -1255,7 +1255,7 @@ Module ConnexionBDD
                         existingRow(column) = Convert.ToDouble(newValue.ToString().Replace(",", "."), System.Globalization.CultureInfo.InvariantCulture)
                         ' Vérifier si la valeur est une date
                     ElseIf TypeOf newValue Is DateTime Then
-                        existingRow(column) = CType(newValue, DateTime).ToString("dd/MM/yyyy")
+                        existingRow(column) = newValue
                         ' Si c'est un boolean, la valeur est reprise telle quelle
                     ElseIf TypeOf newValue Is Boolean Then
                         existingRow(column) = newValue
