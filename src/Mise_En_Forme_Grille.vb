@@ -82,7 +82,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 15.0!, Drawing.FontStyle.Bold, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 15.0!, Drawing.FontStyle.Bold, GraphicsUnit.Pixel)
                 Next
 
             Case "3", "0"
@@ -92,7 +92,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 14.0!, FontStyle.Italic, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 14.0!, FontStyle.Italic, GraphicsUnit.Pixel)
                 Next
 
 
@@ -103,7 +103,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 13.0!, FontStyle.Regular, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 13.0!, FontStyle.Regular, GraphicsUnit.Pixel)
                 Next
 
             ' Levels 5 and 6 share black text and differ only in font size.
@@ -114,7 +114,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 12.0!, FontStyle.Italic, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 12.0!, FontStyle.Italic, GraphicsUnit.Pixel)
                 Next
 
             Case "6"
@@ -124,7 +124,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 11.0!, FontStyle.Italic, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 11.0!, FontStyle.Italic, GraphicsUnit.Pixel)
                 Next
 
             ' Level 7 reuses the blue of levels 0 and 3, with a regular font instead of italic.
@@ -135,7 +135,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 10.0!, FontStyle.Regular, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 10.0!, FontStyle.Regular, GraphicsUnit.Pixel)
                 Next
 
             Case "8"
@@ -145,7 +145,7 @@ Module Mise_En_forme_Grille
                 Next
 
                 For i As Integer = 4 To 5 ' ICi: La mise en forme commence dés la colonne 4 => matricule...
-                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.Size, 9.0!, FontStyle.Italic, GraphicsUnit.Pixel)
+                    GRILLE.Rows(nbLIGNE).Cells(i).Style.Font = New Font(GRILLE.Font.FontFamily, 9.0!, FontStyle.Italic, GraphicsUnit.Pixel)
                 Next
 
         End Select
