@@ -13,8 +13,9 @@ Module SEPARATEUR_DECIMAL
             ' With a buffer size of 0 the call returns the length needed, including the
             ' terminating null, hence the minus one.
             result = GetLocaleInfo(Locale, LOCALE_SDECIMAL, lptLCData, 0) - 1
-            DecimalSeparator = Space(result)
-            GetLocaleInfo(Locale, LOCALE_SDECIMAL, DecimalSeparator, result)
+            DecimalSeparator = Space(result + 1)
+            GetLocaleInfo(Locale, LOCALE_SDECIMAL, DecimalSeparator, result + 1)
+            DecimalSeparator = Left(DecimalSeparator, result)
         End Get
         Set(ByVal Value As String)
             ' Only "." or "," is written; other values are silently ignored. The write changes the

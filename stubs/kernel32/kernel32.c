@@ -31,7 +31,8 @@ int GetUserDefaultLCID(void)
     return 0x0400; /* LOCALE_USER_DEFAULT */
 }
 
-/* With cchData 0 the length needed, terminating null included, is returned. */
+/* With cchData 0 the length needed, terminating null included, is returned; a smaller buffer
+   gets nothing. */
 int GetLocaleInfoA(int locale, int lctype, char *data, int cch)
 {
     char old[64], value[8];
@@ -48,8 +49,8 @@ int GetLocaleInfoA(int locale, int lctype, char *data, int cch)
     needed = (int)strlen(value) + 1;
     if (cch == 0)
         return needed;
-    if (data == NULL || cch < needed - 1)
+    if (data == NULL || cch < needed)
         return 0;
-    memcpy(data, value, (size_t)(cch < needed ? cch : needed));
+    memcpy(data, value, (size_t)needed);
     return needed;
 }
