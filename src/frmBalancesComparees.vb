@@ -100,7 +100,8 @@ Public Class frmBalancesComparees
         Try
             Dim d As DataObject = dtgvBalanceComparée.GetClipboardContent()
             Clipboard.SetDataObject(d)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub btnCopierPresse_Papier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCopierPresse_Papier.Click
