@@ -217,7 +217,7 @@ Public Class frmDétailsDuMontant
     End Function
 
     Public Sub COPYY()
-        ' Any exception here, such as when the grid has no rows, ends the copy without a message,
+        ' Any exception here, such as when the grid has no rows, ends the copy with a message,
         ' and the clipboard keeps its previous content.
         Try
             ' The content holds the selected cells as tab-separated text, which a spreadsheet
@@ -225,7 +225,7 @@ Public Class frmDétailsDuMontant
             Dim _DO As DataObject = dtgvBalanceComparée.GetClipboardContent()
             Clipboard.SetDataObject(_DO)
         Catch ex As Exception
-
+            MsgBox(ex.Message())
         End Try
 
     End Sub
