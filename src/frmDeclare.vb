@@ -30,24 +30,7 @@ Public Class frmDeclare
             .DataSource = Me.DTS_DECLARATION
             .DataMember = Me.TABLE_DECLARATION
         End With
-        ' Columns are addressed by position 0 to 12, so the table's column order must stay as
-        ' these headers assume. Column 2 must hold DECL_ID.
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(0), False, "Dossier", 70, False, DataGridViewContentAlignment.TopLeft)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(1), False, "Exercice", 100, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(2), True, "Num. Dépôt", 150, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(3), True, "Type Dépôt", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(4), True, "Nature Dépôt", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(5), False, "Bal. N Importée", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(6), False, "Bal. N-1 Importée", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(7), False, "Bal. N Affectée", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(8), False, "Bal. N-1 Affectée", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(9), False, "Vide N-1", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(10), False, "Vide N-2", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(11), False, "Bal. N-2 Importée", 160, False, DataGridViewContentAlignment.TopCenter)
-        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(12), False, "Bal. N-2 Affectée", 160, False, DataGridViewContentAlignment.TopCenter)
-        With Me.GRILLE_DECLARE.Columns.Item(4)
-            .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-        End With
+        APPLIQUER_COLONNES_DECLARE()
 
 
         With Me.DTS_DECLARATION
@@ -160,6 +143,7 @@ Public Class frmDeclare
                     .DataSource = Me.DTS_DECLARATION
                     .DataMember = Me.TABLE_DECLARATION
                 End With
+                APPLIQUER_COLONNES_DECLARE()
                 With Me.DTS_DECLARATION
                     DTT_DECLARE = .Tables(Me.TABLE_DECLARATION)
 
@@ -255,6 +239,7 @@ Public Class frmDeclare
                 .DataSource = Me.DTS_DECLARATION
                 .DataMember = Me.TABLE_DECLARATION
             End With
+            APPLIQUER_COLONNES_DECLARE()
             With Me.DTS_DECLARATION
                 DTT = .Tables(Me.TABLE_DECLARATION)
 
@@ -324,6 +309,27 @@ Public Class frmDeclare
         ' THEME is set before Show so the help window finds it when it opens.
         frmVideoHelp.THEME = "DECLARE"
         frmVideoHelp.Show()
+    End Sub
+
+    Private Sub APPLIQUER_COLONNES_DECLARE()
+        ' Columns are addressed by position 0 to 12, so the table's column order must stay as
+        ' these headers assume. Column 2 must hold DECL_ID.
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(0), False, "Dossier", 70, False, DataGridViewContentAlignment.TopLeft)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(1), False, "Exercice", 100, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(2), True, "Num. Dépôt", 150, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(3), True, "Type Dépôt", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(4), True, "Nature Dépôt", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(5), False, "Bal. N Importée", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(6), False, "Bal. N-1 Importée", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(7), False, "Bal. N Affectée", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(8), False, "Bal. N-1 Affectée", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(9), False, "Vide N-1", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(10), False, "Vide N-2", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(11), False, "Bal. N-2 Importée", 160, False, DataGridViewContentAlignment.TopCenter)
+        Mise_En_forme_Grille.GESTION_COLONNES(GRILLE_DECLARE.Columns.Item(12), False, "Bal. N-2 Affectée", 160, False, DataGridViewContentAlignment.TopCenter)
+        With Me.GRILLE_DECLARE.Columns.Item(4)
+            .AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        End With
     End Sub
 
 End Class
