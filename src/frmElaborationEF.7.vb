@@ -105,9 +105,9 @@ Partial Public Class frmElaborationEF
         ''Définition de la table du dataset
         DTT_001_SOCIETES = DTS_001_SOCIETES.Tables(TABLE_001_SOCIETES)
 
-        ' Rows.Item(0) throws when no company matches. The empty Catch swallows that and any save
-        ' error, so preferences are silently left unsaved. With several matches only the first row
-        ' is updated.
+        ' Rows.Item(0) throws when no company matches. The Catch shows that and any save error in
+        ' a message box, and the preferences are left unsaved. With several matches only the first
+        ' row is updated.
         Try
             DTR_001_SOCIETES = DTT_001_SOCIETES.Rows.Item(0)
             DTR_001_SOCIETES.Item("STE_DECIMAUX") = _DECIMAUX
@@ -122,7 +122,7 @@ Partial Public Class frmElaborationEF
                                                            TABLE_001_SOCIETES)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
