@@ -11,6 +11,7 @@ Public Class frmEnregistrerModèle
     ''' previous one loaded.
     ''' </summary>
     Private SQL_MODELES As String
+    Private ENREGISTREMENT_REFUSE As Boolean
     '###-VARIABLES-PUBLIQUES-### :   DÉCLARATION DES VARIABLES PUBLIQUES
     Public DECLARATION_ID As String ' => Identifiant de la déclaration créée par défaut par le programme lors de l'enregistrement d'un dossier.
 
@@ -134,13 +135,14 @@ Public Class frmEnregistrerModèle
         End Try
     End Sub
     Private Sub btnValider_Click(sender As Object, e As EventArgs) Handles btnValider.Click
-        If Microsoft.VisualBasic.Left(txtModèleId.Text, 1) = "D" Then ' La lettre "D" dans l'iD étant réservé aux modèles de l'éditeur.
+        If UCase(Microsoft.VisualBasic.Left(txtModèleId.Text, 1)) = "D" Then ' La lettre "D" dans l'iD étant réservé aux modèles de l'éditeur.
             MsgBox("L'iD de votre modèle ne doit pas commencer par 'D' qui est une lettre réservée à l'éditeur.")
             Exit Sub
         End If
         ' The template row is written first. The notes and bases copied next are filed under the
         ' same ID.
         AJOUTER_MODIFIER_LIGNE_MODELE(My.Settings.lblPathMDB, TABLE_MODELES, txtModèleId.Text, txtModèleLibellé.Text, False, False)
+        If ENREGISTREMENT_REFUSE Then Exit Sub
 
         ' Clearing the template's notes before the copy means saving an existing template again
         ' replaces its notes instead of adding to them.
@@ -160,8 +162,9 @@ Public Class frmEnregistrerModèle
 #End Region
     Private Sub AJOUTER_MODIFIER_LIGNE_MODELE(_PATH As String, _TABLE As String, _MODELE_ID As String, _MODELE_LIBELLE As String, _MODELE_NON_SUPPRIMABLE As Boolean, _MODELE_NON_MODIFIABLE As Boolean)
 
-        ' This lookup matches the ID whatever its flags. A single match is updated, and both flags
-        ' are set to the values passed in.
+        ' This lookup matches the ID whatever its flags. A single editable match is updated, and both
+        ' flags are set to the values passed in; a locked match is refused.
+        ENREGISTREMENT_REFUSE = False
         SQL_MODELES = " SELECT " & _TABLE & ".* FROM " & _TABLE & " WHERE MODELES_ID LIKE '" & Replace(_MODELE_ID, "'", "''") & "'"
 
         DTS_MODELES = ConnexionBDD.DTS_SQL_PERSONNALISE(_PATH, SQL_MODELES, _TABLE)
@@ -171,6 +174,11 @@ Public Class frmEnregistrerModèle
 
             Case 1 'LIGNE EXISTE => Modification
                 DTR_MODELES = DTT_MODELES.Rows(0)
+                If CBool(DTR_MODELES("MODELES_NON_SUPPRIMABLE")) Or CBool(DTR_MODELES("MODELES_NON_MODIFIABLE")) Then
+                    MsgBox("Ce modèle est verrouillé. Non enregistré.")
+                    ENREGISTREMENT_REFUSE = True
+                    Exit Sub
+                End If
                 DTR_MODELES("MODELES_ID") = _MODELE_ID
                 DTR_MODELES("MODELES_LIBELLE") = _MODELE_LIBELLE
                 DTR_MODELES("MODELES_NON_SUPPRIMABLE") = _MODELE_NON_SUPPRIMABLE
@@ -188,6 +196,7 @@ Public Class frmEnregistrerModèle
             Case Else '  PLUS DE UNE FOIS (DOUBLON) => ERREUR
                 ' Nothing is written when the ID matches several rows.
                 MsgBox("Risque de doublons. Non enregistré.")
+                ENREGISTREMENT_REFUSE = True
 
         End Select
 
