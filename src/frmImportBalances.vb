@@ -100,6 +100,7 @@ Public Class frmImportBalances
             ' The Annuler/Quitter caption is left as it is.
             dtgvImportFromExcel.RowCount = 0
             dtgvImportFromExcel.ColumnCount = 0
+            btnImporterDonnées.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -128,6 +129,7 @@ Public Class frmImportBalances
             ElseIf btnAnnuler.Text = "&Annuler" Then
                 dtgvImportFromExcel.RowCount = 0
                 dtgvImportFromExcel.ColumnCount = 0
+                btnImporterDonnées.Enabled = False
                 btnAnnuler.Text = "&Quitter"
             End If
         Catch ex As Exception
