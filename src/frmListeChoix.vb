@@ -53,29 +53,7 @@ Public Class frmListeChoix
                     .DataMember = TABLE
                 End With
 
-                ' Columns are addressed by position, so TABLE must return at least 13 columns in
-                ' this order, or an ArgumentOutOfRangeException is thrown. Only columns 2 to 4 are
-                ' shown, and these are the ones SELECTIONNER_LIGNE copies back.
-                GESTION_COLONNES(dtgvListeChoix.Columns(0), False, "Dossier", 70, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(1), False, "Exercice", 70, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(2), True, "Décl. ID", 130, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(3), True, "Type Acte", dtgvListeChoix.Width - 290, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(4), True, "Nature Acte", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(5), False, "Bal N Imp", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(6), False, "Bal N-1 Imp", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(7), False, "Bal N Affect", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(8), False, "Bal N-1 Affect", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(9), False, "Bal N-1 Vide", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(10), False, "Bal N-2 Vide", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(11), False, "Bal N-2 Imp", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(12), False, "Bal N-2 Affect", 80, False)
-
-                ' Wrapping together with AllCells row sizing lets long descriptions grow the row
-                ' height instead of being cut off.
-                dtgvListeChoix.DefaultCellStyle.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-                dtgvListeChoix.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
-                dtgvListeChoix.AllowUserToResizeColumns = True
-                dtgvListeChoix.Columns(3).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                APPLIQUER_COLONNES_DECLARATIONS()
             Case "PARAMETRAGE"
                 Me.Width = 500
                 Dim NUMDECL As String = txtFiltre.Text
@@ -129,40 +107,7 @@ Public Class frmListeChoix
                     .DataMember = TABLE
                 End With
 
-                ' The PARAMETRAGE table must return at least 27 columns in this order. Only
-                ' columns 2 and 3 are shown and copied back.
-                GESTION_COLONNES(dtgvListeChoix.Columns(0), False, "Cahier", 70, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(1), False, "Liasse", 70, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(2), True, "Code Liasse", 130, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(3), True, "Description", dtgvListeChoix.Width - 290, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(4), False, "Brut N", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(5), False, "Amort N", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(6), False, "Net N", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(7), False, "Net N-1", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(8), False, "Niveau", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(9), False, "Type", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(10), False, "Affectable", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(11), False, "OBJ_CALCULABLE", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(12), False, "OBJ_ORDRE", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(13), False, "OBJ_NB_MEMBRES", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(14), False, "OBJ_MEMBRE_01", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(15), False, "OBJ_MEMBRE_02", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(16), False, "OBJ_MEMBRE_03", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(17), False, "OBJ_MEMBRE_04", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(18), False, "OBJ_MEMBRE_05", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(19), False, "OBJ_MEMBRE_06", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(20), False, "OBJ_MEMBRE_07", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(21), False, "OBJ_MEMBRE_08", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(22), False, "OBJ_MEMBRE_09", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(23), False, "OBJ_MEMBRE_10", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(24), False, "OBJ_MEMBRE_11", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(25), False, "OBJ_MEMBRE_12", 80, False)
-                GESTION_COLONNES(dtgvListeChoix.Columns(26), False, "OBJ_NOTE", 80, False)
-
-                dtgvListeChoix.DefaultCellStyle.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-                dtgvListeChoix.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
-                dtgvListeChoix.AllowUserToResizeColumns = True
-                dtgvListeChoix.Columns(3).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                APPLIQUER_COLONNES_LIASSES()
         End Select
 
         '"GESTION DU DESIGN DES BOUTONS"
@@ -179,6 +124,76 @@ Public Class frmListeChoix
         AddHandler btnAnnuler.MouseLeave, AddressOf ALL_CONTROLS_MOUSE_LEAVE
     End Sub
 
+    ''' <summary>
+    ''' Column layout of the declarations list, applied after each binding, since binding again
+    ''' generates the columns afresh.
+    ''' </summary>
+    Private Sub APPLIQUER_COLONNES_DECLARATIONS()
+        ' Columns are addressed by position, so TABLE must return at least 13 columns in
+        ' this order, or an ArgumentOutOfRangeException is thrown. Only columns 2 to 4 are
+        ' shown, and these are the ones SELECTIONNER_LIGNE copies back.
+        GESTION_COLONNES(dtgvListeChoix.Columns(0), False, "Dossier", 70, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(1), False, "Exercice", 70, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(2), True, "Décl. ID", 130, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(3), True, "Type Acte", dtgvListeChoix.Width - 290, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(4), True, "Nature Acte", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(5), False, "Bal N Imp", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(6), False, "Bal N-1 Imp", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(7), False, "Bal N Affect", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(8), False, "Bal N-1 Affect", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(9), False, "Bal N-1 Vide", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(10), False, "Bal N-2 Vide", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(11), False, "Bal N-2 Imp", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(12), False, "Bal N-2 Affect", 80, False)
+
+        ' Wrapping together with AllCells row sizing lets long descriptions grow the row
+        ' height instead of being cut off.
+        dtgvListeChoix.DefaultCellStyle.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        dtgvListeChoix.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+        dtgvListeChoix.AllowUserToResizeColumns = True
+        dtgvListeChoix.Columns(3).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+    End Sub
+
+    ''' <summary>
+    ''' Column layout of the liasse codes list, applied after each binding.
+    ''' </summary>
+    Private Sub APPLIQUER_COLONNES_LIASSES()
+        ' The PARAMETRAGE table must return at least 27 columns in this order. Only
+        ' columns 2 and 3 are shown and copied back.
+        GESTION_COLONNES(dtgvListeChoix.Columns(0), False, "Cahier", 70, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(1), False, "Liasse", 70, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(2), True, "Code Liasse", 130, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(3), True, "Description", dtgvListeChoix.Width - 290, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(4), False, "Brut N", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(5), False, "Amort N", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(6), False, "Net N", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(7), False, "Net N-1", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(8), False, "Niveau", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(9), False, "Type", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(10), False, "Affectable", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(11), False, "OBJ_CALCULABLE", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(12), False, "OBJ_ORDRE", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(13), False, "OBJ_NB_MEMBRES", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(14), False, "OBJ_MEMBRE_01", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(15), False, "OBJ_MEMBRE_02", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(16), False, "OBJ_MEMBRE_03", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(17), False, "OBJ_MEMBRE_04", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(18), False, "OBJ_MEMBRE_05", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(19), False, "OBJ_MEMBRE_06", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(20), False, "OBJ_MEMBRE_07", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(21), False, "OBJ_MEMBRE_08", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(22), False, "OBJ_MEMBRE_09", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(23), False, "OBJ_MEMBRE_10", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(24), False, "OBJ_MEMBRE_11", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(25), False, "OBJ_MEMBRE_12", 80, False)
+        GESTION_COLONNES(dtgvListeChoix.Columns(26), False, "OBJ_NOTE", 80, False)
+
+        dtgvListeChoix.DefaultCellStyle.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        dtgvListeChoix.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+        dtgvListeChoix.AllowUserToResizeColumns = True
+        dtgvListeChoix.Columns(3).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+    End Sub
+
     Private Sub txtFiltre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFiltre.TextChanged
         Select Case FORMULAIRE_DEMANDEUR
             Case "LIASSE", "BALANCE", "EF"
@@ -189,6 +204,7 @@ Public Class frmListeChoix
                     .DataSource = DTS03
                     .DataMember = TABLE
                 End With
+                APPLIQUER_COLONNES_DECLARATIONS()
 
             Case "PARAMETRAGE"
                 Dim NUMDECL As String = txtFiltre.Text
@@ -236,6 +252,7 @@ Public Class frmListeChoix
                     .DataSource = DTS03
                     .DataMember = TABLE
                 End With
+                APPLIQUER_COLONNES_LIASSES()
         End Select
     End Sub
 
