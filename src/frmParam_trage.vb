@@ -256,6 +256,13 @@ Public Class frmParamétrage
                 Me.lblCommentairesRègles.Text = "- LE " & GRILLE_REGLES_ACTUELLES(3, 0).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 0).Value & "' EST AFFECTE DANS LE " & SENS_DEBIT_1 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 0).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 0).Value & " .\" & ControlChars.NewLine & ControlChars.NewLine & _
                     "- LE " & GRILLE_REGLES_ACTUELLES(3, 1).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 1).Value & "' EST AFFECTE DANS LE " & SENS_DEBIT_2 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 1).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 1).Value & " .\"
 
+            Case Else
+                '========== CE COMPTE EST GERE PAR PLUSIEURS REGLES ==========
+                Me.lblCommentairesRègles.Text = ""
+                For i = 0 To GRILLE_REGLES_ACTUELLES.RowCount - 1
+                    Me.lblCommentairesRègles.Text &= "- LE " & GRILLE_REGLES_ACTUELLES(3, i).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, i).Value & "' EST AFFECTE DANS LE " & IIf(GRILLE_REGLES_ACTUELLES(4, i).Value = "C-D", "SENS CREDITEUR", "SENS DEBITEUR") & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, i).Value & " - " & GRILLE_REGLES_ACTUELLES(7, i).Value & " .\" & ControlChars.NewLine & ControlChars.NewLine
+                Next
+
         End Select
 
         '=========== AJUSTER LA HAUTEUR DE LA GRILLE DES REGLES ACTUELLES REGISSANT CE COMPTE =============
@@ -783,7 +790,6 @@ Public Class frmParamétrage
     Private Sub cntxtGSupprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cntxtGSupprimer.Click
 
         Dim i As Integer
-        Dim LigneInitiales As String
         Dim LigneToDelete As Integer
 
         ' SelectedRows only lists rows selected whole, for example through the row header. A
@@ -791,16 +797,14 @@ Public Class frmParamétrage
         If dtgvActuellesRègles.SelectedRows.Count < 1 Then
 
         Else
-            ' Rules are deleted by PAR_ID and initiales, not by PAR_INDEX, so every rule of this
-            ' type sharing the selected initiales is removed together. The loop stops at the first
-            ' hidden selected row.
+            ' Rules are deleted by PAR_INDEX, so only the selected rule is removed. The loop stops
+            ' at the first hidden selected row.
             For i = dtgvActuellesRègles.SelectedRows.Count - 1 To 0 Step -1
 
                 '========= Si la ligne n'est pas invisible ========
                 If dtgvActuellesRègles.SelectedRows(i).Visible = True Then
                     LigneToDelete = dtgvActuellesRègles.SelectedRows(i).Index
-                    LigneInitiales = dtgvActuellesRègles(2, LigneToDelete).Value
-                    SUPPRIMER_ENREGISTREMENT_DE_DATASET(My.Settings.lblPathMDB, TABLE_PARAM_DETAILS, "PAR_ID", "=", TYPE_PARAMETRAGE_CODE, "PAR_DET_INITIALE", "=", LigneInitiales)
+                    SUPPRIMER_ENREGISTREMENT_DE_DATASET(My.Settings.lblPathMDB, TABLE_PARAM_DETAILS, "PAR_INDEX", "=", dtgvActuellesRègles(0, LigneToDelete).Value)
                 Else
                     Exit For
                 End If
@@ -1027,11 +1031,12 @@ Public Class frmParamétrage
         PARAM_COLONNE = DTR_PARAM_DETAILS("PAR_DET_LIASSE_COLONNE")
 
 
-        ' If reading the label fails, PARAM_LIASSE_LIBELLE keeps the value from the previously
-        ' read rule, and that value is written into the allocated row.
+        ' If reading the label fails, PARAM_LIASSE_LIBELLE is emptied, and that empty value is
+        ' written into the allocated row.
         Try
             PARAM_LIASSE_LIBELLE = DTR_PARAM_DETAILS("PAR_DET_LIASSE_LIBELLE")
         Catch
+            PARAM_LIASSE_LIBELLE = ""
 
         End Try
 
