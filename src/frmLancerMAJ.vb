@@ -17,7 +17,7 @@ Public Class frmLancerMAJ
             Return False
         End If
         Try
-            Shell(CHEMIN, AppWinStyle.NormalFocus)
+            Shell("""" & CHEMIN & """", AppWinStyle.NormalFocus)
             Return True
         Catch ex As Exception
             MsgBox(ex.Message)

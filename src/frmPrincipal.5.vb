@@ -87,13 +87,13 @@ Partial Public Class frmPrincipal
             ' Each updater is launched in its own Try. A missing first executable still lets the
             ' second one start.
             Dim chemin As String = Application.StartupPath & "\" & "Quanelor Update.exe"
-            Shell(chemin, AppWinStyle.NormalFocus)
+            Shell("""" & chemin & """", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
         Try
             Dim chemin As String = Application.StartupPath & "\" & "Quanelor Employeur Update.exe"
-            Shell(chemin, AppWinStyle.NormalFocus)
+            Shell("""" & chemin & """", AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
