@@ -174,10 +174,10 @@ Partial Public Class frmPrincipal
 
             Dim MONTEMPFILE As String = My.Settings.lblPathMDB
             MONTEMPFILE += "1"
+            If File.Exists(MONTEMPFILE) Then File.Delete(MONTEMPFILE)
             Dim jro As New JRO.JetEngine
             jro.CompactDatabase("Provider=Microsoft.Jet.OLEDB.4.0;Data source = " + My.Settings.lblPathMDB + ";Jet OLEDB:Database Password = DB_PASSWORD_PLACEHOLDER", "Provider=Microsoft.Jet.OLEDB.4.0;Data source = " + MONTEMPFILE + ";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Password = DB_PASSWORD_PLACEHOLDER")
-            File.Delete(My.Settings.lblPathMDB)
-            File.Move(MONTEMPFILE, My.Settings.lblPathMDB)
+            File.Replace(MONTEMPFILE, My.Settings.lblPathMDB, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
