@@ -102,6 +102,12 @@ Public Class TestsBalances
         Assert.Equal("Num. Compte", T.dtgvBalance.Columns(4).HeaderText)
         Assert.Equal(Color.Red, T.dtgvBalance.Rows(0).DefaultCellStyle.ForeColor)
         Assert.StartsWith("3 compte(s) non affecté(s)", T.lblComptesNonAffectés.Text)
+
+        ' Collée, auditée puis vidée, la grille n'a rien à importer : la balance enregistrée reste.
+        I = ECRAN_IMPORT(T, "411000|Clients|1200|0" & vbLf)
+        I.btnAnnuler.PerformClick()
+        REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
+        Assert.Equal(3L, COMPTER("SELECT COUNT(*) FROM _005_BALANCES WHERE BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N'"))
     End Sub
 
     <Fact>
@@ -163,6 +169,23 @@ Public Class TestsBalances
         ' L'écran des balances est rafraîchi.
         Assert.Equal(2, T.dtgvBalanceTraitée.Rows.Count)
         Assert.Equal("Tous les comptes de cette balance sont affectés.", T.lblComptesNonAffectés.Text)
+
+        ' Une seconde règle aux mêmes initiales, créditrice : supprimer la première laisse celle-ci.
+        T.btnParamétrer.PerformClick()
+        PATIENTER()
+        F = FORMULAIRES.frmParamétrage
+        F.cmbTypesParamétrage.SelectedIndex = 1
+        F.txtInitiales.Text = "601"
+        F.cmbTypeAffectation.SelectedIndex = 0
+        F.cmbSensCalcul.SelectedIndex = 1
+        F.cmbColonne.SelectedIndex = 2
+        F.txtLiasseDétails.Text = "F60030004"
+        Assert.Empty(REPONDRE_AUX_MESSAGES(Sub() F.btnValider.PerformClick()))
+        Assert.Equal(2, F.dtgvActuellesRègles.RowCount)
+        F.dtgvActuellesRègles.ClearSelection()
+        F.dtgvActuellesRègles.Rows(0).Selected = True
+        F.cntxtGSupprimer.PerformClick()
+        Assert.Equal("C-D", LIRE_BDD(CHEMIN, "SELECT GROUP_CONCAT(PAR_DET_SENS_CALCUL) FROM _000_PARAMETRAGES_DETAILS"))
     End Sub
 
     <Fact>

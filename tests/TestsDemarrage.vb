@@ -14,10 +14,14 @@ Public Class TestsDemarrage
         ' Des lignes écrites puis effacées laissent des pages libres que le compactage rend.
         LIRE_BDD(CHEMIN, "CREATE TABLE _ESSAI (X TEXT); WITH RECURSIVE N(I) AS (SELECT 1 UNION ALL SELECT I + 1 FROM N WHERE I < 5000) INSERT INTO _ESSAI SELECT hex(randomblob(100)) FROM N; DROP TABLE _ESSAI;")
         Dim TAILLE_AVANT As Long = New IO.FileInfo(CHEMIN).Length
+        ' La copie compactée qu'un démarrage interrompu a laissée n'empêche pas le compactage.
+        IO.File.WriteAllText(CHEMIN & "1", "")
 
         Dim P = FORMULAIRES.frmPrincipal
-        P.Show()
-        PATIENTER()
+        Assert.Empty(REPONDRE_AUX_MESSAGES(Sub()
+                                               P.Show()
+                                               PATIENTER()
+                                           End Sub))
 
         Assert.Equal("BrileVan", P.Text)
         Assert.Contains(P.mnuFichier, P.MenuStrip.Items.Cast(Of ToolStripItem))
@@ -30,6 +34,7 @@ Public Class TestsDemarrage
         Assert.True(P.tlstrpBtnConnecté.Visible)
         Assert.False(P.tlstrpBtnDéConnecté.Visible)
         Assert.True(New IO.FileInfo(CHEMIN).Length < TAILLE_AVANT)
+        Assert.False(IO.File.Exists(CHEMIN & "1"))
         Assert.Equal(461L, LIRE_BDD(CHEMIN, "SELECT COUNT(*) FROM _000_LIASSE_ENREGISTREMENTS"))
     End Sub
 

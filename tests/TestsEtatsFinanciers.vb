@@ -192,6 +192,15 @@ Public Class TestsEtatsFinanciers
         Assert.Equal(1L, COMPTER("_007_INFOS_COMPLEM WHERE IC_STE_ID = 'M01'"))
         Assert.Equal(1L, COMPTER("_007_NOTES_PRINCIP WHERE NOTE_PRIN_STE = 'M01' AND NOTE_PRIN_EXE = '2019' AND NOTE_PRIN_DEC = 'DECL-2019-01' AND NOTE_PRIN_TITRE = 'Principe maison'"))
         Assert.Equal(COMPTER("_007_DECLAR_NOTES WHERE DEC_NOTE_STE_ID = 'D000'"), COMPTER("_007_DECLAR_NOTES WHERE DEC_NOTE_STE_ID = 'M01' AND DEC_NOTE_DECL = 'DECL-2019-01'"))
+        ' "d000" désigne le modèle de l'éditeur, que la base lit sans casse : il est refusé.
+        F.btnEnregistrerCommeModèle.PerformClick()
+        PATIENTER()
+        M = FORMULAIRES.frmEnregistrerModèle
+        M.txtModèleId.Text = "d000"
+        M.txtModèleLibellé.Text = "Copie"
+        Assert.Contains(REPONDRE_AUX_MESSAGES(Sub() M.btnValider.PerformClick()), Function(T) T.Contains("réservée"))
+        Assert.Equal(1L, COMPTER("_007_MODELES WHERE MODELES_ID = 'D000' AND MODELES_NON_MODIFIABLE AND MODELES_LIBELLE <> 'Copie'"))
+        M.Close()
 
         ' Deux modèles : le choix passe par frmSourceProposition.
         CHOISIR_DECLARATION(F, "DECL-02")
