@@ -875,7 +875,7 @@ Public Class frmParamétrage
         '====================================================
 
         '-------- lancer un traitement si la grille contient au moins une règle -----------------
-        Dim MdiForm_Name As String
+        Dim INDEX_PARAM_ID As String
         Dim i As Integer
 
 
@@ -888,11 +888,11 @@ Public Class frmParamétrage
 
                 '=========== SUPPRIMER LES AFFECTATIONS EXISTANTES DES COMPTES GERES PAR LA REGLE =======
 
-                MdiForm_Name = dtgvActuellesRègles(0, i).Value
+                INDEX_PARAM_ID = dtgvActuellesRègles(0, i).Value
 
                 ' The delete filter has no BAL_N_OU_N_1 condition, so the N, N_1 and N_2 entries
                 ' for these initiales are all removed before the three inserts below.
-                SUPPRIMER_AFFECTATIONS_COMMENCANT_PAR_INITIAUX_REGELS_GRILLE(MdiForm_Name, My.Settings.lblCodeDossier, My.Settings.lblExercice_En_Cours, DECLARATION_ID)
+                SUPPRIMER_AFFECTATIONS_COMMENCANT_PAR_INITIAUX_REGELS_GRILLE(INDEX_PARAM_ID, My.Settings.lblCodeDossier, My.Settings.lblExercice_En_Cours, DECLARATION_ID)
 
             Next
 
@@ -903,24 +903,24 @@ Public Class frmParamétrage
 
             For i = 0 To dtgvActuellesRègles.RowCount - 1
 
-                MdiForm_Name = dtgvActuellesRègles(0, i).Value
+                INDEX_PARAM_ID = dtgvActuellesRègles(0, i).Value
 
                 '=========== PASSER EN REVUE TOUS LES COMPTES POUR LESQUELS ON VEUT CREER L'ENREGISTREMENT =======
-                APPLIQUER_REGLE_SELECTIONNEE(MdiForm_Name, _
+                APPLIQUER_REGLE_SELECTIONNEE(INDEX_PARAM_ID, _
                                              My.Settings.lblCodeDossier, _
                                              My.Settings.lblExercice_En_Cours, _
                                              DECLARATION_ID, _
                                              "N", _
                                              ReglePARAM)
 
-                APPLIQUER_REGLE_SELECTIONNEE(MdiForm_Name, _
+                APPLIQUER_REGLE_SELECTIONNEE(INDEX_PARAM_ID, _
                                              My.Settings.lblCodeDossier, _
                                              My.Settings.lblExercice_En_Cours, _
                                              DECLARATION_ID, _
                                              "N_1", _
                                              ReglePARAM)
 
-                APPLIQUER_REGLE_SELECTIONNEE(MdiForm_Name, _
+                APPLIQUER_REGLE_SELECTIONNEE(INDEX_PARAM_ID, _
                                              My.Settings.lblCodeDossier, _
                                              My.Settings.lblExercice_En_Cours, _
                                              DECLARATION_ID, _
