@@ -173,14 +173,14 @@ Public Class frmParamétrage
 
         Dim NbRegles As Integer
         Dim i As Integer
-        Dim SENS_DEBIT_1 As String
-        Dim SENS_DEBIT_2 As String
+        Dim SENS_REGLE_1 As String
+        Dim SENS_REGLE_2 As String
 
         NbRegles = 0
         ' Both senses default to debit. A rule whose sense is neither D-C nor C-D is therefore
         ' described as debit.
-        SENS_DEBIT_1 = "SENS DEBITEUR"
-        SENS_DEBIT_2 = "SENS DEBITEUR"
+        SENS_REGLE_1 = "SENS DEBITEUR"
+        SENS_REGLE_2 = "SENS DEBITEUR"
         ' Existing rows are cleared so each search rebuilds the grid from scratch.
         dtgvActuellesRègles.RowCount = 0
 
@@ -216,15 +216,15 @@ Public Class frmParamétrage
                 Select Case DTR_PARAM_DETAILS("PAR_DET_SENS_CALCUL")
                     Case "D-C"
                         If NbRegles = 1 Then
-                            SENS_DEBIT_1 = "SENS DEBITEUR"
+                            SENS_REGLE_1 = "SENS DEBITEUR"
                         ElseIf NbRegles = 2 Then
-                            SENS_DEBIT_2 = "SENS DEBITEUR"
+                            SENS_REGLE_2 = "SENS DEBITEUR"
                         End If
                     Case "C-D"
                         If NbRegles = 1 Then
-                            SENS_DEBIT_1 = "SENS CREDITEUR"
+                            SENS_REGLE_1 = "SENS CREDITEUR"
                         ElseIf NbRegles = 2 Then
-                            SENS_DEBIT_2 = "SENS CREDITEUR"
+                            SENS_REGLE_2 = "SENS CREDITEUR"
                         End If
                 End Select
 
@@ -249,12 +249,12 @@ Public Class frmParamétrage
 
             Case 1
                 '============== CE COMPTE EST AFFECTE DANS UN SEUL SENS ========
-                Me.lblCommentairesRègles.Text = "- LE " & GRILLE_REGLES_ACTUELLES(3, 0).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 0).Value & "' EST AFFECTE DANS LE " & SENS_DEBIT_1 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 0).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 0).Value & " .\"
+                Me.lblCommentairesRègles.Text = "- LE " & GRILLE_REGLES_ACTUELLES(3, 0).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 0).Value & "' EST AFFECTE DANS LE " & SENS_REGLE_1 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 0).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 0).Value & " .\"
 
             Case 2
                 '========== CE COMPTE EST AFFECTE DANS TOUS LES SENS ==========
-                Me.lblCommentairesRègles.Text = "- LE " & GRILLE_REGLES_ACTUELLES(3, 0).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 0).Value & "' EST AFFECTE DANS LE " & SENS_DEBIT_1 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 0).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 0).Value & " .\" & ControlChars.NewLine & ControlChars.NewLine & _
-                    "- LE " & GRILLE_REGLES_ACTUELLES(3, 1).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 1).Value & "' EST AFFECTE DANS LE " & SENS_DEBIT_2 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 1).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 1).Value & " .\"
+                Me.lblCommentairesRègles.Text = "- LE " & GRILLE_REGLES_ACTUELLES(3, 0).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 0).Value & "' EST AFFECTE DANS LE " & SENS_REGLE_1 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 0).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 0).Value & " .\" & ControlChars.NewLine & ControlChars.NewLine & _
+                    "- LE " & GRILLE_REGLES_ACTUELLES(3, 1).Value & " DES COMPTES DONT LE NUMERO COMMENCE PAR '" & GRILLE_REGLES_ACTUELLES(2, 1).Value & "' EST AFFECTE DANS LE " & SENS_REGLE_2 & " A LA LIASSE " & GRILLE_REGLES_ACTUELLES(5, 1).Value & " - " & GRILLE_REGLES_ACTUELLES(7, 1).Value & " .\"
 
             Case Else
                 '========== CE COMPTE EST GERE PAR PLUSIEURS REGLES ==========
@@ -700,7 +700,7 @@ Public Class frmParamétrage
 
     Private Sub txtLiasseDétails_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLiasseDétails.TextChanged
 
-        Dim txt, Cls As String
+        Dim Cls As String
 
 
         '- Si le compte n'est pas un compte 'Déductible'. On l'empêche d'être en colonne 'Haut' car ce sont des chiffres négatifs :
@@ -710,8 +710,6 @@ Public Class frmParamétrage
         Else
             cmbColonne.Enabled = True
         End If
-
-        txt = Me.txtLiasseDétails.Text
 
         '------ CALCUL DE L'OPERATEUR LOGIQUE POUR LA LIASSE ------
 
@@ -976,12 +974,12 @@ Public Class frmParamétrage
     ''' </summary>
     Private Sub SUPPRIMER_AFFECTATIONS_COMMENCANT_PAR_INITIAUX_REGELS_GRILLE(ByVal INDEX_PARAM_ID As String, ByVal _DOSSIER As String, ByVal _EXERCICE As String, ByVal _DECLARATION_ID As String)
 
-        Dim VoulezVousAppliquer, ImposerAffectation As Boolean
+        Dim DEBIT_AFFECTE, CREDIT_AFFECTE As Boolean
 
         DTS_PARAM_DETAILS = DTS(My.Settings.lblPathMDB, TABLE_PARAM_DETAILS, "PAR_INDEX", "=", INDEX_PARAM_ID)
         DTT_PARAM_DETAILS = DTS_PARAM_DETAILS.Tables(TABLE_PARAM_DETAILS)
 
-        VoulezVousAppliquer = False : ImposerAffectation = False
+        DEBIT_AFFECTE = False : CREDIT_AFFECTE = False
         DTR_PARAM_DETAILS = DTT_PARAM_DETAILS.Rows(0)
 
         '---------- RÉCUPÉRER TOUTES LES VARIABLES ----------------
@@ -1014,14 +1012,14 @@ Public Class frmParamétrage
     Private Sub APPLIQUER_REGLE_SELECTIONNEE(ByVal INDEX_PARAM_ID As String, ByVal _DOSSIER As String, ByVal _EXERCICE As String, ByVal _DECLARATION_ID As String, ByVal _ANNEE_N_N_1 As String, ByVal _PARAMETRAGE_TYPE As String)
 
         Dim i, LenWhile As Integer
-        Dim VoulezVousAppliquer, ImposerAffectation As Boolean
+        Dim DEBIT_AFFECTE, CREDIT_AFFECTE As Boolean
 
         DTS_PARAM_DETAILS = DTS(My.Settings.lblPathMDB, TABLE_PARAM_DETAILS, "PAR_INDEX", "=", INDEX_PARAM_ID)
         DTT_PARAM_DETAILS = DTS_PARAM_DETAILS.Tables(TABLE_PARAM_DETAILS)
 
         ' Both flags are reset once per call, not per account. An account whose type or sense
         ' matches no case keeps the amount and flags left by the previous account.
-        VoulezVousAppliquer = False : ImposerAffectation = False
+        DEBIT_AFFECTE = False : CREDIT_AFFECTE = False
         DTR_PARAM_DETAILS = DTT_PARAM_DETAILS.Rows(0)
         '-------- RÉCUPÉRER TOUTES LES VARIABLES ----------------
         PARAM_INITIAUX = DTR_PARAM_DETAILS("PAR_DET_INITIALE")
@@ -1076,8 +1074,8 @@ Public Class frmParamétrage
                     ' SOLDE COMPENSE marks both BAL_DEB_AFFECTE and BAL_CRD_AFFECTE. SOLDE
                     ' DEBITEUR marks only the debit flag and SOLDE CREDITEUR only the credit flag.
                     ' Flags are only ever set to True here, never cleared.
-                    VoulezVousAppliquer = True
-                    ImposerAffectation = True
+                    DEBIT_AFFECTE = True
+                    CREDIT_AFFECTE = True
 
                 Case "SOLDE DEBITEUR"
 
@@ -1089,8 +1087,8 @@ Public Class frmParamétrage
                             BALANCE_AFFECTEE_MONTANT = -BALANCE_MNT_DEBIT
                     End Select
 
-                    VoulezVousAppliquer = True
-                    ImposerAffectation = False
+                    DEBIT_AFFECTE = True
+                    CREDIT_AFFECTE = False
 
                 Case "SOLDE CREDITEUR"
 
@@ -1102,8 +1100,8 @@ Public Class frmParamétrage
                             BALANCE_AFFECTEE_MONTANT = BALANCE_MNT_CREDIT
                     End Select
 
-                    VoulezVousAppliquer = False
-                    ImposerAffectation = True
+                    DEBIT_AFFECTE = False
+                    CREDIT_AFFECTE = True
 
             End Select
 
@@ -1141,8 +1139,8 @@ Public Class frmParamétrage
             DTR_DETAILS_BALANCE_1 = DTT_DETAILS_BALANCE_1.Rows(0)
 
 
-            If VoulezVousAppliquer = True Then DTR_DETAILS_BALANCE_1("BAL_DEB_AFFECTE") = True
-            If ImposerAffectation = True Then DTR_DETAILS_BALANCE_1("BAL_CRD_AFFECTE") = True
+            If DEBIT_AFFECTE = True Then DTR_DETAILS_BALANCE_1("BAL_DEB_AFFECTE") = True
+            If CREDIT_AFFECTE = True Then DTR_DETAILS_BALANCE_1("BAL_CRD_AFFECTE") = True
 
             MODIFIER_ENREGISTREMENT_A_DATASET(DTR_DETAILS_BALANCE_1, DTS_DETAILS_BALANCE_1, DTT_DETAILS_BALANCE_1, My.Settings.lblPathMDB, TABLE_DETAILS_BALANCE)
 
