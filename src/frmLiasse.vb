@@ -46,7 +46,7 @@ Public Class frmLiasse
     ''' <summary>
     ''' Shared across rows during generation; these keep the last row's values afterwards.
     ''' </summary>
-    Dim MONTANT_VOULU As Double
+    Dim MONTANT_NET_N_1 As Double
     Dim RESULTAT As Double
     Dim SENS_RESULTAT As String
 
@@ -343,9 +343,9 @@ Public Class frmLiasse
 
                 Dim DTR_LIASSE_ENREGISTREMENTS As DataRow
 
-                Dim DTS_LIASSE_ENREGISTREMENTS_TEMPO As New DataTable
-                DTS_LIASSE_ENREGISTREMENTS_TEMPO.Dispose()
-                DTS_LIASSE_ENREGISTREMENTS_TEMPO.Clear()
+                Dim DTT_LIASSE_ENREGISTREMENTS_TEMPO As New DataTable
+                DTT_LIASSE_ENREGISTREMENTS_TEMPO.Dispose()
+                DTT_LIASSE_ENREGISTREMENTS_TEMPO.Clear()
 
 
                 Dim CLAUSE_WHERE As String
@@ -353,12 +353,12 @@ Public Class frmLiasse
                 ' the whole value.
                 CLAUSE_WHERE = "OBJ_CAHIER LIKE 'C2016' AND OBJ_LIASSE LIKE '" & Replace(LIASSE_EN_COURS, "'", "''") & "'"
 
-                ConnexionBDD.CréerTableIdentiqueAccessAvecDonnées(DTS_LIASSE_ENREGISTREMENTS_TEMPO, _
+                ConnexionBDD.CréerTableIdentiqueAccessAvecDonnées(DTT_LIASSE_ENREGISTREMENTS_TEMPO, _
                                                  My.Settings.lblPathMDB, "<MOT_DE_PASSE_BASE>", "_000_LIASSE_ENREGISTREMENTS", _
                                                  CLAUSE_WHERE)
 
-                For i As Integer = 0 To DTS_LIASSE_ENREGISTREMENTS_TEMPO.Rows.Count - 1
-                    DTR_LIASSE_ENREGISTREMENTS = DTS_LIASSE_ENREGISTREMENTS_TEMPO.Rows(i)
+                For i As Integer = 0 To DTT_LIASSE_ENREGISTREMENTS_TEMPO.Rows.Count - 1
+                    DTR_LIASSE_ENREGISTREMENTS = DTT_LIASSE_ENREGISTREMENTS_TEMPO.Rows(i)
 
                     DTR_DETAILS_LIASSE = DTT_DETAILS_LIASSE_TEMPO.NewRow
                     DTR_DETAILS_LIASSE("DET_DOSSIER") = My.Settings.lblCodeDossier
@@ -431,11 +431,11 @@ Public Class frmLiasse
 
             Dim I As Integer
 
-            Dim COULEUR_SELECTIONNEE As String
+            Dim NIVEAU_LIGNE As String
 
             For I = 0 To GRILLE_DETAILS_LIASSE.Rows.Count - 1
-                COULEUR_SELECTIONNEE = GRILLE_DETAILS_LIASSE.Rows(I).Cells(10).Value.ToString
-                MISE_EN_FORME_LIGNE_SELON_Niveau(GRILLE_DETAILS_LIASSE, I, COULEUR_SELECTIONNEE)
+                NIVEAU_LIGNE = GRILLE_DETAILS_LIASSE.Rows(I).Cells(10).Value.ToString
+                MISE_EN_FORME_LIGNE_SELON_Niveau(GRILLE_DETAILS_LIASSE, I, NIVEAU_LIGNE)
 
             Next
 
@@ -819,13 +819,13 @@ Public Class frmLiasse
                         DTR_TOUS_CHAMPS = DTT_TOUS_CHAMPS.Rows(I)
 
 
-                        ' Holds DET_NET_N scaled by 1000, whatever the name says. Case Else writes
+                        ' Holds DET_NET_N scaled by 1000. Case Else writes
                         ' it under the row's net N element name.
-                        Dim MONTANT_BRUT_N As Double
+                        Dim MONTANT_NET_N As Double
                         Try
-                            MONTANT_BRUT_N = Math.Round(DTR_TOUS_CHAMPS("DET_NET_N") * 1000)
+                            MONTANT_NET_N = Math.Round(DTR_TOUS_CHAMPS("DET_NET_N") * 1000)
                         Catch ex As Exception
-                            MONTANT_BRUT_N = 0
+                            MONTANT_NET_N = 0
                         End Try
 
                         Select Case DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT")
@@ -868,7 +868,7 @@ Public Class frmLiasse
                                 End Try
                                 F60050952 = RESULTAT
 
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_BRUT_N))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_NET_N))
 
                             Case "F60050054"
 
@@ -879,7 +879,7 @@ Public Class frmLiasse
                                 End Try
 
                                 F60050953 = RESULTAT
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_BRUT_N))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_NET_N))
 
                             ' Writes nothing here. The F60050055 element is written by the
                             ' F60050056 row, just before that row's own element.
@@ -905,10 +905,10 @@ Public Class frmLiasse
                                 End If
                                 OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & "<lf:F60050055 resultat=" & XML_GUILLEMETS & SENS_F60050955 & XML_GUILLEMETS & " F60050955=" & XML_GUILLEMETS & F60050954 & XML_GUILLEMETS & "/>")
 
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_BRUT_N))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_NET_N))
 
                             Case Else
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_BRUT_N))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N"), MONTANT_NET_N))
 
                         End Select
 
@@ -931,9 +931,9 @@ Public Class frmLiasse
                         Try
                             ' Scaled N-1 amount written under the row's net N-1 element name; a
                             ' field that can't be multiplied gives 0.
-                            MONTANT_VOULU = Math.Round(DTR_TOUS_CHAMPS("DET_NET_N_1") * 1000)
+                            MONTANT_NET_N_1 = Math.Round(DTR_TOUS_CHAMPS("DET_NET_N_1") * 1000)
                         Catch ex As Exception
-                            MONTANT_VOULU = 0
+                            MONTANT_NET_N_1 = 0
                         End Try
 
                         Select Case DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT")
@@ -969,7 +969,7 @@ Public Class frmLiasse
                                 End Try
                                 F60051952 = RESULTAT
 
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_VOULU))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_NET_N_1))
 
                             Case "F60050054"
 
@@ -980,7 +980,7 @@ Public Class frmLiasse
                                 End Try
 
                                 F60051953 = RESULTAT
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_VOULU))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_NET_N_1))
 
                             Case "F60050055"
 
@@ -1001,10 +1001,10 @@ Public Class frmLiasse
                                 End If
                                 OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & "<lf:F60051055 resultat=" & XML_GUILLEMETS & SENS_F60051955 & XML_GUILLEMETS & " F60051955=" & XML_GUILLEMETS & F60051954 & XML_GUILLEMETS & "/>")
 
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_VOULU))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_NET_N_1))
 
                             Case Else
-                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_VOULU))
+                                OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL(DTR_TOUS_CHAMPS("OBJ_CODE_ENREGISTREMENT_NET_N_1"), MONTANT_NET_N_1))
 
                         End Select
 
