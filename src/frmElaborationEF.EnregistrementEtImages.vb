@@ -422,19 +422,19 @@ Partial Public Class frmElaborationEF
     End Sub
 
     Private Sub btnModifier_Click(sender As Object, e As EventArgs) Handles btnModifier.Click
-        Dim _DEC_NOTE_IMG1_AFTER As Object
-        Dim _DEC_NOTE_IMG2_AFTER As Object
+        Dim _IC_STE_IMG1_IMG As Object
+        Dim _IC_STE_IMG2_IMG As Object
         Try
             ' An empty picture box makes ConvertImage throw, so that image is passed on as
             ' Nothing.
-            _DEC_NOTE_IMG1_AFTER = ConvertImage(picIMG1.Image)
+            _IC_STE_IMG1_IMG = ConvertImage(picIMG1.Image)
         Catch ex As Exception
-            _DEC_NOTE_IMG1_AFTER = Nothing
+            _IC_STE_IMG1_IMG = Nothing
         End Try
         Try
-            _DEC_NOTE_IMG2_AFTER = ConvertImage(picIMG2.Image)
+            _IC_STE_IMG2_IMG = ConvertImage(picIMG2.Image)
         Catch ex As Exception
-            _DEC_NOTE_IMG2_AFTER = Nothing
+            _IC_STE_IMG2_IMG = Nothing
         End Try
 
         Dim _CAPITAL As Double = 0
@@ -457,10 +457,10 @@ Partial Public Class frmElaborationEF
                        txtDescriptionMemo.Text, _
                         txtReferentielMemo.Text, _
                          txtBasesMemo.Text, _
-                          _DEC_NOTE_IMG1_AFTER, _
+                          _IC_STE_IMG1_IMG, _
                            txtIMG1légende.Text, _
                             chkIMG1Ignorer.Checked, _
-                             _DEC_NOTE_IMG2_AFTER, _
+                             _IC_STE_IMG2_IMG, _
                               txtIMG2légende.Text, _
                                chkIMG2Ignorer.Checked)
 
