@@ -221,8 +221,8 @@ Public Class frmImportExcel
                         ' comment from an earlier audit. Choose "Toutes" before auditing to check
                         ' every row.
                         If dtgvImportFromExcel.Rows(I).Visible = True Then
-                            Dim FOND_ROUGE As Boolean = False
-                            Dim FOND_VERT As Boolean = False
+                            Dim ERREUR_BLOQUANTE As Boolean = False
+                            Dim ERREUR_NON_BLOQUANTE As Boolean = False
                             ' Exit For stops at the first failing column, taken in grid order, so
                             ' each row gets a single message. With the template layout the code
                             ' column comes first. After manual assignment, an amount column placed
@@ -234,7 +234,7 @@ Public Class frmImportExcel
                                         ' CStr of an empty cell gives "", which fails the prefix
                                         ' test, so an empty code is blocking.
                                         If Not Strings.Left(CStr(dtgvImportFromExcel.Item(J, I).Value), 5) = "F6001" Then
-                                            FOND_ROUGE = True
+                                            ERREUR_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Code Enregistrement' doit commencer par F6001"
                                             Exit For
                                         End If
@@ -243,7 +243,7 @@ Public Class frmImportExcel
                                         ' as empty. For F6001 an empty label is blocking. For the
                                         ' other liasses it is only a warning.
                                         If dtgvImportFromExcel.Item(J, I).Value = "" Then
-                                            FOND_ROUGE = True
+                                            ERREUR_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Libellé ENregistrement' ne doit pas être vide."
                                             Exit For
                                         End If
@@ -254,7 +254,7 @@ Public Class frmImportExcel
                                         Dim s As String = CType(dtgvImportFromExcel.Item(J, I).Value, String)
                                         Dim dou As Double = 0
                                         If Not Double.TryParse(s, dou) Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Brut (N)' doit être de type double. Sera remplacé par '0.000'"
                                             Exit For
                                         End If
@@ -262,7 +262,7 @@ Public Class frmImportExcel
                                         Dim s As String = CType(dtgvImportFromExcel.Item(J, I).Value, String)
                                         Dim dou As Double = 0
                                         If Not Double.TryParse(s, dou) Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Amort./Prov (N)' doit être de type double. Sera remplacé par '0.000'"
                                             Exit For
                                         End If
@@ -270,7 +270,7 @@ Public Class frmImportExcel
                                         Dim s As String = CType(dtgvImportFromExcel.Item(J, I).Value, String)
                                         Dim dou As Double = 0
                                         If Not Double.TryParse(s, dou) Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Net (N)' doit être de type double. Sera remplacé par '0.000'"
                                             Exit For
                                         End If
@@ -278,7 +278,7 @@ Public Class frmImportExcel
                                         Dim s As String = CType(dtgvImportFromExcel.Item(J, I).Value, String)
                                         Dim dou As Double = 0
                                         If Not Double.TryParse(s, dou) Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Net (N-1)' doit être de type double. Sera remplacé par '0.000'"
                                             Exit For
                                         End If
@@ -288,9 +288,9 @@ Public Class frmImportExcel
                             ' filter options read it back. Red means blocking, green means
                             ' non-blocking, blue means clean. Red wins when both flags are set.
                             ' Only a clean row has its comment cleared.
-                            If FOND_ROUGE Then
+                            If ERREUR_BLOQUANTE Then
                                 dtgvImportFromExcel.Rows(I).DefaultCellStyle.ForeColor = Color.Red
-                            ElseIf FOND_VERT Then
+                            ElseIf ERREUR_NON_BLOQUANTE Then
                                 dtgvImportFromExcel.Rows(I).DefaultCellStyle.ForeColor = Color.Green
                             Else
                                 dtgvImportFromExcel.Rows(I).DefaultCellStyle.ForeColor = Color.Blue
@@ -338,21 +338,21 @@ Public Class frmImportExcel
                         Catch
                         End Try
                         If dtgvImportFromExcel.Rows(I).Visible = True Then
-                            Dim FOND_ROUGE As Boolean = False
-                            Dim FOND_VERT As Boolean = False
+                            Dim ERREUR_BLOQUANTE As Boolean = False
+                            Dim ERREUR_NON_BLOQUANTE As Boolean = False
                             For J = 0 To dtgvImportFromExcel.Columns.Count - 1
                                 Select Case dtgvImportFromExcel.Columns(J).Name
                                     Case "DET_CODE_ENREGISTREMENT"
                                         Select Case LIASSE
                                             Case "F6002"
                                                 If Not Strings.Left(CStr(dtgvImportFromExcel.Item(J, I).Value), 5) = "F6002" Then
-                                                    FOND_ROUGE = True
+                                                    ERREUR_BLOQUANTE = True
                                                     dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Code Enregistrement' doit commencer par F6002"
                                                     Exit For
                                                 End If
                                             Case "F6003"
                                                 If Not Strings.Left(CStr(dtgvImportFromExcel.Item(J, I).Value), 5) = "F6003" Then
-                                                    FOND_ROUGE = True
+                                                    ERREUR_BLOQUANTE = True
                                                     dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Code Enregistrement' doit commencer par F6003"
                                                     Exit For
                                                 End If
@@ -361,26 +361,26 @@ Public Class frmImportExcel
                                             ' is not checked at all.
                                             Case "F6004-AUT"
                                                 If Not Strings.Left(CStr(dtgvImportFromExcel.Item(J, I).Value), 5) = "F6004" Then
-                                                    FOND_ROUGE = True
+                                                    ERREUR_BLOQUANTE = True
                                                     dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Code Enregistrement' doit commencer par F6004"
                                                     Exit For
                                                 End If
                                             Case "F6004-REF"
                                                 If Not Strings.Left(CStr(dtgvImportFromExcel.Item(J, I).Value), 5) = "F6004" Then
-                                                    FOND_ROUGE = True
+                                                    ERREUR_BLOQUANTE = True
                                                     dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Code Enregistrement' doit commencer par F6004"
                                                     Exit For
                                                 End If
                                             Case "F6005"
                                                 If Not Strings.Left(CStr(dtgvImportFromExcel.Item(J, I).Value), 5) = "F6005" Then
-                                                    FOND_ROUGE = True
+                                                    ERREUR_BLOQUANTE = True
                                                     dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Code Enregistrement' doit commencer par F6005"
                                                     Exit For
                                                 End If
                                         End Select
                                     Case "DET_LIBELLE_ENREGISTREMENT"
                                         If dtgvImportFromExcel.Item(J, I).Value = "" Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Libellé Enregistrement' ne doit pas être vide."
                                             Exit For
                                         End If
@@ -394,7 +394,7 @@ Public Class frmImportExcel
                                         ' only because the mandatory-column check above passed.
                                         ' And evaluates every operand.
                                         If Not Double.TryParse(s, dou) And dtgvImportFromExcel.Rows(I).Cells("DET_CODE_ENREGISTREMENT").Value <> "F60050000" And dtgvImportFromExcel.Rows(I).Cells("DET_CODE_ENREGISTREMENT").Value <> "F60050001" And dtgvImportFromExcel.Rows(I).Cells("DET_CODE_ENREGISTREMENT").Value <> "F60050055" Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Net (N)' doit être de type double. Sera remplacé par '0.000'"
                                             Exit For
                                         End If
@@ -402,15 +402,15 @@ Public Class frmImportExcel
                                         Dim s As String = CType(dtgvImportFromExcel.Item(J, I).Value, String)
                                         Dim dou As Double = 0
                                         If Not Double.TryParse(s, dou) And dtgvImportFromExcel.Rows(I).Cells("DET_CODE_ENREGISTREMENT").Value <> "F60050000" And dtgvImportFromExcel.Rows(I).Cells("DET_CODE_ENREGISTREMENT").Value <> "F60050001" And dtgvImportFromExcel.Rows(I).Cells("DET_CODE_ENREGISTREMENT").Value <> "F60050055" Then
-                                            FOND_VERT = True
+                                            ERREUR_NON_BLOQUANTE = True
                                             dtgvImportFromExcel.Item(dtgvImportFromExcel.ColumnCount - 1, I).Value = "Le champs 'Net (N-1)' doit être de type double. Sera remplacé par '0.000'"
                                             Exit For
                                         End If
                                 End Select
                             Next
-                            If FOND_ROUGE Then
+                            If ERREUR_BLOQUANTE Then
                                 dtgvImportFromExcel.Rows(I).DefaultCellStyle.ForeColor = Color.Red
-                            ElseIf FOND_VERT Then
+                            ElseIf ERREUR_NON_BLOQUANTE Then
                                 dtgvImportFromExcel.Rows(I).DefaultCellStyle.ForeColor = Color.Green
                             Else
                                 dtgvImportFromExcel.Rows(I).DefaultCellStyle.ForeColor = Color.Blue
@@ -1361,17 +1361,17 @@ Public Class frmImportExcel
         table_Data.Dispose()
         table_Data.Clear()
         CréerTableIdentiqueAccess(table_Data, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
-        Dim table_Data_Declaration As New DataTable
-        table_Data_Declaration.Dispose()
-        table_Data_Declaration.Clear()
+        Dim table_Data_Enregistrements As New DataTable
+        table_Data_Enregistrements.Dispose()
+        table_Data_Enregistrements.Clear()
         Dim _filtre As String
         ' The cahier here must match the "C2016" written to DET_CAHIER everywhere else, or the
         ' seeded rows would come from another catalogue.
         _filtre = "OBJ_CAHIER LIKE 'C2016' AND OBJ_LIASSE LIKE '" & Replace(_LIASSE, "'", "''") & "'"
-        CréerTableIdentiqueAccessAvecDonnées(table_Data_Declaration, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", "_000_LIASSE_ENREGISTREMENTS", _filtre)
+        CréerTableIdentiqueAccessAvecDonnées(table_Data_Enregistrements, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", "_000_LIASSE_ENREGISTREMENTS", _filtre)
         Dim DTRX As DataRow
-        For i As Integer = 0 To table_Data_Declaration.Rows.Count - 1
-            DTRX = table_Data_Declaration.Rows(i)
+        For i As Integer = 0 To table_Data_Enregistrements.Rows.Count - 1
+            DTRX = table_Data_Enregistrements.Rows(i)
             DTR_DETAILS = table_Data.NewRow()
             DTR_DETAILS("DET_DOSSIER") = _DOSSIER
             DTR_DETAILS("DET_EXERCICE") = _EXERCICE
