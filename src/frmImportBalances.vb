@@ -143,8 +143,8 @@ Public Class frmImportBalances
         Try
             If dtgvImportFromExcel.SelectedRows.Count > 0 Then
 
-                Dim ligne As Integer = MsgBox("Vous êtes sur le point de supprimer toute la sélection. Vouolez-vous continuer?", MsgBoxStyle.YesNo)
-                If ligne = MsgBoxResult.Yes Then
+                Dim REPONSE As Integer = MsgBox("Vous êtes sur le point de supprimer toute la sélection. Vouolez-vous continuer?", MsgBoxStyle.YesNo)
+                If REPONSE = MsgBoxResult.Yes Then
 
                     ' Counts down because each removal shrinks SelectedRows. Counting up would
                     ' skip rows or run past the end. Hidden rows are left alone, so Select All
