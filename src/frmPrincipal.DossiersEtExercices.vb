@@ -36,7 +36,7 @@ Partial Public Class frmPrincipal
         ' Déclarations
         Dim intLigneCourante As Integer
         Dim dtsResultat As DataSet
-        Dim dtpResultat As DataTable
+        Dim DTT_EXERCICES As DataTable
         Dim intLigne As Integer
 
         ' Récuperation n° de la ligne sélectionnée
@@ -63,13 +63,13 @@ Partial Public Class frmPrincipal
         ' The result is read back under the name _002_EXERCICES, so the table name passed here
         ' must match the one used on the next line.
         dtsResultat = DTS(My.Settings.lblPathMDB, "_002_EXERCICES", "EXE_DOSSIER", "=", My.Settings.lblCodeDossier, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing, Nothing, False)
-        dtpResultat = dtsResultat.Tables("_002_EXERCICES")
+        DTT_EXERCICES = dtsResultat.Tables("_002_EXERCICES")
 
 
         ' Rows.Count cannot be negative, so the ElseIf below catches every other case.
-        If dtpResultat.Rows.Count > 0 Then
+        If DTT_EXERCICES.Rows.Count > 0 Then
             'Chargement des exercices dans le menu contextuel si le DataSet contient un exercice au moins
-            For intLigne = 0 To dtpResultat.Rows.Count - 1 ' Selon le dossier sélectionné
+            For intLigne = 0 To DTT_EXERCICES.Rows.Count - 1 ' Selon le dossier sélectionné
                 mnuFeSéparator.Visible = True
                 ' Each Case checks its own slot and unchecks the one before it. After the loop
                 ' only the slot of the last row returned is checked, and that row's year is the
@@ -77,117 +77,117 @@ Partial Public Class frmPrincipal
                 ' with row 2's year.
                 Select Case intLigne
                     Case 0
-                        menuFeExercice01.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice01.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice01.Visible = True
                         ' Changing Checked raises the item's CheckedChanged, which closes every
                         ' MDI child. Loading a file's years therefore closes any open child
                         ' windows.
                         menuFeExercice01.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         ' The title is rebuilt on every pass, and only the last pass's value
                         ' remains.
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 1
-                        menuFeExercice02.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice02.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice02.Visible = True
                         menuFeExercice01.Checked = False
                         menuFeExercice02.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 2
-                        menuFeExercice03.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice03.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice03.Visible = True
                         menuFeExercice02.Checked = False
                         menuFeExercice03.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 3
-                        menuFeExercice04.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice04.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice04.Visible = True
                         menuFeExercice03.Checked = False
                         menuFeExercice04.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 4
-                        menuFeExercice05.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice05.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice05.Visible = True
                         menuFeExercice04.Checked = False
                         menuFeExercice05.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 5
-                        menuFeExercice06.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice06.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice06.Visible = True
                         menuFeExercice05.Checked = False
                         menuFeExercice06.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 6
-                        menuFeExercice07.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice07.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice07.Visible = True
                         menuFeExercice06.Checked = False
                         menuFeExercice07.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 7
-                        menuFeExercice08.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice08.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice08.Visible = True
                         menuFeExercice07.Checked = False
                         menuFeExercice08.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 8
-                        menuFeExercice09.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice09.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice09.Visible = True
                         menuFeExercice08.Checked = False
                         menuFeExercice09.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 9
-                        menuFeExercice10.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice10.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice10.Visible = True
                         menuFeExercice09.Checked = False
                         menuFeExercice10.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 10
-                        menuFeExercice11.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice11.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice11.Visible = True
                         menuFeExercice10.Checked = False
                         menuFeExercice11.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 11
-                        menuFeExercice12.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice12.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice12.Visible = True
                         menuFeExercice11.Checked = False
                         menuFeExercice12.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 12
-                        menuFeExercice13.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice13.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice13.Visible = True
                         menuFeExercice12.Checked = False
                         menuFeExercice13.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 13
-                        menuFeExercice14.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice14.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice14.Visible = True
                         menuFeExercice13.Checked = False
                         menuFeExercice14.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                     Case 14
-                        menuFeExercice15.Text = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        menuFeExercice15.Text = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         menuFeExercice15.Visible = True
                         menuFeExercice14.Checked = False
                         menuFeExercice15.Checked = True
-                        My.Settings.lblExercice_En_Cours = dtpResultat.Rows(intLigne)("EXE_EXERCICE")
+                        My.Settings.lblExercice_En_Cours = DTT_EXERCICES.Rows(intLigne)("EXE_EXERCICE")
                         Me.Text = My.Application.Info.Title.Trim & " - " & My.Settings.lblCodeDossier & " - " & My.Settings.lblRaisonDossier & " - " & My.Settings.lblExercice_En_Cours
                 End Select
             Next
-        ElseIf dtpResultat.Rows.Count = 0 Then ' Sinon, afficher la fiche de création d'exercices
+        ElseIf DTT_EXERCICES.Rows.Count = 0 Then ' Sinon, afficher la fiche de création d'exercices
             ' With no year, Initialisations stays enabled while the other three menus are
             ' disabled.
             mnuTraitements.Enabled = False
