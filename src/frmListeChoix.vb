@@ -56,7 +56,7 @@ Public Class frmListeChoix
                 APPLIQUER_COLONNES_DECLARATIONS()
             Case "PARAMETRAGE"
                 Me.Width = 500
-                Dim NUMDECL As String = txtFiltre.Text
+                Dim TEXTE_FILTRE As String = txtFiltre.Text
                 ' Only the first character of INITIALES chooses the liasse filter. "4" and "5"
                 ' exclude F6003 with "<>", while "6" and "7" keep only F6003. Any other first
                 ' character, including an empty INITIALES, leaves both filter values Nothing.
@@ -81,15 +81,15 @@ Public Class frmListeChoix
                         OPERATEUR_LIASSE = Nothing
                         LIASSE = Nothing
                 End Select
-                If Double.TryParse(NUMDECL, Nothing) Then
+                If Double.TryParse(TEXTE_FILTRE, Nothing) Then
                     ' Whatever the filter, only rows of cahier C2016 with OBJ_AFFECTABLE set to
                     ' True are queried.
                     DTS03 = DTS(My.Settings.lblPathMDB, TABLE, "OBJ_CAHIER", "=", "C2016", "OBJ_CODE_ENREGISTREMENT", "+=+", txtFiltre.Text, "OBJ_LIASSE", OPERATEUR_LIASSE, LIASSE, , , , , , , "OBJ_AFFECTABLE", "=", True)
                 Else
-                    If Microsoft.VisualBasic.Len(NUMDECL) > 1 Then
-                        Dim REST_CAR As String = Microsoft.VisualBasic.Right$(NUMDECL, Microsoft.VisualBasic.Len(NUMDECL) - 1)
-                        Dim FIRST_CAR As String = Microsoft.VisualBasic.Left$(NUMDECL, 1)
-                        If FIRST_CAR = "F" And Microsoft.VisualBasic.Len(NUMDECL) > 1 And Double.TryParse(REST_CAR, Nothing) = True Then
+                    If Microsoft.VisualBasic.Len(TEXTE_FILTRE) > 1 Then
+                        Dim REST_CAR As String = Microsoft.VisualBasic.Right$(TEXTE_FILTRE, Microsoft.VisualBasic.Len(TEXTE_FILTRE) - 1)
+                        Dim FIRST_CAR As String = Microsoft.VisualBasic.Left$(TEXTE_FILTRE, 1)
+                        If FIRST_CAR = "F" And Microsoft.VisualBasic.Len(TEXTE_FILTRE) > 1 And Double.TryParse(REST_CAR, Nothing) = True Then
                             DTS03 = DTS(My.Settings.lblPathMDB, TABLE, "OBJ_CAHIER", "=", "C2016", "OBJ_CODE_ENREGISTREMENT", "+=+", txtFiltre.Text, "OBJ_LIASSE", OPERATEUR_LIASSE, LIASSE, , , , , , , "OBJ_AFFECTABLE", "=", True)
                         Else
                             DTS03 = DTS(My.Settings.lblPathMDB, TABLE, "OBJ_CAHIER", "=", "C2016", "OBJ_DESCRIPTION", "+=+", txtFiltre.Text, "OBJ_LIASSE", OPERATEUR_LIASSE, LIASSE, , , , , , , "OBJ_AFFECTABLE", "=", True)
@@ -207,7 +207,7 @@ Public Class frmListeChoix
                 APPLIQUER_COLONNES_DECLARATIONS()
 
             Case "PARAMETRAGE"
-                Dim NUMDECL As String = txtFiltre.Text
+                Dim TEXTE_FILTRE As String = txtFiltre.Text
                 Dim FIRST_CHARACTER As String = Microsoft.VisualBasic.Left$(INITIALES, 1)
                 Select Case FIRST_CHARACTER
                     Case "1"
@@ -231,13 +231,13 @@ Public Class frmListeChoix
                 End Select
                 ' This branching must stay identical to the one in frmListeChoix_Load, or the list
                 ' changes meaning at the first keystroke.
-                If Double.TryParse(NUMDECL, Nothing) Then
+                If Double.TryParse(TEXTE_FILTRE, Nothing) Then
                     DTS03 = DTS(My.Settings.lblPathMDB, TABLE, "OBJ_CAHIER", "=", "C2016", "OBJ_CODE_ENREGISTREMENT", "+=+", txtFiltre.Text, "OBJ_LIASSE", OPERATEUR_LIASSE, LIASSE, , , , , , , "OBJ_AFFECTABLE", "=", True)
                 Else
-                    If Microsoft.VisualBasic.Len(NUMDECL) > 1 Then
-                        Dim REST_CAR As String = Microsoft.VisualBasic.Right$(NUMDECL, Microsoft.VisualBasic.Len(NUMDECL) - 1)
-                        Dim FIRST_CAR As String = Microsoft.VisualBasic.Left$(NUMDECL, 1)
-                        If FIRST_CAR = "F" And Microsoft.VisualBasic.Len(NUMDECL) > 1 And Double.TryParse(REST_CAR, Nothing) = True Then
+                    If Microsoft.VisualBasic.Len(TEXTE_FILTRE) > 1 Then
+                        Dim REST_CAR As String = Microsoft.VisualBasic.Right$(TEXTE_FILTRE, Microsoft.VisualBasic.Len(TEXTE_FILTRE) - 1)
+                        Dim FIRST_CAR As String = Microsoft.VisualBasic.Left$(TEXTE_FILTRE, 1)
+                        If FIRST_CAR = "F" And Microsoft.VisualBasic.Len(TEXTE_FILTRE) > 1 And Double.TryParse(REST_CAR, Nothing) = True Then
                             DTS03 = DTS(My.Settings.lblPathMDB, TABLE, "OBJ_CAHIER", "=", "C2016", "OBJ_CODE_ENREGISTREMENT", "+=+", txtFiltre.Text, "OBJ_LIASSE", OPERATEUR_LIASSE, LIASSE, , , , , , , "OBJ_AFFECTABLE", "=", True)
                         Else
                             DTS03 = DTS(My.Settings.lblPathMDB, TABLE, "OBJ_CAHIER", "=", "C2016", "OBJ_DESCRIPTION", "+=+", txtFiltre.Text, "OBJ_LIASSE", OPERATEUR_LIASSE, LIASSE, , , , , , , "OBJ_AFFECTABLE", "=", True)
