@@ -11,7 +11,6 @@ Public Class frmEnregistrerModèle
     ''' previous one loaded.
     ''' </summary>
     Private SQL_MODELES As String
-    Private ENREGISTREMENT_REFUSE As Boolean
     '###-VARIABLES-PUBLIQUES-### :   DÉCLARATION DES VARIABLES PUBLIQUES
     Public DECLARATION_ID As String ' => Identifiant de la déclaration créée par défaut par le programme lors de l'enregistrement d'un dossier.
 
@@ -141,8 +140,7 @@ Public Class frmEnregistrerModèle
         End If
         ' The template row is written first. The notes and bases copied next are filed under the
         ' same ID.
-        AJOUTER_MODIFIER_LIGNE_MODELE(My.Settings.lblPathMDB, TABLE_MODELES, txtModèleId.Text, txtModèleLibellé.Text, False, False)
-        If ENREGISTREMENT_REFUSE Then Exit Sub
+        If Not AJOUTER_MODIFIER_LIGNE_MODELE(My.Settings.lblPathMDB, TABLE_MODELES, txtModèleId.Text, txtModèleLibellé.Text, False, False) Then Exit Sub
 
         ' Clearing the template's notes before the copy means saving an existing template again
         ' replaces its notes instead of adding to them.
@@ -160,11 +158,11 @@ Public Class frmEnregistrerModèle
     End Sub
 
 #End Region
-    Private Sub AJOUTER_MODIFIER_LIGNE_MODELE(_PATH As String, _TABLE As String, _MODELE_ID As String, _MODELE_LIBELLE As String, _MODELE_NON_SUPPRIMABLE As Boolean, _MODELE_NON_MODIFIABLE As Boolean)
+    Private Function AJOUTER_MODIFIER_LIGNE_MODELE(_PATH As String, _TABLE As String, _MODELE_ID As String, _MODELE_LIBELLE As String, _MODELE_NON_SUPPRIMABLE As Boolean, _MODELE_NON_MODIFIABLE As Boolean) As Boolean
 
         ' This lookup matches the ID whatever its flags. A single editable match is updated, and both
-        ' flags are set to the values passed in; a locked match is refused.
-        ENREGISTREMENT_REFUSE = False
+        ' flags are set to the values passed in; a locked match is refused. Returns True when the row
+        ' is written.
         SQL_MODELES = " SELECT " & _TABLE & ".* FROM " & _TABLE & " WHERE MODELES_ID LIKE '" & Replace(_MODELE_ID, "'", "''") & "'"
 
         DTS_MODELES = ConnexionBDD.DTS_SQL_PERSONNALISE(_PATH, SQL_MODELES, _TABLE)
@@ -176,8 +174,7 @@ Public Class frmEnregistrerModèle
                 DTR_MODELES = DTT_MODELES.Rows(0)
                 If CBool(DTR_MODELES("MODELES_NON_SUPPRIMABLE")) Or CBool(DTR_MODELES("MODELES_NON_MODIFIABLE")) Then
                     MsgBox("Ce modèle est verrouillé. Non enregistré.")
-                    ENREGISTREMENT_REFUSE = True
-                    Exit Sub
+                    Return False
                 End If
                 DTR_MODELES("MODELES_ID") = _MODELE_ID
                 DTR_MODELES("MODELES_LIBELLE") = _MODELE_LIBELLE
@@ -196,11 +193,11 @@ Public Class frmEnregistrerModèle
             Case Else '  PLUS DE UNE FOIS (DOUBLON) => ERREUR
                 ' Nothing is written when the ID matches several rows.
                 MsgBox("Risque de doublons. Non enregistré.")
-                ENREGISTREMENT_REFUSE = True
+                Return False
 
         End Select
+        Return True
 
-
-    End Sub
+    End Function
 
 End Class
