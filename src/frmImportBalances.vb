@@ -514,6 +514,14 @@ suivant:
 
             Next I
 
+            ' The stored rows are read before they are deleted, so that a failed insert can put
+            ' them back.
+            Dim dtt_balances_enregistrees As DataTable = ConnexionBDD.DTS(My.Settings.lblPathMDB, Me.TABLE_DETAILS_BALANCE, _
+                                                            "BAL_DOSSIER", "=", My.Settings.lblCodeDossier, _
+                                                            "BAL_EXERCICE", "=", My.Settings.lblExercice_En_Cours, _
+                                                            "BAL_DECLAR_ID", "=", Me.DECLARATION_ID, _
+                                                            "BAL_N_OU_N_1", "=", BAL_N_OU_N_1, _
+                                                            Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing, Nothing, False).Tables(Me.TABLE_DETAILS_BALANCE)
             'Vider l'existant afin de ré-insérer à partir du datatable dtt_balances_importees :
             ConnexionBDD.SUPPRIMER_ENREGISTREMENT_DE_DATASET(My.Settings.lblPathMDB, Me.TABLE_DETAILS_BALANCE, _
                                                             "BAL_DOSSIER", "=", My.Settings.lblCodeDossier, _
@@ -522,8 +530,17 @@ suivant:
                                                             "BAL_N_OU_N_1", "=", BAL_N_OU_N_1, _
                                                             Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing, Nothing, False)
             'Insertion des balances dans la table
-            ConnexionBDD.InsertDataFromDataTable_Exclure_Colonne_AutoIncrementee(dtt_balances_importees, My.Settings.lblPathMDB, _
-                                                          "<mot_de_passe_bdd>", Me.TABLE_DETAILS_BALANCE, "BAL_ID")
+            Try
+                ConnexionBDD.InsertDataFromDataTable_Exclure_Colonne_AutoIncrementee(dtt_balances_importees, My.Settings.lblPathMDB, _
+                                                              "<mot_de_passe_bdd>", Me.TABLE_DETAILS_BALANCE, "BAL_ID")
+            Catch
+                ' The insert rolled back its rows: the stored balance is written again, and every
+                ' row counts as failed.
+                ConnexionBDD.InsertDataFromDataTable_Exclure_Colonne_AutoIncrementee(dtt_balances_enregistrees, My.Settings.lblPathMDB, _
+                                                              "<mot_de_passe_bdd>", Me.TABLE_DETAILS_BALANCE, "BAL_ID")
+                NOMBRE_ENREGISTREMENTS_ECHOUES = NOMBRE_ENREGISTREMENTS_ECHOUES + NOMBRE_ENREGISTREMENTS_IMPORTES
+                NOMBRE_ENREGISTREMENTS_IMPORTES = 0
+            End Try
 
             If NOMBRE_ENREGISTREMENTS_ECHOUES = 0 Then
                 'Traitement de fin d'importation dans JI.txt

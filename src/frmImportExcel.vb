@@ -526,13 +526,21 @@ Public Class frmImportExcel
                 ' From here the stored liasse is changed: the reset call below deletes every
                 ' stored detail row for this dossier, exercice, declaration and liasse, then
                 ' reseeds zeroed rows from the catalogue. This happens before any grid row is
-                ' read. A later per-row failure does not bring back the previous amounts.
+                ' read. A later per-row failure does not bring back the previous amounts; a
+                ' failed reseed does, and ends the import with every line failed.
                 LOC_TOTAL_lignes_importées = 0
                 LOC_TOTAL_lignes_modifiées = 0
                 ' *** COMPTEUR D'ERREURS ***
                 ERL_SQRUTY = 0
                 ' *** ON REINITIALISE LA LIASSE DES DETAILS ***
-                REINITIALISER_LIASSE_NOUVELLE_METHODE(My.Settings.lblCodeDossier, My.Settings.lblExercice_En_Cours, DECLARATION_ID, LIASSE)
+                Try
+                    REINITIALISER_LIASSE_NOUVELLE_METHODE(My.Settings.lblCodeDossier, My.Settings.lblExercice_En_Cours, DECLARATION_ID, LIASSE)
+                Catch
+                    SW_ECRIRE_FIN_OPERATION_VIREMENT(LOC_STRING_Path_Fichier_Log_Import, NB_LIGNES, 0, NB_LIGNES, False)
+                    Me.Close()
+                    MsgBox("Opération terminée. Des erreurs existent." + vbCrLf + "Veuillez consulter le journal d'import.")
+                    Exit Sub
+                End Try
                 table_Data = New DataTable
                 table_Data.Dispose()
                 table_Data.Clear()
@@ -795,7 +803,15 @@ Public Class frmImportExcel
                 SUPPRIMER_ENREGISTREMENT_DE_DATASET(My.Settings.lblPathMDB, TABLE_DETAILS, "DET_DOSSIER", "=", My.Settings.lblCodeDossier, "DET_EXERCICE", "=", My.Settings.lblExercice_En_Cours, "DET_DECLAR_ID", "=", DECLARATION_ID, "DET_LIASSE", "=", LIASSE, Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing, Nothing, False)
                 ' This must run before IMPORTER_SI_F6005 so that its three codes find the freshly
                 ' inserted rows.
-                InsertDataFromDataTable(table_Data, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
+                Try
+                    InsertDataFromDataTable(table_Data, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
+                Catch
+                    ' The insert rolled back its rows: the stored rows, read into
+                    ' table_Data_Formulaire above, are written again, and every line counts as failed.
+                    InsertDataFromDataTable(table_Data_Formulaire, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
+                    ERL_SQRUTY = ERL_SQRUTY + LOC_TOTAL_lignes_modifiées
+                    LOC_TOTAL_lignes_modifiées = 0
+                End Try
                 ' *** ICI ON TEST L'EXISTENCE OU PAS D'UNE LIASSE F6005 DANS LES DONNEES QUE L'ON SOUHAITE IMPORTER ***
                 IMPORTER_SI_F6005(LOC_TOTAL_lignes_modifiées, ERL_SQRUTY, LOC_STRING_Path_Fichier_Log_Import)
                 If ERL_SQRUTY = 0 Then
@@ -1347,12 +1363,15 @@ Public Class frmImportExcel
     ''' <summary>
     ''' Deletes the stored rows for the four keys, then inserts one zeroed row per catalogue entry
     ''' of this liasse in cahier C2016. The bulk import depends on this seeding, because REMPLIR
-    ''' only updates rows that already exist.
+    ''' only updates rows that already exist. When the insert fails, the stored rows are put back
+    ''' and the error is passed on.
     ''' </summary>
     Private Sub REINITIALISER_LIASSE_NOUVELLE_METHODE(_DOSSIER As String, _EXERCICE As String, _DECLARATION_ID As String, _LIASSE As String)
         ' *** ON REINITIALISE LA LIASSE ***
         ' *** On vide la table _004_DETAILS_LIASSES ***
         Dim Filtre_Nettoyage As String = "DET_DOSSIER LIKE '" & Replace(_DOSSIER, "'", "''") & "' AND DET_EXERCICE LIKE '" & Replace(_EXERCICE, "'", "''") & "' AND DET_DECLAR_ID LIKE '" & Replace(_DECLARATION_ID, "'", "''") & "' AND DET_LIASSE LIKE '" & Replace(_LIASSE, "'", "''") & "'"
+        Dim table_Data_Enregistree As New DataTable
+        CréerTableIdentiqueAccessAvecDonnées(table_Data_Enregistree, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS, Filtre_Nettoyage)
         SupprimerLignesTableAccess(My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS, Filtre_Nettoyage)
         ' *** On change le DataTable ***
         Dim table_Data As New DataTable
@@ -1401,7 +1420,12 @@ Public Class frmImportExcel
             End Try
         Next
         ' *** Et PUIS ON EXPORTE CA VERS LE _004_DETAILS_LIASSES ***
-        InsertDataFromDataTable(table_Data, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
+        Try
+            InsertDataFromDataTable(table_Data, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
+        Catch
+            InsertDataFromDataTable(table_Data_Enregistree, My.Settings.lblPathMDB, "ACCESS_DB_PASSWORD", TABLE_DETAILS)
+            Throw
+        End Try
     End Sub
 
     Private Sub REMPLIR_DETAIL_LIASSE_MODIFIER_NOUVELLE_METHODE(ByRef _DTT_LOC_DETAIL_LIASSES As DataTable, _DOSSIER As String, _EXERCICE As String, _DECLARATION_ID As String, _LIASSE As String, _CODE_ENREGISTREMENT As String, _BRUT_N As Double, _PROV_N As Double, _NET_N As Double, _NET_N_1 As Double, _SENSN As String, _SENSN_1 As String)

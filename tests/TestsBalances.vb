@@ -108,6 +108,14 @@ Public Class TestsBalances
         I.btnAnnuler.PerformClick()
         REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
         Assert.Equal(3L, COMPTER("SELECT COUNT(*) FROM _005_BALANCES WHERE BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N'"))
+
+        ' Une ligne que la base refuse fait échouer l'import, et la balance enregistrée reste.
+        LIRE_BDD(CHEMIN, "CREATE TRIGGER REFUS BEFORE INSERT ON _005_BALANCES WHEN NEW.BAL_COMPTE_ID = '467000' BEGIN SELECT RAISE(ABORT, 'refusé'); END")
+        I.Close()
+        I = ECRAN_IMPORT(T, "411000|Clients|900|0" & vbLf & "467000|Divers|0|900" & vbLf)
+        MESSAGES = REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
+        Assert.Contains(MESSAGES, Function(M) M.StartsWith("Opération terminée. Des erreurs existent"))
+        Assert.Equal("101000|411000|601000", LISTE("BAL_COMPTE_ID", "SELECT BAL_COMPTE_ID FROM _005_BALANCES WHERE BAL_DECLAR_ID = 'D1' ORDER BY 1"))
     End Sub
 
     <Fact>

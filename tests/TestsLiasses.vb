@@ -129,6 +129,15 @@ Public Class TestsLiasses
         Dim JOURNAL As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Quanelor Consult", "Quanelor Liasse", "JI.txt"))
         Assert.Contains("DEBUT DE L'IMPORTATION DE LIASSE", JOURNAL)
         Assert.Contains("NBRE D'ENREGISTREMENTS IMPORTES AVEC SUCCES : 0000002", JOURNAL)
+
+        ' Une ligne que la base refuse fait échouer l'import, et la liasse enregistrée reste.
+        LIRE_BDD(CHEMIN, "CREATE TRIGGER REFUS BEFORE INSERT ON _004_DETAILS_LIASSES WHEN NEW.DET_CODE_ENREGISTREMENT = 'F60020005' AND NEW.DET_NET_N = 0 BEGIN SELECT RAISE(ABORT, 'refusé'); END")
+        I = COLLER_ET_AUDITER(F, "F60020005|Emprunts|7|7")
+        MESSAGES = REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
+        Assert.StartsWith("Opération terminée. Des erreurs existent.", MESSAGES.Last)
+        Assert.Equal(40000.0, LIRE_BDD(CHEMIN, "SELECT DET_NET_N FROM _004_DETAILS_LIASSES WHERE DET_LIASSE = 'F6002' AND DET_CODE_ENREGISTREMENT = 'F60020005'"))
+        Assert.Equal(53L, LIRE_BDD(CHEMIN, "SELECT COUNT(*) FROM _004_DETAILS_LIASSES WHERE DET_LIASSE = 'F6002'"))
+        LIRE_BDD(CHEMIN, "DROP TRIGGER REFUS")
         F.Close()
 
         F = OUVRIR("F6001", "DEC-A")
