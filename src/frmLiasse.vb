@@ -1026,12 +1026,13 @@ Public Class frmLiasse
     ''' <summary>
     ''' Wraps a value in an lf-prefixed element: ("VersionDocument", "1") gives
     ''' &lt;lf:VersionDocument&gt;1&lt;/lf:VersionDocument&gt;. Numbers passed in are turned into
-    ''' text by VB conversion, so -1500 is written as -1500.
+    ''' text by VB conversion, so -1500 is written as -1500. Characters that XML reserves, as in
+    ''' "Dupont &amp; Fils", are written as entities.
     ''' </summary>
     Function XML_LIGNE_DETAIL(ByRef LIBELLE_LIGNE As String, _
                               ByRef VALUE_LIGNE As String) As String
 
-        XML_LIGNE_DETAIL = XML_LF_DB & LIBELLE_LIGNE & ">" & VALUE_LIGNE & XML_LF_FN & LIBELLE_LIGNE & ">"
+        XML_LIGNE_DETAIL = XML_LF_DB & LIBELLE_LIGNE & ">" & System.Security.SecurityElement.Escape(VALUE_LIGNE) & XML_LF_FN & LIBELLE_LIGNE & ">"
         Return "" & XML_LIGNE_DETAIL & ""
     End Function
 

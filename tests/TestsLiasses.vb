@@ -204,6 +204,7 @@ Public Class TestsLiasses
 
         ' Derrière le contrôle : le palier qu'a le programme une fois la licence référencée.
         REGLAGES.lblEMPType = MD55("PRO")
+        LIRE_BDD(CHEMIN, "UPDATE _001_SOCIETES SET STE_RAISON = 'Dupont & Fils'")
         Dim FICHIER As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".xml")
         Dim PROPOSE As String = ENREGISTRER_SOUS(F.SaveFileDialog1, FICHIER, Sub() F.btnGénérer.PerformClick())
 
@@ -212,6 +213,7 @@ Public Class TestsLiasses
         Dim RACINE = Global.System.Xml.Linq.XDocument.Parse(XML).Root
         Assert.Equal("F6005", RACINE.Name.LocalName)
         Assert.Contains("<lf:MatriculeFiscalDeclarant>0012345ABM000</lf:MatriculeFiscalDeclarant>", XML)
+        Assert.Equal("Dupont & Fils", RACINE.Descendants().First(Function(E) E.Name.LocalName = "NometPrenomouRaisonSociale").Value)
         Assert.Contains("<lf:DateClotureExercice>31/12/2019</lf:DateClotureExercice>", XML)
         Assert.Contains("<lf:F60050000 categorie=""M"" codeformejuridique=""SC""/>", XML)
         Assert.Contains("<lf:F60050001 resultat=""B"" F60050002=""120000""/>", XML)
