@@ -185,7 +185,7 @@ fin:
         ' SI C'EST UN DOSSIER NOUVELLEMENT CREE LA TABLE NOTES EST VIDE ET IL FAUT DONC LA REMPLIR AVEC DES INFORMATIONS 
         If DTT_007_DECLAR_NOTES.Rows.Count < 1 Then
             Dim SQL_NOTES As String = SQL_007_DECLAR_NOTES
-            DUPLIQUER_NOTES_007_DECLAR_NOTES_DE_D000(My.Settings.lblPathMDB, "D000", "2019", "DECL-2019-01", My.Settings.lblCodeDossier, My.Settings.lblExercice_En_Cours, txtNumDéclar.Text, Nothing)
+            DUPLIQUER_NOTES_007_DECLAR_NOTES_DE_D000(_PATH, "D000", "2019", "DECL-2019-01", _DOSSIER, _EXERCICE, _DECLARATION, Nothing)
             ' The notes just copied are read again.
             DTS_007_DECLAR_NOTES = DTS_SQL_PERSONNALISE(_PATH, SQL_NOTES, TABLE_007_DECLAR_NOTES)
         End If

@@ -155,6 +155,12 @@ Public Class TestsEtatsFinanciers
         F.btnEnregistrerNotes4.PerformClick()
         Assert.Equal("Les stocks de la société :", LIRE_BDD(CHEMIN, "SELECT DEC_NOTE_TXT_BEFORE FROM " & NOTES & " AND DEC_NOTE_NOTE_ID = '08'"))
         Assert.Equal(NOMBRE, COMPTER(NOTES))
+
+        ' Les notes reprises vont à la déclaration donnée, non à celle que montre l'écran.
+        F.REMPLIR_GRILLE_LISTE_NOTES(CHEMIN, "S01", "2023", "DECL-02", F.dtgvNotes)
+        Assert.Equal(NOMBRE, COMPTER(NOTES.Replace("DECL-01", "DECL-02")))
+        Assert.Equal("Les stocks de la société :", LIRE_BDD(CHEMIN, "SELECT DEC_NOTE_TXT_BEFORE FROM " & NOTES & " AND DEC_NOTE_NOTE_ID = '08'"))
+        Assert.Equal(CInt(NOMBRE), F.dtgvNotes.Rows.Count)
     End Sub
 
     <Fact>
