@@ -9,12 +9,12 @@
 -- (Not on _005_BALANCES: frmImportBalances clones it with FillSchema, which would turn NOT NULL
 -- into AllowDBNull = False and make every imported row fail in Rows.Add.)
 -- Text-keyed tables are WITHOUT ROWID, so that a query with no ORDER BY (the code filters with LIKE,
--- which uses no index) returns rows in key order, as the code expects: frmPrincipal.3.vb takes the
+-- which uses no index) returns rows in key order, as the code expects: frmPrincipal.DossiersEtExercices.vb takes the
 -- last fiscal year returned as the current one, frmDeclare.vb numbers the next filing from the last
 -- DECL_ID returned.
 
--- Read by frmPrincipal.2.vb OpenFile (company picker, 17 columns by position, 12 = image),
--- frmPrincipal.3.vb, frmLiasse.vb (XML header), frmDupliquer.vb, frmElaborationEF.3.vb / .7.vb
+-- Read by frmPrincipal.OuvertureDossier.vb OpenFile (company picker, 17 columns by position, 12 = image),
+-- frmPrincipal.DossiersEtExercices.vb, frmLiasse.vb (XML header), frmDupliquer.vb, frmElaborationEF.Chargement.vb / .EditionEtPreferences.vb
 -- (preferences, updated through the command builder).
 CREATE TABLE _001_SOCIETES (
     STE_ID                  TEXT NOT NULL PRIMARY KEY,
@@ -36,7 +36,7 @@ CREATE TABLE _001_SOCIETES (
     STE_TYPE_ETATS          TEXT
 ) WITHOUT ROWID;
 
--- Read by frmPrincipal.3.vb (fiscal-year menu), frmLiasse.vb (EXE_DEBUT / EXE_FIN dates),
+-- Read by frmPrincipal.DossiersEtExercices.vb (fiscal-year menu), frmLiasse.vb (EXE_DEBUT / EXE_FIN dates),
 -- frmDupliquer.vb (source year combo).
 CREATE TABLE _002_EXERCICES (
     EXE_DOSSIER             TEXT NOT NULL,
@@ -48,7 +48,7 @@ CREATE TABLE _002_EXERCICES (
 
 -- Read by frmDeclare.vb and frmListeChoix.vb (grids, 13 columns by position), frmImportBalances.vb
 -- and frmDupliquer.vb (set the "imported" flags through the command builder), frmLiasse.vb,
--- frmElaborationEF.4.vb, frmDupliquer.vb (type / nature of the filing).
+-- frmElaborationEF.DuplicationEtListes.vb, frmDupliquer.vb (type / nature of the filing).
 CREATE TABLE _003_DECLARATIONS (
     DECL_DOSSIER                TEXT NOT NULL,
     DECL_EXERCICE               TEXT NOT NULL,
@@ -67,7 +67,7 @@ CREATE TABLE _003_DECLARATIONS (
 ) WITHOUT ROWID;
 
 -- Read by frmImportBalances.vb (FillSchema clone + INSERT without BAL_ID), frmDupliquer.vb
--- (copy through the command builder), frmParam_trage.vb (rule application; flags updated through
+-- (copy through the command builder), frmParamétrage.vb (rule application; flags updated through
 -- the command builder), frmBalancesComparees.vb (N / N_1 / N_2 comparison query).
 CREATE TABLE _005_BALANCES (
     BAL_DOSSIER             TEXT,
@@ -94,8 +94,8 @@ BEGIN
      WHERE BAL_ID = NEW.BAL_ID;
 END;
 
--- Written by frmParam_trage.vb APPLIQUER_REGLE_SELECTIONNEE (command builder inserts, deletes by
--- initiales); read by frmD_tailsDuMontant.vb (13 columns, 0 = BAL_DOSSIER ... 12 = BAL_PARAMETRAGE_ID).
+-- Written by frmParamétrage.vb APPLIQUER_REGLE_SELECTIONNEE (command builder inserts, deletes by
+-- initiales); read by frmDétailsDuMontant.vb (13 columns, 0 = BAL_DOSSIER ... 12 = BAL_PARAMETRAGE_ID).
 CREATE TABLE _006_BALANCES_AFFECTEES (
     BAL_DOSSIER             TEXT,
     BAL_EXERCICE            TEXT,
@@ -113,14 +113,14 @@ CREATE TABLE _006_BALANCES_AFFECTEES (
     BAL_ID                  INTEGER PRIMARY KEY AUTOINCREMENT
 );
 
--- Rule types (P000, C000, a dossier code); named in frmParam_trage.vb (TABLE_PARAM_ENTETES) but
+-- Rule types (P000, C000, a dossier code); named in frmParamétrage.vb (TABLE_PARAM_ENTETES) but
 -- never queried by the code.
 CREATE TABLE _000_PARAMETRAGES_ID (
     PAR_ID                  TEXT NOT NULL PRIMARY KEY,
     PAR_LIBELLE             TEXT
 ) WITHOUT ROWID;
 
--- Read and written by frmParam_trage.vb (rule grid, add / modify by PAR_INDEX / delete by
+-- Read and written by frmParamétrage.vb (rule grid, add / modify by PAR_INDEX / delete by
 -- PAR_ID + PAR_DET_INITIALE through the command builder, APPLIQUER_REGLE_SELECTIONNEE).
 CREATE TABLE _000_PARAMETRAGES_DETAILS (
     PAR_INDEX               INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -133,7 +133,7 @@ CREATE TABLE _000_PARAMETRAGES_DETAILS (
     PAR_DET_LIASSE_LIBELLE  TEXT
 );
 
--- Read and written by MiseAJourBDD.vb SUIVI_VERSIONS_MAJ_BDD (called from frmPrincipal.2.vb OpenFile).
+-- Read and written by MiseAJourBDD.vb SUIVI_VERSIONS_MAJ_BDD (called from frmPrincipal.OuvertureDossier.vb OpenFile).
 CREATE TABLE _VERSIONS (
     VER_VERSION             TEXT NOT NULL PRIMARY KEY,
     VER_DATE                DATETIME
@@ -141,7 +141,7 @@ CREATE TABLE _VERSIONS (
 
 -- ============================== Tax forms ==============================================
 
--- Catalogue of form lines per cahier; read by frmLiasse (builds lines, XML via the view), frmImportExcel (REINITIALISER), frmListeChoix (PARAMETRAGE, positions 0-26), frmParam_trage, frmPrincipal(.5) (dead helpers).
+-- Catalogue of form lines per cahier; read by frmLiasse (builds lines, XML via the view), frmImportExcel (REINITIALISER), frmListeChoix (PARAMETRAGE, positions 0-26), frmParamétrage, frmPrincipal.MenusTraitements (dead helpers).
 CREATE TABLE _000_LIASSE_ENREGISTREMENTS (
     OBJ_CAHIER                      TEXT NOT NULL,   -- 0  "Cahier"      (always 'C2016' in the code)
     OBJ_LIASSE                      TEXT NOT NULL,   -- 1  "Liasse"      F6001 F6002 F6003 F6004-AUT F6004-REF F6005
@@ -173,7 +173,7 @@ CREATE TABLE _000_LIASSE_ENREGISTREMENTS (
     PRIMARY KEY (OBJ_CAHIER, OBJ_LIASSE, OBJ_CODE_ENREGISTREMENT)
 );
 
--- Amounts of each declaration's form lines; read by frmLiasse (grid, positions 0-20; audit; rebuild), frmImportExcel, frmDupliquer, frmPrincipal (connection test), frmPrincipal.5 (dead helper), and the view below.
+-- Amounts of each declaration's form lines; read by frmLiasse (grid, positions 0-20; audit; rebuild), frmImportExcel, frmDupliquer, frmPrincipal (connection test), frmPrincipal.MenusTraitements (dead helper), and the view below.
 CREATE TABLE _004_DETAILS_LIASSES (
     DET_DOSSIER                TEXT NOT NULL,   -- 0  "Dossier"        (hidden)
     DET_EXERCICE               TEXT NOT NULL,   -- 1  "Exercice"       (hidden)
