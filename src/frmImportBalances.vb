@@ -81,6 +81,7 @@ Public Class frmImportBalances
 
         Try
             ConnexionBDD.PasteClipboardToDataGridView(dtgvImportFromExcel)
+            btnImporterDonnées.Enabled = False
             btnAnnuler.Text = "&Annuler"
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -111,6 +112,7 @@ Public Class frmImportBalances
 
         Try
             ConnexionBDD.PasteClipboardToDataGridView(dtgvImportFromExcel)
+            btnImporterDonnées.Enabled = False
             btnAnnuler.Text = "&Annuler"
         Catch ex As Exception
             MsgBox(ex.Message)

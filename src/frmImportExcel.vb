@@ -80,6 +80,7 @@ Public Class frmImportExcel
     Private Sub CntxtMnuColler_Click(sender As Object, e As EventArgs) Handles CntxtMnuColler.Click
         Try
             PasteClipboardToDataGridView(dtgvImportFromExcel)
+            btnImporterDonnées.Enabled = False
             btnAnnuler.Text = "&Annuler"
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -104,6 +105,7 @@ Public Class frmImportExcel
             ' the next paste.
             dtgvImportFromExcel.RowCount = 0
             dtgvImportFromExcel.ColumnCount = 0
+            btnImporterDonnées.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -112,6 +114,7 @@ Public Class frmImportExcel
     Private Sub btnColler_Click(sender As Object, e As EventArgs) Handles btnColler.Click
         Try
             PasteClipboardToDataGridView(dtgvImportFromExcel)
+            btnImporterDonnées.Enabled = False
             ' Checking the box applies the template mapping by position. If it is already checked,
             ' no CheckedChanged is raised and the mapping is not reapplied to newly pasted
             ' columns.
@@ -131,6 +134,7 @@ Public Class frmImportExcel
             ElseIf btnAnnuler.Text = "&Annuler" Then
                 dtgvImportFromExcel.RowCount = 0
                 dtgvImportFromExcel.ColumnCount = 0
+                btnImporterDonnées.Enabled = False
                 btnAnnuler.Text = "&Quitter"
             End If
         Catch ex As Exception

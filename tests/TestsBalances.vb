@@ -105,6 +105,9 @@ Public Class TestsBalances
 
         ' Collée, auditée puis vidée, la grille n'a rien à importer : la balance enregistrée reste.
         I = ECRAN_IMPORT(T, "411000|Clients|1200|0" & vbLf)
+        ' Collée de nouveau, la grille attend un nouvel audit.
+        I.btnColler.PerformClick()
+        Assert.False(I.btnImporterDonnées.Enabled)
         I.btnAnnuler.PerformClick()
         REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
         Assert.Equal(3L, COMPTER("SELECT COUNT(*) FROM _005_BALANCES WHERE BAL_DECLAR_ID = 'D1' AND BAL_N_OU_N_1 = 'N'"))

@@ -138,6 +138,16 @@ Public Class TestsLiasses
         Assert.Equal(40000.0, LIRE_BDD(CHEMIN, "SELECT DET_NET_N FROM _004_DETAILS_LIASSES WHERE DET_LIASSE = 'F6002' AND DET_CODE_ENREGISTREMENT = 'F60020005'"))
         Assert.Equal(53L, LIRE_BDD(CHEMIN, "SELECT COUNT(*) FROM _004_DETAILS_LIASSES WHERE DET_LIASSE = 'F6002'"))
         LIRE_BDD(CHEMIN, "DROP TRIGGER REFUS")
+
+        ' Collée de nouveau, la grille attend un nouvel audit ; vidée, elle n'importe rien.
+        I = COLLER_ET_AUDITER(F, "F60020005|Emprunts|7|7")
+        I.btnColler.PerformClick()
+        Assert.False(I.btnImporterDonnées.Enabled)
+        I.btnAuditerLIgnes.PerformClick()
+        I.btnAnnuler.PerformClick()
+        REPONDRE_AUX_MESSAGES(Sub() I.btnImporterDonnées.PerformClick())
+        Assert.Equal(40000.0, LIRE_BDD(CHEMIN, "SELECT DET_NET_N FROM _004_DETAILS_LIASSES WHERE DET_LIASSE = 'F6002' AND DET_CODE_ENREGISTREMENT = 'F60020005'"))
+        I.Close()
         F.Close()
 
         F = OUVRIR("F6001", "DEC-A")
