@@ -16,8 +16,9 @@ Partial Public Class frmElaborationEF
     ''*******************************************************************************
     ''Méthode pour ouvrir les états financiers
     Private Sub btnApercuEF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApercuEF.Click
-        ' The declaration id is assigned before Show, so it is already set when the preview form
-        ' opens. The text box value is passed on exactly as typed, with no check made here.
+        ' Closing first makes the next access create a new preview, whose Load reads the
+        ' declaration id assigned below. The text box value is passed on exactly as typed.
+        frmEtatFin.Close()
         frmEtatFin.DECLARATION_ID = txtNumDéclar.Text
 
         ' Show is modeless, so this window stays usable while the preview is open.

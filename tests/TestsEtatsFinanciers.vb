@@ -246,6 +246,13 @@ Public Class TestsEtatsFinanciers
         Assert.Equal({"001", "002"}, PRINCIPES.Rows.Cast(Of DataRow).Select(Function(R) CStr(R("NOTE_PRIN_ID"))))
         Assert.Same(E.crstTest1, E.CrystalReportViewer1.ReportSource)
 
+        ' L'aperçu encore ouvert, celui d'une autre déclaration montre cette dernière.
+        CHOISIR_DECLARATION(F, "DECL-02")
+        F.btnApercuEF.PerformClick()
+        PATIENTER()
+        E = FORMULAIRES.frmEtatFin
+        Assert.Equal({"DECL-02"}, TABLE(E.crstTest1.Subreports(1)).Rows.Cast(Of DataRow).Select(Function(R) CStr(R("DECL_ID"))))
+
         ' Sans licence "Etats Financiers", ni impression ni export ; "Activer Module" ouvre le référencement.
         Assert.False(E.CrystalReportViewer1.ShowPrintButton)
         Assert.False(E.CrystalReportViewer1.ShowExportButton)
