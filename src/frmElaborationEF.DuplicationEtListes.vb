@@ -113,7 +113,8 @@ Partial Public Class frmElaborationEF
         End Select
 
         'REMPLIR LES CHAMPS (UPDATE LAYOUT)
-        IC_REMPLIR_LES_CHAMPS(_PATH, _DOSSIER_DEST, Me.txtCapital, Me.txtRégime, Me.txtEffectif, Me.txtCrééLe, Me.txtActivitéLe, Me.txtDescriptionMemo, Me.txtReferentielMemo, Me.txtBasesMemo, Me.picIMG1, Me.txtIMG1légende, Me.chkIMG1Ignorer, Me.picIMG2, Me.txtIMG2légende, Me.chkIMG2Ignorer)
+        ' Only a company destination is the one on screen; a template's row is not shown.
+        If _DOSSIER_MODELE = "DOSSIER" Then IC_REMPLIR_LES_CHAMPS(_PATH, _DOSSIER_DEST, Me.txtCapital, Me.txtRégime, Me.txtEffectif, Me.txtCrééLe, Me.txtActivitéLe, Me.txtDescriptionMemo, Me.txtReferentielMemo, Me.txtBasesMemo, Me.picIMG1, Me.txtIMG1légende, Me.chkIMG1Ignorer, Me.picIMG2, Me.txtIMG2légende, Me.chkIMG2Ignorer)
 
         ' LES NOTES
         If _NOTES = True Then

@@ -187,6 +187,7 @@ Public Class TestsEtatsFinanciers
         F.tab.SelectedTab = F.tabBases
         F.txtTitrePrincipe.Text = "Principe maison"
         F.btnEnregistrerPrincipe.PerformClick()
+        F.txtReferentielMemo.Text = "Référentiel en cours de saisie"
         F.btnEnregistrerCommeModèle.PerformClick()
         PATIENTER()
         Dim M = FORMULAIRES.frmEnregistrerModèle
@@ -194,6 +195,8 @@ Public Class TestsEtatsFinanciers
         M.txtModèleLibellé.Text = "Modèle maison"
         Dim MESSAGES = REPONDRE_AUX_MESSAGES(Sub() M.btnValider.PerformClick())
         Assert.Contains(MESSAGES, Function(T) T.Contains("M01"))
+        ' L'écran garde ce qui y est saisi pour la société.
+        Assert.Equal("Référentiel en cours de saisie", F.txtReferentielMemo.Text)
         Assert.Equal(1L, COMPTER("_007_MODELES WHERE MODELES_ID = 'M01' AND MODELES_LIBELLE = 'Modèle maison'"))
         Assert.Equal(1L, COMPTER("_007_INFOS_COMPLEM WHERE IC_STE_ID = 'M01'"))
         Assert.Equal(1L, COMPTER("_007_NOTES_PRINCIP WHERE NOTE_PRIN_STE = 'M01' AND NOTE_PRIN_EXE = '2019' AND NOTE_PRIN_DEC = 'DECL-2019-01' AND NOTE_PRIN_TITRE = 'Principe maison'"))
