@@ -1262,6 +1262,8 @@ Public Class frmLiasse
     End Sub
 
     Private Sub dtgvDétailsLiasse_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dtgvDétailsLiasse.CellDoubleClick
+        ' A double-click on a column header (row -1) examines no line.
+        If e.RowIndex < 0 Then Exit Sub
         EXAMINER_DETAILS_DU_MONTANT()
     End Sub
 #End Region
