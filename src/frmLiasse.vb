@@ -657,8 +657,9 @@ Public Class frmLiasse
         ' day 5 of month 3 gives "05/03/" followed by the four-digit year.
         DATEDEBUTEXERCICE = Strings.Right("00" & CStr(DateAndTime.Day(DTR_EXERCICE("EXE_DEBUT"))), 2) & "/" & Strings.Right("00" & CStr(DateAndTime.Month(DTR_EXERCICE("EXE_DEBUT"))), 2) & "/" & Strings.Right("0000" & CStr(DateAndTime.Year(DTR_EXERCICE("EXE_DEBUT"))), 4)
         DATEFINEXERCICE = Strings.Right("00" & CStr(DateAndTime.Day(DTR_EXERCICE("EXE_FIN"))), 2) & "/" & Strings.Right("00" & CStr(DateAndTime.Month(DTR_EXERCICE("EXE_FIN"))), 2) & "/" & Strings.Right("0000" & CStr(DateAndTime.Year(DTR_EXERCICE("EXE_FIN"))), 4)
-        ' Only the leading character of each combo is kept: "0", "1" or "2" for the type, "D" or
-        ' "P" for the nature. An empty combo gives "".
+        ' Only the leading character of each combo is kept. frmDeclare files the nature in
+        ' DECL_TYPE_ACTE and the type in DECL_NATURE_ACTE, so the type combo holds "D" or "P" and
+        ' the nature combo "0", "1" or "2". An empty combo gives "".
         TYPEDEP = Strings.Left(cmbTypeDépôt.Text, 1)
         NATUREDEP = Strings.Left(cmbNatureDépôt.Text, 1)
 
@@ -711,8 +712,7 @@ Public Class frmLiasse
             OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL("Exercice", ANNEEEXERCICE))
             OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL("DateDebutExercice", DATEDEBUTEXERCICE))
             OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL("DateClotureExercice", DATEFINEXERCICE))
-            ' ActeDeDepot receives the nature letter (D/P) and NatureDepot receives the type digit
-            ' (0/1/2).
+            ' ActeDeDepot receives the type digit (0/1/2) and NatureDepot the nature letter (D/P).
             OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL("ActeDeDepot", NATUREDEP))
             OSW.WriteLine(XML_ESPACE4 & XML_ESPACE4 & XML_LIGNE_DETAIL("NatureDepot", TYPEDEP))
 
